@@ -1,0 +1,76 @@
+Partial Class frmEmployeeSearch
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents chkSearchEntire As System.Windows.Forms.CheckBox
+    Friend WithEvents tabMain As System.Windows.Forms.TabControl
+    Friend WithEvents cmdReset As System.Windows.Forms.Button
+    Friend WithEvents lueVehicleType As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents employeeLookupControl As Gecko.BLL.EmployeeLookupControl
+    Friend WithEvents cmbEmployeeSortOrder3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbEmployeeSortOrder2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbEmployeeSortOrder1 As System.Windows.Forms.ComboBox
+    Friend WithEvents txeSSN As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lueStatus As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents rdbBoth As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbInactive As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbActive As System.Windows.Forms.RadioButton
+    Friend WithEvents txtLicState As System.Windows.Forms.TextBox
+    Public WithEvents txtSeniority As System.Windows.Forms.TextBox
+    Friend WithEvents lueBirthday As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents dteHireEnd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteBirthdayStart As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteBirthdayEnd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteHireStart As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteInactiveStart As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteInactiveEnd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteCertStart As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteCertEnd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteLicStart As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteLicEnd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmbEmployeeSort3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbEmployeeSort2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbEmployeeSort1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lueCategory As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lueType As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cmbReminderSort3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbReminderSort2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbReminderSort1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbReminderSortOrder3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbReminderSortOrder2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbReminderSortOrder1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstTraining As System.Windows.Forms.ListView
+    Friend WithEvents trainingEmployeeLookupControl As Gecko.BLL.EmployeeLookupControl
+    Friend WithEvents dteTrainingEnd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteTrainingStart As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lueTRAININGCODE As DevExpress.XtraEditors.LookUpEdit
+    Public WithEvents chkTrainingSearchEntire As System.Windows.Forms.CheckBox
+    Friend WithEvents txtLocation As System.Windows.Forms.TextBox
+    Friend WithEvents txtMaxHrs As System.Windows.Forms.TextBox
+    Friend WithEvents txtMinHrs As System.Windows.Forms.TextBox
+    Friend WithEvents lueAbsenceCodes As DevExpress.XtraEditors.LookUpEdit
+
+    Friend WithEvents dteAbsenceEnd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteAbsenceStart As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lstAccidents As System.Windows.Forms.ListView
+    Friend WithEvents lueAccidentVehicle As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lueAccidentType As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents dteAccidentEnd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteAccidentStart As DevExpress.XtraEditors.DateEdit
+    Public WithEvents chkAccidentSearchEntire As System.Windows.Forms.CheckBox
+    Public WithEvents txtAccidentLocation As System.Windows.Forms.TextBox
+    Friend WithEvents cmdBeginClock As System.Windows.Forms.Button
+    Friend WithEvents txtBeginTime As System.Windows.Forms.TextBox
+    Friend WithEvents txtEndTime As System.Windows.Forms.TextBox
+    Friend WithEvents cmdEndClock As System.Windows.Forms.Button
+    Friend WithEvents chkPreventable As System.Windows.Forms.CheckBox
+    Friend WithEvents txtNumPassengers As System.Windows.Forms.TextBox
+    Friend WithEvents lstFactors As System.Windows.Forms.ListBox
+    Friend WithEvents lueDamage As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lueInjury As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lueInUseFor As DevExpress.XtraEditors.LookUpEdit
+    Public WithEvents radCitation As System.Windows.Forms.RadioButton
+    Public WithEvents radNoCitation As System.Windows.Forms.RadioButton
+    Friend WithEvents SecurityUsersItem As System.Windows.Forms.MenuItem
+    Friend WithEvents SecurityGroupsItem As System.Windows.Forms.MenuItem
+
+End Class

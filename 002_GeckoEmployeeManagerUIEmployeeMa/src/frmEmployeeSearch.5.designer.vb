@@ -1,0 +1,52 @@
+Partial Class frmEmployeeSearch
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents FileRemindersTypeItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileAbsenceCodesItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileAccidentContributingFactorsItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileAccidentReasonsInUseFor As System.Windows.Forms.MenuItem
+    Friend WithEvents FileAccidentInjuryCodesItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileAccidentDamageCodesItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileAccidentAccidentTypesItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileOtherDepartmentItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileOtherEmployeeStatuses As System.Windows.Forms.MenuItem
+    Friend WithEvents FileOtherEthnicityCodesItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileOtherDivsionItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileOtherVehicleTypesItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileOtherEmployeeTypes As System.Windows.Forms.MenuItem
+    Friend WithEvents FileTrainingCodesItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileShiftsItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileVehiclesItem As System.Windows.Forms.MenuItem
+    Friend WithEvents MaintainConnectDBaseItem As System.Windows.Forms.MenuItem
+    Friend WithEvents cmdPrint As System.Windows.Forms.Button
+    Friend WithEvents FileOtherDistrictOptionsItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileOtherReportsItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileItem As System.Windows.Forms.MenuItem
+    Friend WithEvents SecurityItem As System.Windows.Forms.MenuItem
+    Friend WithEvents MaintainItem As System.Windows.Forms.MenuItem
+    Friend WithEvents HelpItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileAccidentItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileOtherItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileRemindersItem As System.Windows.Forms.MenuItem
+    Friend WithEvents MaintainBackupItem As System.Windows.Forms.MenuItem
+    Friend WithEvents MaintainRestoreItem As System.Windows.Forms.MenuItem
+    Friend WithEvents MaintainRepairCompactItem As System.Windows.Forms.MenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents HelpAboutItem As System.Windows.Forms.MenuItem
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents radDueDt As System.Windows.Forms.RadioButton
+    Friend WithEvents dteDueStart As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dteDueEnd As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents MaintainTransactionPurge As System.Windows.Forms.MenuItem
+    Friend WithEvents MaintainEmployeePurge As System.Windows.Forms.MenuItem
+    Public WithEvents cmdDeleteAccident As System.Windows.Forms.Button
+    Public WithEvents cmdDeleteTraining As System.Windows.Forms.Button
+    Public WithEvents cmdDeleteReminders As System.Windows.Forms.Button
+    Public WithEvents cmdDeleteAbsences As System.Windows.Forms.Button
+    Friend WithEvents MaintainRecalculateHours As System.Windows.Forms.MenuItem
+    Friend WithEvents cmdUpdateAbsenceHours As System.Windows.Forms.Button
+    Friend WithEvents cmdGroup As System.Windows.Forms.Button
+    Friend WithEvents lueGroup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents lstEmpType As System.Windows.Forms.ListBox
+End Class

@@ -1,0 +1,3 @@
+Public Interface IDBManager
+    Sub Close()
+End Interface
