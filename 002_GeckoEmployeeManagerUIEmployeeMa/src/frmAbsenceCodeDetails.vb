@@ -1,5 +1,5 @@
 Imports Gecko.DAL
-Imports System.Data.OleDb
+Imports OleDb
 Imports DevExpress.XtraEditors
 Imports Gecko.BLL
 Imports System.Text
@@ -84,7 +84,7 @@ Public Class frmAbsenceCodeDetails
         ' The code is the record key; a changed code is refused when VerifyUniqueKey returns False
         ' for the old code in EMPABSENCE.
         If Not newRecord And absenceCode <> txtCode.Text Then
-            If Not OleGeneric.VerifyUniqueKey("EMPABSENCE", "ABSENCECD", absenceCode, OleGeneric.DatabaseType.Access) Then
+            If Not OleGeneric.VerifyUniqueKey("EMPABSENCE", "ABSENCECD", absenceCode, OleGeneric.DatabaseType.Emp_Main) Then
                 validationError.Append("Type Cannot Be Changed, Transactions Already Exists With This Type.")
             End If
         End If

@@ -109,9 +109,9 @@ Partial Public Class frmAccidentDetails
         LoadLookupEditor(lueEmployees, ListType.Employees, oMgr)
         LoadLookupEditor(lueVehicle, ListType.Vehicle, oMgr)
         LoadLookupEditor(lueInUseFor, ListType.InUseFor, oMgr)
-        LoadLookupEditor(lueAccidentType, ListType.Accidents, oMgr)
-        LoadLookupEditor(lueInjury, ListType.InjuryType, oMgr)
-        LoadLookupEditor(lueDamage, ListType.DamageType, oMgr)
+        LoadLookupEditor(lueAccidentType, ListType.AccidentType, oMgr)
+        LoadLookupEditor(lueInjury, ListType.AccidentInjury, oMgr)
+        LoadLookupEditor(lueDamage, ListType.AccidentDamage, oMgr)
 
         ' Defaults the date to today; LoadAccidentData overwrites it for an existing report.
         ' Setting it also fires the date change handler, so the day-of-week label is filled at

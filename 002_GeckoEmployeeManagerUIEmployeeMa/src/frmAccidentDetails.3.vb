@@ -167,7 +167,7 @@ Partial Public Class frmAccidentDetails
             ' Skips the uniqueness check when the number is unchanged, so an edited accident does
             ' not clash with its own record.
             If txtAccidentNum.Text <> accidentNumber Then
-                If Not OleGeneric.VerifyUniqueKey("ACCIDENTS", "ACCIDENTNUM", txtAccidentNum.Text, OleGeneric.DatabaseType.Access) Then
+                If Not OleGeneric.VerifyUniqueKey("ACCIDENTS", "ACCIDENTNUM", txtAccidentNum.Text, OleGeneric.DatabaseType.Emp_Main) Then
                     If stBuilder.Length <= 0 Then
                         txtAccidentNum.Focus()
                         txtAccidentNum.SelectAll()

@@ -19,7 +19,7 @@ Public Class frmAttachDatabase
         Dim SubKey As RegistryKey
         Dim tmpKey As Object
 
-        SubKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Microsolutions, Inc.\\T.O.M. Employee Management\\", True)
+        SubKey = Registry.LocalMachine.CreateSubKey(Gecko.DAL.RegKeys.EMP)
 
         tmpKey = SubKey.GetValue("EmpManager")
         If tmpKey IsNot Nothing Then
@@ -83,7 +83,7 @@ Public Class frmAttachDatabase
     Private Sub cmdAttach_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAttach.Click
         Dim SubKey As RegistryKey
         If ValidateInput() Then
-            SubKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Microsolutions, Inc.\\T.O.M. Employee Management\\", True)
+            SubKey = Registry.LocalMachine.CreateSubKey(Gecko.DAL.RegKeys.EMP)
             SubKey.SetValue("EmpManager", Me.txtEmpManagerPath.Text)
 
             ' This strips the same 9 characters as ValidateInput, so the saved paths match the

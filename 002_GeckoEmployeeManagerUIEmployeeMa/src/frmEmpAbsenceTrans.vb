@@ -39,7 +39,7 @@ Public Class frmEmpAbsenceTrans
         Me.lblName.Text = employeeInfo
 
         m_empCon = New EmpManager
-        Utilities.LoadLookupEditor(lueABSENCECD, BaseUtilities.ListType.AbsenceReason, m_empCon)
+        Utilities.LoadLookupEditor(lueABSENCECD, BaseUtilities.ListType.AbsenceCodes, m_empCon)
         m_employeeID = employeeID
         If absenceID <> -1 Then
             Me.absenceID = absenceID

@@ -1,7 +1,7 @@
 Imports Gecko.BLL
 Imports Gecko.DAL
 Imports Gecko.BLL.BaseUtilities
-Imports System.Data.OleDb
+Imports OleDb
 
 Partial Class frmEmployeeDetails
   Inherits System.Windows.Forms.Form

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports Gecko.BLL
 Imports Gecko.DAL
 Imports Gecko.BLL.Utilities
@@ -574,16 +574,16 @@ Partial Friend Class frmEmployeeDetails
 
 			'load our lookup editors
 			LoadLookupEditor(lueETHNICITY, ListType.ETHNICITY, m_empCon)
-			LoadLookupEditor(lueEMPTYPE, ListType.EMPTYPE, m_empCon)
-			LoadLookupEditor(lueDivision, ListType.Division, m_empCon)
-			LoadLookupEditor(lueEMPSTATUS, ListType.EMPSTATUS, m_empCon)
+			LoadLookupEditor(lueEMPTYPE, ListType.EmployeeType, m_empCon)
+			LoadLookupEditor(lueDivision, ListType.Divisions, m_empCon)
+			LoadLookupEditor(lueEMPSTATUS, ListType.EmployeeStatus, m_empCon)
 			' The supervisor lookup uses the EMPLOYEE list; its value is turned into the internal
 			' ID on save.
-			LoadLookupEditor(employeeLookupControl.LookupControl, ListType.EMPLOYEE, m_empCon)
+			LoadLookupEditor(employeeLookupControl.LookupControl, ListType.Employees, m_empCon)
 			LoadLookupEditor(lueVehicle, ListType.VEHICLE, m_empCon)
-			LoadLookupEditor(lueDEPARTMENT, ListType.DEPARTMENT, m_empCon)
-			LoadLookupEditor(lueType, ListType.TRANSTYPE, m_empCon)
-			LoadLookupEditor(lueCATEGORY, ListType.REMINDER, m_empCon)
+			LoadLookupEditor(lueDEPARTMENT, ListType.Departments, m_empCon)
+			LoadLookupEditor(lueType, ListType.ReminderType, m_empCon)
+			LoadLookupEditor(lueCATEGORY, ListType.ReminderCategory, m_empCon)
 
 			LoadSortOrderList(cmbSortOrder1)
 			LoadSortOrderList(cmbSortOrder2)
@@ -593,7 +593,7 @@ Partial Friend Class frmEmployeeDetails
 			LoadRemindersSortList(cmbSort2)
 			LoadRemindersSortList(cmbSort3)
 
-			LoadLookupEditor(lueABSENCECD, ListType.ABSENCE, m_empCon)
+			LoadLookupEditor(lueABSENCECD, ListType.AbsenceCodes, m_empCon)
 
 
 		End Sub

@@ -85,9 +85,9 @@ Partial Friend Class frmEmployeeDetails
                 ' A label whose name contains "Accident" gets the accident-type list; every other
                 ' LookUpEdit gets the position list.
                 If Not (lblControl.Name.IndexOf("Accident") = -1) Then
-                    Utilities.LoadLookupEditor(CType(controlName, LookUpEdit), ListType.ACCIDENTYPE, empConx)
+                    Utilities.LoadLookupEditor(CType(controlName, LookUpEdit), ListType.AccidentUserDefined, empConx)
                 Else
-                    Utilities.LoadLookupEditor(CType(controlName, LookUpEdit), ListType.POSITION, empConx)
+                    Utilities.LoadLookupEditor(CType(controlName, LookUpEdit), ListType.GenericUserDefined, empConx)
                 End If
             End If
 
@@ -139,7 +139,7 @@ Partial Friend Class frmEmployeeDetails
                 'Added to check for unique pin.
                 'Note: if the pin is blank, then we don't care..
                 If txtPIN.Text <> previousPin Then
-                    If Gecko.DAL.OleGeneric.VerifyUniqueKey("EMPLOYEE", "PIN", txtPIN.Text, Gecko.DAL.OleGeneric.DatabaseType.Employee) = False Then
+                    If Gecko.DAL.OleGeneric.VerifyUniqueKey("EMPLOYEE", "PIN", txtPIN.Text, Gecko.DAL.OleGeneric.DatabaseType.Emp_Main) = False Then
                         If errors.Length <= 0 Then
                             tabControl.SelectedTab = tabEmployment
                             txtPIN.Focus()

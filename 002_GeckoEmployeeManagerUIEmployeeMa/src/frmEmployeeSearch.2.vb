@@ -14,6 +14,7 @@ Partial Friend Class frmEmployeeSearch
     Inherits System.Windows.Forms.Form
 
     Private permissions As New ArrayList()
+    Private m_empCon As EmpManager
     Public Shared username As String
     Public Shared password As String
 
@@ -27,7 +28,7 @@ Partial Friend Class frmEmployeeSearch
         frmEmployeeSearch.username = username
         frmEmployeeSearch.password = password
 
-        Dim oleSecLogin As New OleLogin(OleLogin.SecurityDBType.EmployeeManager)
+        Dim oleSecLogin As New OleLogin(OleLogin.SecurityDBType.EmpMan)
         Dim reader As IDataReader = oleSecLogin.GetUserPermissions(username, password)
         If Not (reader Is Nothing) Then
             Do While reader.Read
@@ -48,27 +49,27 @@ Partial Friend Class frmEmployeeSearch
 
         Select Case generator.Text
             Case "&Category"
-                frmLookup = New frmGenericLookup(GenericType.ReminderCategory)
+                frmLookup = New frmGenericLookup(GenericType.RminderCategory)
             Case "&Contributing Factors"
-                frmLookup = New frmGenericLookup(GenericType.AccidentContributingFactor)
+                frmLookup = New frmGenericLookup(GenericType.Contributors)
             Case "&Reasons In-Use"
-                frmLookup = New frmGenericLookup(GenericType.ReasonsVehInUse)
+                frmLookup = New frmGenericLookup(GenericType.InUseFor)
             Case "&Injury Codes"
-                frmLookup = New frmGenericLookup(GenericType.InjuryCodes)
+                frmLookup = New frmGenericLookup(GenericType.AccidentInjury)
             Case "&Damage Codes"
-                frmLookup = New frmGenericLookup(GenericType.DamageCodes)
+                frmLookup = New frmGenericLookup(GenericType.AccidentDamage)
             Case "Accident &Types"
-                frmLookup = New frmGenericLookup(GenericType.AccidentTypes)
+                frmLookup = New frmGenericLookup(GenericType.AccidentType)
             Case "Department/&Sections"
                 frmLookup = New frmGenericLookup(GenericType.Department)
             Case "Employee &Statuses"
                 frmLookup = New frmGenericLookup(GenericType.EmployeeStatus)
             Case "&Ethnicity Codes"
-                frmLookup = New frmGenericLookup(GenericType.EthnicityCode)
+                frmLookup = New frmGenericLookup(GenericType.Ethnicity)
             Case "&Division/Garages"
                 frmLookup = New frmGenericLookup(GenericType.Division)
             Case "&Vehicle Types"
-                frmLookup = New frmGenericLookup(GenericType.VehicleType)
+                frmLookup = New frmGenericLookup(GenericType.VehicleTypes)
             Case "Employee &Types"
                 frmLookup = New frmGenericLookup(GenericType.EmployeeType)
         End Select
@@ -124,16 +125,16 @@ Partial Friend Class frmEmployeeSearch
         Me.Cursor = Cursors.WaitCursor
 
 
-        Dim tempName As String = OleGeneric.GetConnectionString(OleGeneric.DatabaseType.EmployeeManager).ToLower.Replace("trip.mdb", "temp.mdb")
+        Dim tempName As String = OleGeneric.GetConnectionString(OleGeneric.DatabaseType.Emp_Main).ToLower.Replace("trip.mdb", "temp.mdb")
         Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine
-        Dim subKey As Microsoft.Win32.RegistryKey = key.OpenSubKey("SOFTWARE\\Gecko Microsolutions, Inc.\\T.O.M. Employee Management\\", False)
+        Dim subKey As Microsoft.Win32.RegistryKey = key.OpenSubKey(RegKeys.EMP, False)
         Dim databaseName As String = subKey.GetValue("EmpManager").ToString
         Dim tempName2 As String = databaseName.ToLower.Replace("\trip.mdb", "\temp.mdb")
         If (System.IO.File.Exists(tempName2)) Then
             System.IO.File.Delete(tempName2)
         End If
         Dim comp As JRO.JetEngine = New JRO.JetEngineClass
-        comp.CompactDatabase(OleGeneric.GetConnectionString(OleGeneric.DatabaseType.EmployeeManager), tempName)
+        comp.CompactDatabase(OleGeneric.GetConnectionString(OleGeneric.DatabaseType.Emp_Main), tempName)
         If (System.IO.File.Exists(tempName2)) Then
             System.IO.File.Delete(tempName2)
         End If
@@ -211,11 +212,11 @@ Partial Friend Class frmEmployeeSearch
 #End Region
 
 #Region "Object Logic"
-    Private Sub cmdNew_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cmdNew_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdNew.Click
         ShowEmployeeDetails(True, 0)
     End Sub
 
-    Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
         Select Case tabMain.SelectedIndex
             Case 0
                 SearchEmployees()

@@ -23,12 +23,12 @@ Partial Friend Class frmEmployeeSearch
         Dim v_empCon As New EmpManager()
         Utilities.LoadLookupEditor(lueEthnicity, BaseUtilities.ListType.Ethnicity, m_empCon)
         Utilities.LoadLookupEditor(lueVehicle, BaseUtilities.ListType.Vehicle, m_empCon)
-        Utilities.LoadLookupEditor(lueDivision, BaseUtilities.ListType.Division, m_empCon)
-        Utilities.LoadLookupEditor(lueDepartment, BaseUtilities.ListType.Department, m_empCon)
+        Utilities.LoadLookupEditor(lueDivision, BaseUtilities.ListType.Divisions, m_empCon)
+        Utilities.LoadLookupEditor(lueDepartment, BaseUtilities.ListType.Departments, m_empCon)
         Utilities.LoadLookupEditor(lueVehicleType, BaseUtilities.ListType.VehicleTypes, m_empCon)
         ' The employee lookup control is filled from the Employee list. The training tab's
         ' employee lookup at 49 loads the same list separately.
-        Utilities.LoadLookupEditor(employeeLookupControl.LookupControl, BaseUtilities.ListType.Employee, m_empCon)
+        Utilities.LoadLookupEditor(employeeLookupControl.LookupControl, BaseUtilities.ListType.Employees, m_empCon)
         Utilities.LoadLookupEditor(lueStatus, BaseUtilities.ListType.EmployeeStatus, m_empCon)
         ' Every sort and order combo gets its own call, so each holds its own list rather than a
         ' shared one.
@@ -49,18 +49,18 @@ Partial Friend Class frmEmployeeSearch
         Utilities.LoadSortOrderList(cmbTrainingSortOrder3)
         Utilities.LoadMonthList(lueBirthday)
 
-        Utilities.LoadLookupEditor(lueType, BaseUtilities.ListType.TrainingType, m_empCon)
+        Utilities.LoadLookupEditor(lueType, BaseUtilities.ListType.TrainingCode, m_empCon)
         Utilities.LoadLookupEditor(lueCategory, BaseUtilities.ListType.TrainingCategory, m_empCon)
-        Utilities.LoadLookupEditor(trainingEmployeeLookupControl.LookupControl, BaseUtilities.ListType.Employee, m_empCon)
+        Utilities.LoadLookupEditor(trainingEmployeeLookupControl.LookupControl, BaseUtilities.ListType.Employees, m_empCon)
         Utilities.LoadLookupEditor(lueTRAININGCODE, BaseUtilities.ListType.TrainingCode, m_empCon)
-        Utilities.LoadLookupEditor(lueAbsenceCodes, BaseUtilities.ListType.AbsenceCode, m_empCon)
+        Utilities.LoadLookupEditor(lueAbsenceCodes, BaseUtilities.ListType.AbsenceCodes, m_empCon)
         Utilities.LoadLookupEditor(lueAccidentVehicle, BaseUtilities.ListType.Vehicle, m_empCon)
         Utilities.LoadLookupEditor(lueAccidentType, BaseUtilities.ListType.AccidentType, m_empCon)
-        Utilities.LoadLookupEditor(lueDamage, BaseUtilities.ListType.Damage, m_empCon)
-        Utilities.LoadLookupEditor(lueInUseFor, BaseUtilities.ListType.VehicleUsage, m_empCon)
-        Utilities.LoadLookupEditor(lueInjury, BaseUtilities.ListType.Injury, m_empCon)
+        Utilities.LoadLookupEditor(lueDamage, BaseUtilities.ListType.AccidentDamage, m_empCon)
+        Utilities.LoadLookupEditor(lueInUseFor, BaseUtilities.ListType.InUseFor, m_empCon)
+        Utilities.LoadLookupEditor(lueInjury, BaseUtilities.ListType.AccidentInjury, m_empCon)
         Utilities.LoadDayofWeekList(lstDayOfWeek)
-        Utilities.LoadLookupEditor(lueGroup, BaseUtilities.ListType.Group, m_empCon)
+        Utilities.LoadLookupEditor(lueGroup, BaseUtilities.ListType.TrainingGroup, m_empCon)
 
         LoadFactorsList()
         LoadEmpTypeList()
@@ -264,13 +264,13 @@ Partial Friend Class frmEmployeeSearch
         lstDayOfWeek.ClearSelected()
     End Sub
 
-    Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
         Me.Close()
     End Sub
 
     '*** For ListView product, expects to find the Employee ID
     '*** Column in column 9 (index 8)
-    Private Sub lstEmployee_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lstEmployee_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstEmployee.DoubleClick
 
         Dim success As Boolean = False
 
@@ -324,7 +324,7 @@ Partial Friend Class frmEmployeeSearch
 
     End Sub
 
-    Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
 
         ' Edit checks for a selection and shows a message instead of reading an empty selection.
         If lstEmployee.SelectedItems.Count <= 0 Then
@@ -336,7 +336,7 @@ Partial Friend Class frmEmployeeSearch
 
     End Sub
 
-    Private Sub cmdGroupReminder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGroupReminder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGroupReminder.Click
 
         Dim criteria As New SearchCriteria
 
@@ -350,7 +350,7 @@ Partial Friend Class frmEmployeeSearch
 
     End Sub
 
-    Private Sub cmdGroupTraining_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdGroupTraining_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGroupTraining.Click
 
         Dim criteria As New SearchCriteria
 

@@ -260,7 +260,7 @@ Partial Friend Class frmEmployeeSearch
     ''' Each selected employee and all of their records are deleted, but only after
     ''' ValidateEmployeeDelete passes for that employee.
     ''' </summary>
-    Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         ' Make sure at least one employee is selected
         If lstEmployee.SelectedItems.Count <= 0 Then
             DisplayNoSelectionMessage("Employee", "Delete")
@@ -467,9 +467,9 @@ Partial Friend Class frmEmployeeSearch
                 ' A label name containing "Accident" loads the accident user list, and all other
                 ' lookups load the employee user list.
                 If lblControl.Name.IndexOf("Accident") <> -1 Then
-                    Utilities.LoadLookupEditor(CType(controlName, LookUpEdit), ListType.AccidentUserList, empCon)
+                    Utilities.LoadLookupEditor(CType(controlName, LookUpEdit), ListType.AccidentUserDefined, empCon)
                 Else
-                    Utilities.LoadLookupEditor(CType(controlName, LookUpEdit), ListType.EmployeeUserList, empCon)
+                    Utilities.LoadLookupEditor(CType(controlName, LookUpEdit), ListType.GenericUserDefined, empCon)
                 End If
             End If
 
@@ -569,10 +569,10 @@ Partial Friend Class frmEmployeeSearch
             Dim empType As String = FixNullString(empReader.Item("EMPTYPE"))
             Dim empTypeDescription As String = FixNullString(empReader.Item("ETYPEDESC"))
 
-            lstEmpType.Items.Add(New CodedItem(empType, empTypeDescription))
+            lstEmpType.Items.Add(New CodedItem(empTypeDescription, empType))
         End While
         lstEmpType.ValueMember = "Code"
-        lstEmpType.DisplayMember = "Desription"
+        lstEmpType.DisplayMember = "Description"
 
         empReader.Close()
     End Sub

@@ -43,7 +43,7 @@ Partial Friend Class frmEmployeeSearch
     Public Sub Reload_lueGroup()
         Dim dbman As New EmpManager
 
-        LoadLookupEditor(lueGroup, Gecko.BLL.BaseUtilities.ListType.Group_Employee, dbman)
+        LoadLookupEditor(lueGroup, Gecko.BLL.BaseUtilities.ListType.TrainingGroup, dbman)
 
         ' Closed only after the lookup has been filled from it.
         dbman.Close()

@@ -192,6 +192,7 @@ Partial Class frmEmployeeSearch
         Me.TabPage4.Controls.Add(Me.Label15)
         Me.TabPage4.Controls.Add(Me.Label16)
         Me.TabPage4.Controls.Add(Me.txtSeniority)
+        Me.TabPage4.Controls.Add(Me.employeeLookupControl)
         Me.TabPage4.Location = New System.Drawing.Point(4, 4)
         Me.TabPage4.Name = "TabPage4"
         Me.TabPage4.Size = New System.Drawing.Size(720, 134)
@@ -430,6 +431,20 @@ Partial Class frmEmployeeSearch
         Me.txtSeniority.Size = New System.Drawing.Size(48, 21)
         Me.txtSeniority.TabIndex = 250
         Me.txtSeniority.Text = ""
+        '
+        'employeeLookupControl
+        '
+        Me.employeeLookupControl.ButtonColor = System.Drawing.SystemColors.ControlText
+        Me.employeeLookupControl.ButtonFont = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.employeeLookupControl.ButtonText = "Supervisor:"
+        Me.employeeLookupControl.LabelLocation = New System.Drawing.Point(216, 9)
+        Me.employeeLookupControl.LabelVisibility = False
+        Me.employeeLookupControl.Location = New System.Drawing.Point(244, 35)
+        Me.employeeLookupControl.LookupSize = New System.Drawing.Size(108, 24)
+        Me.employeeLookupControl.Name = "employeeLookupControl"
+        Me.employeeLookupControl.NameLabelSize = New System.Drawing.Size(264, 23)
+        Me.employeeLookupControl.Size = New System.Drawing.Size(216, 40)
+        Me.employeeLookupControl.TabIndex = 269
         '
         'TabPage14
         '

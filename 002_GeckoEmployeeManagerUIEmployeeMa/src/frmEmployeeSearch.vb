@@ -64,6 +64,7 @@ Partial Friend Class frmEmployeeSearch
         Me.TabPage1.Controls.Add(Me.txtLocation)
         Me.TabPage1.Controls.Add(Me.lueTRAININGCODE)
         Me.TabPage1.Controls.Add(Me.chkTrainingSearchEntire)
+        Me.TabPage1.Controls.Add(Me.trainingEmployeeLookupControl)
         Me.TabPage1.Location = New System.Drawing.Point(4, 4)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Size = New System.Drawing.Size(720, 142)
@@ -249,6 +250,20 @@ Partial Friend Class frmEmployeeSearch
         Me.chkTrainingSearchEntire.Size = New System.Drawing.Size(112, 18)
         Me.chkTrainingSearchEntire.TabIndex = 264
         Me.chkTrainingSearchEntire.Text = "Search Entire"
+        '
+        'trainingEmployeeLookupControl
+        '
+        Me.trainingEmployeeLookupControl.ButtonColor = System.Drawing.SystemColors.ControlText
+        Me.trainingEmployeeLookupControl.ButtonFont = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.trainingEmployeeLookupControl.ButtonText = "Instructor:"
+        Me.trainingEmployeeLookupControl.LabelLocation = New System.Drawing.Point(216, 9)
+        Me.trainingEmployeeLookupControl.LabelVisibility = True
+        Me.trainingEmployeeLookupControl.Location = New System.Drawing.Point(24, 32)
+        Me.trainingEmployeeLookupControl.LookupSize = New System.Drawing.Size(108, 24)
+        Me.trainingEmployeeLookupControl.Name = "trainingEmployeeLookupControl"
+        Me.trainingEmployeeLookupControl.NameLabelSize = New System.Drawing.Size(176, 23)
+        Me.trainingEmployeeLookupControl.Size = New System.Drawing.Size(400, 40)
+        Me.trainingEmployeeLookupControl.TabIndex = 276
         '
         'TabPage13
         '

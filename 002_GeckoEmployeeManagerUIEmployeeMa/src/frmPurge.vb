@@ -31,11 +31,11 @@ Public Class frmPurge
         If Me.purgeTransactions = True Then
             lblType.Text = "Transaction Type:"
             Me.Text = "Purge Employee Transactions"
-            Utilities.LoadLookupEditor(Me.lueType, Gecko.BLL.BaseUtilities.ListType.WindLog_Type, empCon)
+            Utilities.LoadLookupEditor(Me.lueType, Gecko.BLL.BaseUtilities.ListType.ReportFamilyFilter, empCon)
         Else
             Panel1.Visible = False
             Me.Text = "Purge Employees"
-            Utilities.LoadLookupEditor(Me.lueType, Gecko.BLL.BaseUtilities.ListType.Absence_Status, empCon)
+            Utilities.LoadLookupEditor(Me.lueType, Gecko.BLL.BaseUtilities.ListType.EmployeeStatus, empCon)
         End If
         empCon.Close()
         AddHandler Me.lueType.KeyDown, AddressOf BaseUtilities.LookUpEditorKeyDown

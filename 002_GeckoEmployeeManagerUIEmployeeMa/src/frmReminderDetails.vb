@@ -89,7 +89,7 @@ Public Class frmReminderDetails
     Private Sub LoadRequiredHours(sender As Object, e As EventArgs)
         If Not loading Then
             ' Hours load only when both category and type are selected.
-            If Not IsStringEmpty(reminderControl.TypeControl.EditValue) And Not IsStringEmpty(reminderControl.CategoryControl.EditValue) Then
+            If Not BaseUtilities.IsStringEmpty(reminderControl.TypeControl.EditValue) And Not BaseUtilities.IsStringEmpty(reminderControl.CategoryControl.EditValue) Then
                 nudRQDHR.Text = reminderControl.RequiredHours
             End If
         End If

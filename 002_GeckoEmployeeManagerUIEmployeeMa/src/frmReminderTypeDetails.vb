@@ -42,7 +42,7 @@ Public Class frmReminderTypeDetails
         m_empCon = New Gecko.DAL.EmpManager
 
         ' Load Category List
-        LoadLookupEditor(lueCategory, Gecko.BLL.BaseUtilities.ListType.ReminderCategoryList, m_empCon)
+        LoadLookupEditor(lueCategory, Gecko.BLL.BaseUtilities.ListType.ReminderCategory, m_empCon)
 
         ' Load Transaction Type List
         LoadTypeList()
@@ -349,14 +349,14 @@ Public Class frmReminderTypeDetails
             If Not VerifyUniqueMultiKey("REMINDER", _
                 "TYPE", txtType.Text, _
                 "CATEGORY", Convert.ToString(lueCategory.EditValue), _
-                Gecko.DAL.OleGeneric.DatabaseType.Main) Then
+                Gecko.DAL.OleGeneric.DatabaseType.Emp_Main) Then
                 errorMessage.Append("Reminder Type in Category Already Exists." & vbNewLine)
             End If
             ' This runs when either the type or the category changed. It looks up EMPTRANSACTIONS
             ' by the original type alone, with no category.
             If Not createNew Then
                 ' Make sure type doesn't exists in transactions
-                If Not VerifyUniqueKey("EMPTRANSACTIONS", "TYPE", typeID, Gecko.DAL.OleGeneric.DatabaseType.Main) Then
+                If Not VerifyUniqueKey("EMPTRANSACTIONS", "TYPE", typeID, Gecko.DAL.OleGeneric.DatabaseType.Emp_Main) Then
                     errorMessage.Append("Type Cannot Be Changed, Transactions Already Exists With This Type.")
                 End If
             End If

@@ -53,8 +53,8 @@ Public Class frmTrainingApply
         AddHandler lueType.KeyDown, AddressOf Gecko.BLL.BaseUtilities.LookUpEditorKeyDown
         AddHandler lueCATEGORY.KeyDown, AddressOf Gecko.BLL.BaseUtilities.LookUpEditorKeyDown
         m_empCon = New Gecko.DAL.EmpManager
-        Gecko.BLL.Utilities.LoadLookupEditor(lueType, Gecko.BLL.BaseUtilities.ListType.Type, m_empCon)
-        Gecko.BLL.Utilities.LoadLookupEditor(lueCATEGORY, Gecko.BLL.BaseUtilities.ListType.Category, m_empCon)
+        Gecko.BLL.Utilities.LoadLookupEditor(lueType, Gecko.BLL.BaseUtilities.ListType.ReminderType, m_empCon)
+        Gecko.BLL.Utilities.LoadLookupEditor(lueCATEGORY, Gecko.BLL.BaseUtilities.ListType.ReminderCategory, m_empCon)
         ' The lookups are already loaded here, so the connection is closed. SearchTransactions
         ' opens its own connection.
         m_empCon.Close()
@@ -71,7 +71,7 @@ Public Class frmTrainingApply
         If radAll.Checked Then
             TranSearchType = Gecko.DAL.EmpManager.TransSearchType.All
         ElseIf radPending.Checked Then 'just want the open transactions
-            TranSearchType = Gecko.DAL.EmpManager.TransSearchType.PendingOnly
+            TranSearchType = Gecko.DAL.EmpManager.TransSearchType.Pending
         End If
         Dim m_empgCon As New Gecko.DAL.EmpManager
         Dim tranDR As IDataReader = _

@@ -20,7 +20,7 @@ Public Class frmUpdateAbsenceHours
     Private Sub frmUpdateAbsenceHours_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim empMan As New Gecko.DAL.EmpManager
-        Utilities.LoadLookupEditor(lueABSENCECD, BaseUtilities.ListType.AbsenceCode, empMan)
+        Utilities.LoadLookupEditor(lueABSENCECD, BaseUtilities.ListType.AbsenceCodes, empMan)
         AddHandler lueABSENCECD.KeyDown, AddressOf BaseUtilities.LookUpEditorKeyDown
         Debug.WriteLine(searchCriteria.Count)
         EmployeeAssignControl.PopulateAvailableEmployeesList(searchCriteria)

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Text
 Imports System.Windows.Forms
 Imports System.Runtime.InteropServices
@@ -28,7 +28,17 @@ Public Class OleGeneric
         Pay_Security = 9
         Pay_System = 10
 
+        Emp_Reports = 11
+        Pay_Reports = 12
+        Pay_Enroll = 13
+
     End Enum
+
+#Region " Constructor "
+    Public Sub New()
+        MyBase.New()
+    End Sub
+#End Region
 
 
 #Region "Query Helper Methods"
@@ -268,7 +278,7 @@ Public Class OleGeneric
     ''' <param name="database">Database used for query.</param>
     ''' <returns></returns>
     ''' -----------------------------------------------------------------------------
-    Public Shared Function GetDataReader(ByRef query As String, ByRef database As DatabaseType) As IDataReader
+    Public Shared Function GetDataReader(ByRef query As String, Optional ByRef database As DatabaseType = DatabaseType.Emp_Main) As IDataReader
         Dim connection As OleDbConnection = OleGeneric.GetConnection(database)
         Dim command As New OleDbCommand(query, connection)
         Try
@@ -288,7 +298,7 @@ Public Class OleGeneric
     ''' <param name="database">Database used for query.</param>
     ''' <returns></returns>
     ''' -----------------------------------------------------------------------------
-    Public Shared Function GetDataSet(ByRef query As String, ByRef database As DatabaseType) As DataSet
+    Public Shared Function GetDataSet(ByRef query As String, Optional ByRef database As DatabaseType = DatabaseType.Emp_Main) As DataSet
         Dim connection As OleDbConnection = OleGeneric.GetConnection(database)
         Dim da As New OleDbDataAdapter(query, connection)
         Dim ds As New DataSet
@@ -304,7 +314,7 @@ Public Class OleGeneric
     ''' <param name="database">Database used for query.</param>
     ''' <returns></returns>
     ''' -----------------------------------------------------------------------------
-    Public Shared Function GetDataAdapter(ByRef query As String, ByRef database As DatabaseType) As IDataAdapter
+    Public Shared Function GetDataAdapter(ByRef query As String, Optional ByRef database As DatabaseType = DatabaseType.Emp_Main) As IDataAdapter
         Dim connection As OleDbConnection = OleGeneric.GetConnection(database)
         Return New OleDbDataAdapter(query, connection)
     End Function
@@ -321,7 +331,7 @@ Public Class OleGeneric
     ''' <param name="command">OleDb Command.</param>
     ''' <param name="database">Database used for query.</param>
     ''' -----------------------------------------------------------------------------
-    Public Shared Sub ExecuteNonQueryWithCommand(ByRef command As OleDbCommand, ByRef database As DatabaseType)
+    Public Shared Sub ExecuteNonQueryWithCommand(ByRef command As OleDbCommand, Optional ByRef database As DatabaseType = DatabaseType.Emp_Main)
         Dim connection As OleDbConnection = OleGeneric.GetConnection(database)
         command.Connection = connection
         connection.Open()
@@ -336,7 +346,7 @@ Public Class OleGeneric
     ''' <param name="query">SQL Statement.</param>
     ''' <param name="database">Database used for query.</param>
     ''' -----------------------------------------------------------------------------
-    Public Shared Sub ExecuteNonQuery(ByRef query As String, ByRef database As DatabaseType)
+    Public Shared Sub ExecuteNonQuery(ByRef query As String, Optional ByRef database As DatabaseType = DatabaseType.Emp_Main)
         Dim connection As OleDbConnection = OleGeneric.GetConnection(database)
         Dim command As New OleDbCommand(query)
         command.Connection = connection
@@ -354,7 +364,7 @@ Public Class OleGeneric
     ''' <param name="database">Database used for query.</param>
     ''' <returns></returns>
     ''' -----------------------------------------------------------------------------
-    Public Shared Function ExecuteScalar(ByRef query As String, ByRef database As DatabaseType) As Object
+    Public Shared Function ExecuteScalar(ByRef query As String, Optional ByRef database As DatabaseType = DatabaseType.Emp_Main) As Object
         Dim connection As OleDbConnection = OleGeneric.GetConnection(database)
         connection.Open()
         Dim command As New OleDbCommand(query, connection)
@@ -373,7 +383,7 @@ Public Class OleGeneric
     ''' <param name="database">Database setting to use.</param>
     ''' <returns></returns>
     ''' -----------------------------------------------------------------------------
-    Public Shared Function GetConnection(ByRef database As DatabaseType) As OleDbConnection
+    Public Shared Function GetConnection(Optional ByRef database As DatabaseType = DatabaseType.Emp_Main) As OleDbConnection
         Return New OleDbConnection(GetConnectionString(database))
     End Function
 
@@ -398,11 +408,11 @@ Public Class OleGeneric
     Public Shared Function GetConnectionString(ByRef database As DatabaseType) As String
         Select Case database
             Case DatabaseType.Emp_Main
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\TOM\Data\Tellavex\Trip.mdb"
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Registry.LocalMachine.OpenSubKey(RegKeys.EMP, False).GetValue(RegKeys.EMP_MAIN).ToString
             Case DatabaseType.Emp_Security
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\TOM\Data\Tellavex\Gktmsc1.mdb"
-            Case DatabaseType.Emp_Report
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\TOM\Data\Tellavex\EmpRpts.mdb"
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Registry.LocalMachine.OpenSubKey(RegKeys.EMP, False).GetValue(RegKeys.EMP_SECURITY).ToString
+            Case DatabaseType.Emp_Report, DatabaseType.Emp_Reports
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Registry.LocalMachine.OpenSubKey(RegKeys.EMP, False).GetValue(RegKeys.EMP_REPORTS).ToString
 
             Case DatabaseType.Stu_Routing
                 Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Student Conduct\\", False).GetValue("Route").ToString
@@ -419,6 +429,10 @@ Public Class OleGeneric
                 Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", False).GetValue("History").ToString
             Case DatabaseType.Pay_Security
                 Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", False).GetValue("Security").ToString
+            Case DatabaseType.Pay_Reports
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Registry.LocalMachine.OpenSubKey(RegKeys.PAY, False).GetValue(RegKeys.PAY_REPORTS).ToString
+            Case DatabaseType.Pay_Enroll
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Registry.LocalMachine.OpenSubKey(RegKeys.PAY, False).GetValue(RegKeys.PAY_SYSTEM).ToString
             Case DatabaseType.Pay_System
                 Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", False).GetValue("System").ToString
 

@@ -1,5 +1,5 @@
 Imports Microsoft.Win32
-Imports System.Data.OleDb
+Imports OleDb
 Public Class OleLogin
     Implements ISecurity
 
@@ -26,7 +26,7 @@ Public Class OleLogin
 
         Select Case database
             Case SecurityDBType.EmpMan
-                Return New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\TOM\DATA\Tellavex\Gktmsc1.mdb")
+                Return New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Registry.LocalMachine.OpenSubKey(RegKeys.EMP, False).GetValue(RegKeys.EMP_SECURITY).ToString)
             Case SecurityDBType.PayRoll
                 Return New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Registry.LocalMachine.OpenSubKey(RegKeys.PAY, False).GetValue(RegKeys.PAY_SECURITY).ToString)
         End Select

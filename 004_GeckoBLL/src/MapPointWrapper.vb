@@ -30,7 +30,7 @@ Public Class MapPointWrapper
             ' The data source is the database path read from the registry, then "!", then the
             ' query name. recordKey names the field that identifies each record.
             dsList = CType(application.ActiveMap, MapPoint._Map).DataSets.LinkData( _
-                 Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko\\Database Locations", False).GetValue("EmpManager").ToString & "!" & queryName, recordKey, System.Reflection.Missing.Value, MapPoint.GeoCountry.geoCountryUnitedStates, MapPoint.GeoDelimiter.geoDelimiterDefault, 0)
+                 Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Gecko.DAL.RegKeys.EMP, False).GetValue("EmpManager").ToString & "!" & queryName, recordKey, System.Reflection.Missing.Value, MapPoint.GeoCountry.geoCountryUnitedStates, MapPoint.GeoDelimiter.geoDelimiterDefault, 0)
 
             dsList.Symbol = pinType
             dsList.Name = Name
@@ -61,5 +61,25 @@ Public Class MapPointWrapper
 
     End Sub
 
+    ''' <summary>
+    ''' Shows one address on the map. The address is written into the saved query
+    ''' qrySingleAddress (one row, over the one-row DISTRICT table), which is then plotted as
+    ''' LocateAddressFromQuery does, under the name given.
+    ''' </summary>
+    Public Sub LocateSingleAddress(ByVal name As String, ByVal addr1 As String, ByVal city As String, ByVal zip As String, ByVal pinType As Short)
+        ' A saved query takes no parameters, so the values go in as quoted text.
+        Dim query As String = "CREATE PROC qrySingleAddress AS SELECT '" & Replace(name, "'", "''") & "' AS NAME, '" & _
+            Replace(addr1, "'", "''") & "' AS ADDR1, '" & Replace(city, "'", "''") & "' AS CITY, '" & _
+            Replace(zip, "'", "''") & "' AS ZIP FROM DISTRICT"
+
+        Try
+            Gecko.DAL.OleGeneric.ExecuteNonQuery("DROP PROC qrySingleAddress", Gecko.DAL.OleGeneric.DatabaseType.Emp_Main)
+        Catch ex As Exception
+
+        End Try
+        Gecko.DAL.OleGeneric.ExecuteNonQuery(query, Gecko.DAL.OleGeneric.DatabaseType.Emp_Main)
+
+        LocateAddressFromQuery("qrySingleAddress", "NAME", pinType, name)
+    End Sub
 
 End Class

@@ -108,7 +108,7 @@ Public Class frmGenericDetails
             If genericID <> txtCode.Text Then
                 ' Verify PrimaryKey is unique
                 foundUniqueKey = DAL.OleGeneric.VerifyUniqueKey(genericValues.tableName, genericValues.keyField, _
-                                            txtCode.Text, DAL.OleGeneric.DatabaseType.OleAdmin)
+                                            txtCode.Text, DAL.OleGeneric.DatabaseType.Emp_Main)
                 If Not foundUniqueKey Then ' Validation Error: Not Unique
                     ' Focus Cursor
                     If errorMessage.Length <= 0 Then

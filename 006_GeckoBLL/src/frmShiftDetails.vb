@@ -109,7 +109,7 @@ Public Class frmShiftDetails
             validationFailures.Append("Shift Cannot Be Blank." & ControlChars.NewLine)
             txtCode.Focus()
             txtCode.SelectAll()
-        ElseIf (shiftID <> txtCode.Text AndAlso Not OleGeneric.VerifyUniqueKey("SHIFT", "SHIFT", txtCode.Text, OleGeneric.DatabaseType.EmployeeDatabase)) Then
+        ElseIf (shiftID <> txtCode.Text AndAlso Not OleGeneric.VerifyUniqueKey("SHIFT", "SHIFT", txtCode.Text, OleGeneric.DatabaseType.Emp_Main)) Then
             ' Only the first failing field takes focus, since an empty message means no earlier
             ' error.
             If (validationFailures.Length <= 0) Then

@@ -35,7 +35,7 @@ Public Class frmVehicleDetails
 
         'Initialize Features and load look up tables
         Dim dbManager As New EmpManager
-        Utilities.LoadLookupEditor(Me.lueVehicleType, BaseUtilities.ListType.VehicleType, dbManager)
+        Utilities.LoadLookupEditor(Me.lueVehicleType, BaseUtilities.ListType.VehicleTypes, dbManager)
         dbManager.Close()
 
         'Add keyDown events to lue controls
@@ -150,7 +150,7 @@ Public Class frmVehicleDetails
         Else
             ' Skipping the check when the number is unchanged stops an edited record from clashing
             ' with its own key.
-            If vehicleID <> txtVehNumber.Text AndAlso Not OleGeneric.VerifyUniqueKey("VEHICLE", "VEHICLE", txtVehNumber.Text, OleGeneric.DatabaseType.Default) Then
+            If vehicleID <> txtVehNumber.Text AndAlso Not OleGeneric.VerifyUniqueKey("VEHICLE", "VEHICLE", txtVehNumber.Text, OleGeneric.DatabaseType.Emp_Main) Then
                 If errorMessage.Length <= 0 Then
                     Me.txtVehNumber.Focus()
                     Me.txtVehNumber.SelectAll()

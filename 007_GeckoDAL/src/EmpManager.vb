@@ -1,7 +1,7 @@
 Imports Gecko.DAL.OleGeneric
 Imports System.Text
 Imports ADODB
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Windows.Forms
 
 Public Class EmpManager

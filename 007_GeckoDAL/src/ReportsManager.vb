@@ -1,7 +1,7 @@
-Imports System.Data.OleDb
+Imports OleDb
 
 ''' <summary>
-''' Keeps one connection to Pellarix, not PellarixLive, open from construction until Close.
+''' Keeps one connection to Emp_Report, not Emp_Security, open from construction until Close.
 ''' Every statement runs on it.
 ''' </summary>
 Public Class ReportsManager : Inherits ReportsManagerBase : Implements IDBManager
@@ -13,7 +13,7 @@ Public Class ReportsManager : Inherits ReportsManagerBase : Implements IDBManage
     ''' </summary>
     Sub New()
 
-        connection = OleGeneric.GetConnection(OleGeneric.DatabaseType.Pellarix)
+        connection = OleGeneric.GetConnection(OleGeneric.DatabaseType.Emp_Report)
         connection.Open()
 
     End Sub

@@ -1,9 +1,9 @@
 Imports System.Data
-Imports System.Data.OleDb
+Imports OleDb
 
 ''' <summary>
 ''' Shared data access for users, groups and their per-product permissions. Every call here
-''' targets PellarixLive, and each statement runs as its own call through OleGeneric. Text
+''' targets Emp_Security, and each statement runs as its own call through OleGeneric. Text
 ''' values are put into SQL literals only after EscapeSql.
 ''' </summary>
 Public Class Security
@@ -23,7 +23,7 @@ Public Class Security
 
         OleGeneric.AttachParameters(parameterCollection, command)
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQueryWithCommand(command, connection)
 
@@ -38,7 +38,7 @@ Public Class Security
 
         OleGeneric.AttachParameters(parameterCollection, command)
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQueryWithCommand(command, connection)
 
@@ -53,13 +53,13 @@ Public Class Security
         Dim query As String = "DELETE FROM TMSCU WHERE TMSC1 = '" & EscapeSql(userID) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
         query = "DELETE FROM TMSCU_PP WHERE TMSC1 = '" & EscapeSql(userID) & "'"
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
     End Sub
@@ -75,7 +75,7 @@ Public Class Security
                                 " WHERE TMSC1 = '" & EscapeSql(userID) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         Return OleGeneric.GetDataReader(query, connection)
 
@@ -86,7 +86,7 @@ Public Class Security
         Dim query As String = "SELECT TMSC1, TMSC3 FROM TMSCU ORDER BY TMSC1"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         Return OleGeneric.GetDataReader(query, connection)
 
@@ -98,7 +98,7 @@ Public Class Security
                               "WHERE TMSC1 = '" & EscapeSql(userID) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         Return OleGeneric.GetDataReader(query, connection)
 
@@ -122,7 +122,7 @@ Public Class Security
                               "' ORDER BY TMSCPP.PRODUCT, PERM_DISPLAYSEQ"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         Return OleGeneric.GetDataSet(query, connection)
 
@@ -144,7 +144,7 @@ Public Class Security
         command.Parameters.AddWithValue("?", userID)
         command.Parameters.AddWithValue("?", permission)
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQueryWithCommand(command, connection)
 
@@ -161,7 +161,7 @@ Public Class Security
                                EscapeSql(userID) & "', PERM, PRODUCT, FALSE FROM TMSCPP WHERE PRODUCT = '" & EscapeSql(product) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
@@ -177,7 +177,7 @@ Public Class Security
                                "WHERE TMGSC1 = '" & EscapeSql(group) & "' AND PRODUCT = '" & EscapeSql(product) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
@@ -193,7 +193,7 @@ Public Class Security
                                "WHERE TMGSC1 = '" & EscapeSql(group) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
@@ -205,7 +205,7 @@ Public Class Security
         Dim query As String = "DELETE * FROM TMSCU_PP WHERE TMSC1 = '" & EscapeSql(userID) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
@@ -216,7 +216,7 @@ Public Class Security
         Dim query As String = "DELETE FROM TMSCU_PP WHERE TMSC1 = '" & EscapeSql(userID) & "' AND PRODUCT = '" & EscapeSql(product) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
@@ -234,7 +234,7 @@ Public Class Security
         Dim query As String = "SELECT TMGSC1, TMGSC3 FROM TMSCG  WHERE ACTIVE = TRUE"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         Return OleGeneric.GetDataReader(query, connection)
 
@@ -251,7 +251,7 @@ Public Class Security
 
         OleGeneric.GenerateSQLString(command, parameterCollection)
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQueryWithCommand(command, connection)
 
@@ -266,7 +266,7 @@ Public Class Security
 
         OleGeneric.AttachParameters(parameterCollection, command)
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQueryWithCommand(command, connection)
 
@@ -280,13 +280,13 @@ Public Class Security
         Dim query As String = "DELETE FROM TMSCG WHERE TMGSC1 = '" & EscapeSql(groupID) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
         query = "DELETE FROM TMSCG_PP WHERE TMGSC1 = '" & EscapeSql(groupID) & "'"
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
@@ -297,7 +297,7 @@ Public Class Security
         Dim query As String = "SELECT DISTINCT PRODUCT FROM TMSCG_PP WHERE TMGSC1 = '" & EscapeSql(groupID) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         Return OleGeneric.GetDataReader(query, connection)
 
@@ -308,7 +308,7 @@ Public Class Security
         Dim query As String = "SELECT TMGSC1, TMGSC3 FROM TMSCG ORDER BY TMGSC1"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         Return OleGeneric.GetDataReader(query, connection)
 
@@ -322,7 +322,7 @@ Public Class Security
         Dim query As String = "SELECT TMGSC1, TMGSC3, ACTIVE FROM TMSCG WHERE TMGSC1 = '" & EscapeSql(userID) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         Return OleGeneric.GetDataReader(query, connection)
 
@@ -344,7 +344,7 @@ Public Class Security
                               "(SELECT TMSC1 FROM TMSCU WHERE TMSC4 = '" & EscapeSql(groupID) & "') AND PRODUCT = '" & EscapeSql(productID) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
@@ -354,7 +354,7 @@ Public Class Security
                 "SELECT TMSC1, PERM, PRODUCT, AUTHORITY FROM TMSCG_PP " & _
                 "LEFT JOIN TMSCU ON TMSCU.TMSC4 = TMSCG_PP.TMGSC1 " & _
                 "WHERE TMGSC1 = '" & EscapeSql(groupID) & "' AND PRODUCT = '" & EscapeSql(productID) & "'"
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
@@ -374,7 +374,7 @@ Public Class Security
 
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         result = OleGeneric.ExecuteScalar(query, connection)
 
@@ -403,7 +403,7 @@ Public Class Security
         command.Parameters.AddWithValue("?", groupID)
         command.Parameters.AddWithValue("?", permission)
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQueryWithCommand(command, connection)
 
@@ -418,7 +418,7 @@ Public Class Security
         Dim query As String = "UPDATE TMSCG_PP SET TMGSC1 = '" & EscapeSql(newID) & "' WHERE TMGSC1 = '" & EscapeSql(oldID) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
@@ -434,7 +434,7 @@ Public Class Security
                                EscapeSql(groupID) & "', PERM, PRODUCT, FALSE FROM TMSCPP WHERE PRODUCT = '" & EscapeSql(product) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
@@ -450,7 +450,7 @@ Public Class Security
                               "' ORDER BY TMSCPP.PRODUCT, PERM_DISPLAYSEQ"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         Return OleGeneric.GetDataSet(query, connection)
 
@@ -464,7 +464,7 @@ Public Class Security
         Dim query As String = "DELETE FROM TMSCG_PP WHERE TMGSC1 = '" & EscapeSql(userID) & "' AND PRODUCT = '" & EscapeSql(product) & "'"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         OleGeneric.ExecuteNonQuery(query, connection)
 
@@ -475,7 +475,7 @@ Public Class Security
         Dim query As String = "SELECT * FROM TMSCP"
         Dim connection As OleGeneric.DatabaseType
 
-        connection = OleGeneric.DatabaseType.PellarixLive
+        connection = OleGeneric.DatabaseType.Emp_Security
 
         Return OleGeneric.GetDataReader(query, connection)
 

@@ -1,0 +1,6 @@
+''' <summary>
+''' Shown by the main window while its lists load.
+''' </summary>
+Public Class frmSplashScreen
+
+End Class

@@ -1,0 +1,18 @@
+#!/bin/bash
+# Builds the whole solution and runs every test under Mono (windows under Xvfb),
+# closing with a line "N passed, N failed".
+set -uo pipefail
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+export MONO_REGISTRY_PATH=$(mktemp -d)  # the tests' registry values stay out of the machine's
+dotnet build TOM.sln -nologo -v q -clp:ErrorsOnly || exit 1
+packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+console=$(find "$packages/nunit.consolerunner" -name nunit3-console.exe | sort | tail -1)
+xvfb-run -a mono "$console" bin/Gecko.Tests.dll --workers=1 --noheader --result=bin/TestResult.xml "$@"
+status=$?
+python3 - <<'PY'
+import xml.etree.ElementTree as ET
+r = ET.parse('bin/TestResult.xml').getroot()
+print(f"{r.get('passed')} passed, {r.get('failed')} failed")
+PY
+exit $status
