@@ -8,7 +8,7 @@ Public Module TestDb
 
     Public ReadOnly Property Root As String
         Get
-            Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ".."))
+            Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), ".."))
         End Get
     End Property
 

@@ -67,7 +67,10 @@ Public Class frmAbsenceCodeLookup
 
         ' The list reloads only on OK, so a cancelled dialog leaves the rows and total as they
         ' were.
-        If detailsDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        Dim result As DialogResult = detailsDialog.ShowDialog()
+        ' Disposed here, so it is never left to a finalizer.
+        detailsDialog.Dispose()
+        If result = Windows.Forms.DialogResult.OK Then
             LoadAbsenceCodeList()
         End If
     End Sub

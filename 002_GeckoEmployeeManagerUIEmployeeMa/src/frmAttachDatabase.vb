@@ -38,7 +38,7 @@ Public Class frmAttachDatabase
     Private Function ValidateInput() As Boolean
         Dim sb As New System.Text.StringBuilder
         ' The file name is compared case-insensitively, so "TRIP.MDB" and "trip.mdb" both pass.
-        If Not IO.File.Exists(Me.txtEmpManagerPath.Text) Or Me.txtEmpManagerPath.Text.Substring(Me.txtEmpManagerPath.Text.LastIndexOf("\") + 1).ToLower <> "trip.mdb" Then
+        If Not IO.File.Exists(Me.txtEmpManagerPath.Text) Or Me.txtEmpManagerPath.Text.Substring(Me.txtEmpManagerPath.Text.LastIndexOfAny("\/".ToCharArray) + 1).ToLower <> "trip.mdb" Then
             If sb.Length <= 0 Then
                 Me.txtEmpManagerPath.Focus()
                 Me.txtEmpManagerPath.SelectAll()

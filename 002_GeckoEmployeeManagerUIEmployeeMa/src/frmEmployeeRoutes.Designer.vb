@@ -72,7 +72,7 @@ Partial Class frmEmployeeRoutes
         Me.Line1.BackColor = System.Drawing.SystemColors.WindowText
         Me.Line1.Location = New System.Drawing.Point(8, 48)
         Me.Line1.Name = "Line1"
-        Me.Line1.Size = New System.Drawing.Size(616, 1)
+        Me.Line1.Size = New System.Drawing.Size(704, 1)
         Me.Line1.TabIndex = 21
         '
         'lstRoutes
@@ -84,7 +84,7 @@ Partial Class frmEmployeeRoutes
         Me.lstRoutes.HideSelection = False
         Me.lstRoutes.Location = New System.Drawing.Point(8, 56)
         Me.lstRoutes.Name = "lstRoutes"
-        Me.lstRoutes.Size = New System.Drawing.Size(616, 264)
+        Me.lstRoutes.Size = New System.Drawing.Size(704, 264)
         Me.lstRoutes.TabIndex = 0
         Me.lstRoutes.View = System.Windows.Forms.View.Details
         '
@@ -106,7 +106,7 @@ Partial Class frmEmployeeRoutes
         'ColumnHeader4
         '
         Me.ColumnHeader4.Text = "Description"
-        Me.ColumnHeader4.Width = 230
+        Me.ColumnHeader4.Width = 310
         '
         'ColumnHeader5
         '
@@ -123,52 +123,52 @@ Partial Class frmEmployeeRoutes
         Me.cmdNew.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdNew.Location = New System.Drawing.Point(8, 328)
         Me.cmdNew.Name = "cmdNew"
-        Me.cmdNew.Size = New System.Drawing.Size(80, 32)
+        Me.cmdNew.Size = New System.Drawing.Size(96, 32)
         Me.cmdNew.TabIndex = 1
         Me.cmdNew.Text = "New"
         '
         'cmdEdit
         '
         Me.cmdEdit.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdEdit.Location = New System.Drawing.Point(96, 328)
+        Me.cmdEdit.Location = New System.Drawing.Point(108, 328)
         Me.cmdEdit.Name = "cmdEdit"
-        Me.cmdEdit.Size = New System.Drawing.Size(80, 32)
+        Me.cmdEdit.Size = New System.Drawing.Size(96, 32)
         Me.cmdEdit.TabIndex = 2
         Me.cmdEdit.Text = "Edit"
         '
         'cmdDelete
         '
         Me.cmdDelete.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdDelete.Location = New System.Drawing.Point(184, 328)
+        Me.cmdDelete.Location = New System.Drawing.Point(208, 328)
         Me.cmdDelete.Name = "cmdDelete"
-        Me.cmdDelete.Size = New System.Drawing.Size(80, 32)
+        Me.cmdDelete.Size = New System.Drawing.Size(96, 32)
         Me.cmdDelete.TabIndex = 3
         Me.cmdDelete.Text = "Delete"
         '
         'cmdCopy
         '
         Me.cmdCopy.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdCopy.Location = New System.Drawing.Point(272, 328)
+        Me.cmdCopy.Location = New System.Drawing.Point(308, 328)
         Me.cmdCopy.Name = "cmdCopy"
-        Me.cmdCopy.Size = New System.Drawing.Size(80, 32)
+        Me.cmdCopy.Size = New System.Drawing.Size(96, 32)
         Me.cmdCopy.TabIndex = 4
         Me.cmdCopy.Text = "Copy Run"
         '
         'cmdGroupChange
         '
         Me.cmdGroupChange.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdGroupChange.Location = New System.Drawing.Point(360, 328)
+        Me.cmdGroupChange.Location = New System.Drawing.Point(408, 328)
         Me.cmdGroupChange.Name = "cmdGroupChange"
-        Me.cmdGroupChange.Size = New System.Drawing.Size(80, 32)
+        Me.cmdGroupChange.Size = New System.Drawing.Size(96, 32)
         Me.cmdGroupChange.TabIndex = 5
         Me.cmdGroupChange.Text = "Group Change"
         '
         'cmdDeleteGroup
         '
         Me.cmdDeleteGroup.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdDeleteGroup.Location = New System.Drawing.Point(448, 328)
+        Me.cmdDeleteGroup.Location = New System.Drawing.Point(508, 328)
         Me.cmdDeleteGroup.Name = "cmdDeleteGroup"
-        Me.cmdDeleteGroup.Size = New System.Drawing.Size(80, 32)
+        Me.cmdDeleteGroup.Size = New System.Drawing.Size(96, 32)
         Me.cmdDeleteGroup.TabIndex = 6
         Me.cmdDeleteGroup.Text = "Delete Group"
         '
@@ -176,16 +176,16 @@ Partial Class frmEmployeeRoutes
         '
         Me.cmdExit.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.cmdExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdExit.Location = New System.Drawing.Point(544, 328)
+        Me.cmdExit.Location = New System.Drawing.Point(616, 328)
         Me.cmdExit.Name = "cmdExit"
-        Me.cmdExit.Size = New System.Drawing.Size(80, 32)
+        Me.cmdExit.Size = New System.Drawing.Size(96, 32)
         Me.cmdExit.TabIndex = 7
         Me.cmdExit.Text = "Exit"
         '
         'Label1
         '
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Location = New System.Drawing.Point(448, 16)
+        Me.Label1.Location = New System.Drawing.Point(536, 16)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(104, 24)
         Me.Label1.TabIndex = 22
@@ -195,7 +195,7 @@ Partial Class frmEmployeeRoutes
         'lblTOTAL
         '
         Me.lblTOTAL.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTOTAL.Location = New System.Drawing.Point(560, 16)
+        Me.lblTOTAL.Location = New System.Drawing.Point(648, 16)
         Me.lblTOTAL.Name = "lblTOTAL"
         Me.lblTOTAL.Size = New System.Drawing.Size(64, 24)
         Me.lblTOTAL.TabIndex = 23
@@ -205,7 +205,7 @@ Partial Class frmEmployeeRoutes
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.CancelButton = Me.cmdExit
-        Me.ClientSize = New System.Drawing.Size(632, 368)
+        Me.ClientSize = New System.Drawing.Size(720, 368)
         Me.Controls.Add(Me.lblTOTAL)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cmdExit)

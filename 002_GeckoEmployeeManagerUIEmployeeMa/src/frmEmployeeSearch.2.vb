@@ -129,7 +129,7 @@ Partial Friend Class frmEmployeeSearch
         Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine
         Dim subKey As Microsoft.Win32.RegistryKey = key.OpenSubKey(RegKeys.EMP, False)
         Dim databaseName As String = subKey.GetValue("EmpManager").ToString
-        Dim tempName2 As String = databaseName.ToLower.Replace("\trip.mdb", "\temp.mdb")
+        Dim tempName2 As String = databaseName.ToLower.Replace("trip.mdb", "temp.mdb")
         If (System.IO.File.Exists(tempName2)) Then
             System.IO.File.Delete(tempName2)
         End If

@@ -130,7 +130,10 @@ Public Class frmTrainingCodeLookup
             detailsDialog = New frmTrainingCodeDetails(Me.lstCodes.SelectedItems(0).SubItems(0).Text, Me.lstCodes.SelectedItems(0).SubItems(1).Text)
         End If
 
-        If detailsDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        Dim result As DialogResult = detailsDialog.ShowDialog()
+        ' Disposed here, so it is never left to a finalizer.
+        detailsDialog.Dispose()
+        If result = Windows.Forms.DialogResult.OK Then
             ' A new category appears in the filter only after the lookup list is reloaded.
             Dim category As String = BaseUtilities.FixNullString(Me.lueCATEGORY.EditValue)
             Dim empCon As New EmpManager

@@ -132,8 +132,12 @@ Public Class frmTrainingDetails
         SaveTraining()
 
         Dim apply As New frmTrainingApply(employeeObject.ID, False)
-        If apply.ShowDialog() = DialogResult.OK Then
-            ApplyHours(apply.TransactionID)
+        Dim result As DialogResult = apply.ShowDialog()
+        Dim transactionID As Integer = apply.TransactionID
+        ' Disposed here, so it is never left to a finalizer.
+        apply.Dispose()
+        If result = DialogResult.OK Then
+            ApplyHours(transactionID)
             Me.DialogResult = DialogResult.OK
         End If
     End Sub

@@ -106,10 +106,17 @@ Public Class frmTrainingGroupDetails
 
         Dim apply As New frmTrainingGroupApply
         apply.DefaultCategory = "TRAINING"
-        If apply.ShowDialog() <> DialogResult.OK OrElse apply.SelectedReminder Is Nothing Then Exit Sub
+        Dim result As DialogResult = apply.ShowDialog()
+        Dim category As String = Nothing
+        Dim type As String = Nothing
+        If apply.SelectedReminder IsNot Nothing Then
+            category = apply.SelectedReminder.Text
+            type = apply.SelectedReminder.SubItems(1).Text
+        End If
+        ' Disposed here, so it is never left to a finalizer.
+        apply.Dispose()
+        If result <> DialogResult.OK OrElse category Is Nothing Then Exit Sub
 
-        Dim category As String = apply.SelectedReminder.Text
-        Dim type As String = apply.SelectedReminder.SubItems(1).Text
         Dim appliedCount As Integer = 0
         Dim empCon As New EmpManager
         For Each empNum As String In savedMembers
@@ -289,8 +296,11 @@ Public Class frmTrainingGroupDetails
 
                 If groupHoursApplied Then
                     Dim apply As New frmTrainingApply(CInt(empNum), True)
-                    If apply.ShowDialog() = DialogResult.OK Then
-                        empCon.UpdateReminderHours(apply.TransactionID, CInt(nudHRS.Value))
+                    Dim result As DialogResult = apply.ShowDialog()
+                    Dim transactionID As Integer = apply.TransactionID
+                    apply.Dispose()
+                    If result = DialogResult.OK Then
+                        empCon.UpdateReminderHours(transactionID, CInt(nudHRS.Value))
                         empCon.SetTrainingAppliedDate(empNum, groupID, Date.Now.ToShortDateString)
                         anyApplied = True
                     Else
