@@ -3,7 +3,7 @@
 # closing with a line "N passed, N failed".
 set -uo pipefail
 cd "$(dirname "$0")"
-export MONO_IOMAP=all
+export MONO_IOMAP=all FONTCONFIG_FILE=$PWD/fonts.conf
 export MONO_REGISTRY_PATH=$(mktemp -d)  # the tests' registry values stay out of the machine's
 dotnet build TOM.sln -nologo -v q -clp:ErrorsOnly || exit 1
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
