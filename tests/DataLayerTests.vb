@@ -50,7 +50,7 @@ Public Class DataLayerTests
         order.Add("EMPLOYEE.FIRSTNAME DESC")
         Dim manager As New EmpManager
         Assert.AreEqual(New String() {"103", "101"}, TestDb.Column(manager.SearchEmployees(criteria, order)).ToArray)
-        Assert.AreEqual(4, TestDb.Column(manager.SearchEmployees(New SearchCriteria, Nothing)).Count)
+        Assert.AreEqual(7, TestDb.Column(manager.SearchEmployees(New SearchCriteria, Nothing)).Count)
         manager.Close()
     End Sub
 
@@ -85,9 +85,9 @@ Public Class DataLayerTests
                 order.Add("DUEDT")
                 Return TestDb.Column(manager.SearchReminders(criteria, order), "ID")
             End Function
-        Assert.AreEqual(New String() {"1", "2", "3", "4"}, ids("Pending", "").ToArray)
-        Assert.AreEqual(New String() {"1"}, ids("Overdue", "").ToArray)
-        Assert.AreEqual(New String() {"1", "2", "3"}, ids("Warning", "").ToArray)
+        Assert.AreEqual(New String() {"101", "1", "2", "3", "4"}, ids("Pending", "").ToArray)
+        Assert.AreEqual(New String() {"101", "1"}, ids("Overdue", "").ToArray)
+        Assert.AreEqual(New String() {"101", "1", "2", "3"}, ids("Warning", "").ToArray)
         Assert.AreEqual(New String() {"2", "3"}, ids("Custom", "30").ToArray)
         manager.Close()
     End Sub
@@ -198,7 +198,7 @@ Public Class DataLayerTests
         Dim jet As JRO.JetEngine = New JRO.JetEngineClass
         jet.CompactDatabase("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & source, "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & target)
         Dim reader As IDataReader = OleGeneric.GetRecords2("EMPLOYEE", target).CreateDataReader()
-        Assert.AreEqual(New String() {"1"}, TestDb.Column(reader).ToArray)
+        Assert.AreEqual(New String() {"1", "101", "102", "103"}, TestDb.Column(reader).ToArray)
     End Sub
 
 End Class
