@@ -276,6 +276,7 @@ Partial Friend Class frmEmployeeDetails
 					' The dataset is reloaded after saving so it matches what is stored, including
 					' new rows.
 					trackingNotesData = data.GetNotes(employeeObject.ID)
+					dagNoteGrid.DataSource = trackingNotesData.Tables(0)
 					data.Close()
 				End If
 			End If
