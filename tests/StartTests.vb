@@ -102,12 +102,15 @@ Public Class StartTests
         Assert.AreEqual({"101", "104", "102", "103"}, Ids(list, 8))
         Assert.AreEqual("4 Record(s) Found", Ui.Member(Of Label)(main, "lblRecordsFound").Text)
 
-        ' Name and hire dates, first name descending.
+        ' Name, hire dates and employee type, first name descending.
         Ui.Member(Of TextBox)(main, "txtLastName").Text = "Mil"
         Ui.Member(Of DateEdit)(main, "dteHireStart").EditValue = New Date(2009, 1, 1)
         Ui.Member(Of DateEdit)(main, "dteHireEnd").EditValue = New Date(2020, 12, 31)
         Ui.Member(Of ComboBox)(main, "cmbEmployeeSort1").SelectedIndex = 2
         Ui.Member(Of ComboBox)(main, "cmbEmployeeSortOrder1").SelectedIndex = 1
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual({"102", "104"}, Ids(list, 8))
+        Ui.Member(Of ListBox)(main, "lstEmpType").SelectedIndex = 0
         Ui.Click(main, "cmdSearch")
         Assert.AreEqual({"102", "104"}, Ids(list, 8))
 

@@ -257,9 +257,9 @@ Partial Friend Class frmEmployeeSearch
         If lstEmpType.SelectedItems.Count > 0 Then
             Dim list As New ArrayList
             For i As Integer = 0 To lstEmpType.SelectedIndices.Count - 1
-                ' Employee types are matched by Description, while days of week and accident
-                ' factors below use Code.
-                list.Add(CType(lstEmpType.SelectedItems(i), CodedItem).Description)
+                ' Employee types are matched by Code, as are days of week and accident factors
+                ' below.
+                list.Add(CType(lstEmpType.SelectedItems(i), CodedItem).Code)
             Next
             criteria.Add("EmpType", list)
         End If

@@ -143,7 +143,12 @@ Public Class EmpManager
                 Case "Ethnicity"
                     whereClause.Append("EMPLOYEE.ETHNICITY = '" & SqlText(searchCriteria.GetValueString(i)) & "' AND ")
                 Case "EmpType"
-                    whereClause.Append("EMPLOYEE.EMPTYPE = '" & SqlText(searchCriteria.GetValueString(i)) & "' AND ")
+                    whereClause.Append("(")
+                    For Each empType As String In DirectCast(searchCriteria.GetByIndex(i), ArrayList)
+                        whereClause.Append("EMPLOYEE.EMPTYPE = '" & SqlText(empType) & "' OR ")
+                    Next
+                    whereClause.Remove(whereClause.Length - 4, 4)
+                    whereClause.Append(") AND ")
                 Case "Address"
                     If ((searchCriteria.Item("SearchEntire")))
                         whereClause.Append("EMPLOYEE.ADDR1 LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' OR EMPLOYEE.ADDR2 LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' AND ")
