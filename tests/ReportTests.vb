@@ -162,4 +162,143 @@ Public Class ReportTests
         lookup.Close()
     End Sub
 
+    <Test>
+    Public Sub MaintenanceFindsReportsByGroupFamilyNameCustomAndHidden()
+        TestDb.Exec("INSERT INTO RptProfile (ID, RptName, RptClass, Show, Standard) VALUES ('MINE', 'My Accidents', 'Accidents', FALSE, FALSE)", OleGeneric.DatabaseType.Emp_Report)
+        TestDb.Exec("INSERT INTO RptEnroll (ID, [Group], Product) VALUES ('MINE', 'EMPACCID', 'EMP')", OleGeneric.DatabaseType.Emp_Report)
+        Dim selector As New frmReportSelector(True)
+        selector.Show()
+        Assert.AreEqual("Report Maintenance", selector.Text)
+        Assert.AreEqual(28, Names(selector).Count)
+        Dim find As Func(Of String, String, String, Boolean, Boolean, Boolean, String()) =
+            Function(group, family, name, anywhere, customOnly, hidden)
+                Ui.Member(Of DevExpress.XtraEditors.LookUpEdit)(selector, "lueReportGroup").EditValue = group
+                Ui.Member(Of DevExpress.XtraEditors.LookUpEdit)(selector, "lueReportFamily").EditValue = family
+                Ui.Member(Of TextBox)(selector, "txtReportName").Text = name
+                Ui.Member(Of CheckBox)(selector, "chkSearchEntire").Checked = anywhere
+                Ui.Member(Of CheckBox)(selector, "chkShowCustom").Checked = customOnly
+                Ui.Member(Of CheckBox)(selector, "chkShowHidden").Checked = hidden
+                Ui.Click(selector, "cmdFindNow")
+                Return Names(selector).OrderBy(Function(n) n).ToArray
+            End Function
+        Assert.AreEqual(New String() {"Employee Notes"}, find("EMPNOTES", "ALL", "", False, False, False))
+        Assert.AreEqual(New String() {"Accident List", "Accident Type List", "Contributing Factor List", "Damage Code List", "Employee Accidents", "In Use For List", "Injury Code List"}, find("", "Accidents", "", False, False, False))
+        Assert.AreEqual(New String() {"Accident List", "Accident Type List"}, find("", "ALL", "Accident", False, False, False))
+        Assert.AreEqual(New String() {"Accident List", "Accident Type List", "Employee Accidents"}, find("", "ALL", "Accident", True, False, False))
+        Assert.AreEqual(New String() {}, find("", "ALL", "", False, True, False))
+        Assert.AreEqual(New String() {"My Accidents"}, find("", "ALL", "", False, True, True))
+        Assert.AreEqual("Yes", Ui.Member(Of ListView)(selector, "lstReports").Items(0).SubItems(4).Text)
+        Assert.AreEqual(New String() {"Employee Accidents", "My Accidents"}, find("EMPACCID", "ALL", "", False, False, True))
+        selector.Close()
+    End Sub
+
+    <Test>
+    Public Sub CopyGetsItsOwnRowsAndLayoutAndOnlyACustomReportsNameIsEdited()
+        Dim reports As String = Path.Combine(folder, "EmpReports")
+        Dim selector As New frmReportSelector(True)
+        selector.Show()
+        Dim list As ListView = Ui.Member(Of ListView)(selector, "lstReports")
+        Dim source As String = Nothing, newID As String = Nothing
+        Choose(list, "Employee List")
+        Ui.OnDialog(Of frmCreateReport)(Sub(d)
+                                            source = d.txtSourceReport.Text
+                                            d.txtName.Text = "My Employees"
+                                            Ui.Click(d, "cmdCreate")
+                                            newID = d.newID
+                                        End Sub)
+        Ui.Click(selector, "cmdNew")
+        Assert.AreEqual("Employee List", source)
+        Dim value As Func(Of String, Object) = Function(sql) TestDb.Scalar(sql.Replace("@ID", "'" & newID & "'"), OleGeneric.DatabaseType.Emp_Report)
+        Assert.AreEqual("My Employees", value("SELECT RptName FROM RptProfile WHERE ID = @ID"))
+        Assert.AreEqual("EMPSEARCH", value("SELECT SourceRpt FROM RptProfile WHERE ID = @ID"))
+        Assert.AreEqual(newID & ".rpx", value("SELECT RptFormat FROM RptProfile WHERE ID = @ID"))
+        Assert.AreEqual("EMPSEARCH", value("SELECT [Group] FROM RptEnroll WHERE ID = @ID AND Product = 'EMP'"))
+        FileAssert.AreEqual(Path.Combine(reports, "EMPSEARCH.rpx"), Path.Combine(reports, newID & ".rpx"))
+        ' The copy is a custom report, hidden until it is shown.
+        Assert.IsFalse(Names(selector).Contains("My Employees"))
+        Ui.Member(Of CheckBox)(selector, "chkShowHidden").Checked = True
+        Ui.Click(selector, "cmdFindNow")
+
+        Choose(list, "My Employees")
+        Ui.OnDialog(Of frmReportDetails)(Sub(d)
+                                             d.txtName.Text = "Our Employees"
+                                             d.txtDescription.Text = "Ours"
+                                             d.chkShow.Checked = True
+                                             Ui.Click(d, "cmdOK")
+                                         End Sub)
+        Ui.Click(selector, "cmdEdit")
+        Assert.AreEqual("Our Employees|Ours", value("SELECT RptName & '|' & RptDesc FROM RptProfile WHERE ID = @ID"))
+        Assert.AreEqual(True, value("SELECT Show FROM RptProfile WHERE ID = @ID"))
+        Assert.Contains("Our Employees", Names(selector))
+
+        ' A standard report keeps its name and description; only Show is saved.
+        Choose(list, "Employee List")
+        Ui.OnDialog(Of frmReportDetails)(Sub(d)
+                                             d.txtName.Text = "Renamed"
+                                             d.chkShow.Checked = False
+                                             Ui.Click(d, "cmdOK")
+                                         End Sub)
+        Ui.Click(selector, "cmdEdit")
+        Assert.AreEqual("Employee List", TestDb.Scalar("SELECT RptName FROM RptProfile WHERE ID = 'EMPSEARCH'", OleGeneric.DatabaseType.Emp_Report))
+        Assert.AreEqual(False, TestDb.Scalar("SELECT Show FROM RptProfile WHERE ID = 'EMPSEARCH'", OleGeneric.DatabaseType.Emp_Report))
+        Assert.AreEqual(0, Ui.Pending)
+        selector.Close()
+    End Sub
+
+    <Test>
+    Public Sub LayoutOpensInTheDesignerAndOnlyCustomReportsAreSavedOrDeleted()
+        Dim reports As String = Path.Combine(folder, "EmpReports")
+        TestDb.Exec("INSERT INTO RptProfile (ID, RptName, RptFormat, RptFormat_Comment, Show, Standard) VALUES ('MINE', 'My List', 'MINE.rpx', 'Main layout', TRUE, FALSE)", OleGeneric.DatabaseType.Emp_Report)
+        TestDb.Exec("INSERT INTO RptEnroll (ID, [Group], Product) VALUES ('MINE', 'EMPSEARCH', 'EMP')", OleGeneric.DatabaseType.Emp_Report)
+        File.Copy(Path.Combine(reports, "EMPSEARCH.rpx"), Path.Combine(reports, "MINE.rpx"))
+        Dim standard As String = File.ReadAllText(Path.Combine(reports, "EMPSEARCH.rpx"))
+        Dim selector As New frmReportSelector(True)
+        selector.Show()
+        Dim list As ListView = Ui.Member(Of ListView)(selector, "lstReports")
+        Dim sql As String = Nothing
+        Dim design As Action(Of String, Boolean) =
+            Sub(report, save)
+                Choose(list, report)
+                Ui.OnDialog(Of frmReportDetails)(Sub(d)
+                                                     d.lstLayout.Items(0).Selected = True
+                                                     Ui.Click(d, "cmdModifyLayout")
+                                                     d.DialogResult = DialogResult.Cancel
+                                                 End Sub)
+                If save Then Ui.OnDialog(Of frmFormDesigner)(Sub(f)
+                                                                 sql = CType(Ui.Member(Of DataDynamics.ActiveReports.Design.Designer)(f, "Designer1").Report.DataSource, DataDynamics.ActiveReports.DataSources.OleDBDataSource).SQL
+                                                                 Ui.Click(f, "cmdSave")
+                                                                 f.DialogResult = DialogResult.Cancel
+                                                             End Sub)
+                Ui.Click(selector, "cmdEdit")
+            End Sub
+
+        ' A custom layout is saved back, with the configured employee database as its source.
+        design("My List", True)
+        StringAssert.StartsWith("SELECT EMPLOYEE.EMPNUM_DISTRICT", sql)
+        Assert.Contains("Report Layout Saved.", Ui.Messages)
+        StringAssert.Contains(Path.Combine(folder, "Trip.mdb"), File.ReadAllText(Path.Combine(reports, "MINE.rpx")))
+        ' A standard layout is not saved.
+        design("Employee List", True)
+        Assert.Contains("Standard Reports Cannot Be Modified. Copy the Report to Customize It.", Ui.Messages)
+        Assert.AreEqual(standard, File.ReadAllText(Path.Combine(reports, "EMPSEARCH.rpx")))
+        ' A missing layout file is refused.
+        File.Delete(Path.Combine(reports, "MINE.rpx"))
+        design("My List", False)
+        Assert.Contains("Cannot Load RPX File.", Ui.Messages)
+
+        ' Only a custom report is deleted, with its enrolment.
+        Choose(list, "Employee List")
+        Ui.Click(selector, "cmdDelete")
+        Assert.Contains("Only Custom Reports Can Be Deleted. A Standard Report Can Be Hidden (Edit, Show).", Ui.Messages)
+        Choose(list, "My List")
+        Ui.Answer(DialogResult.Yes)
+        Ui.Click(selector, "cmdDelete")
+        Assert.AreEqual(28, Names(selector).Count)
+        Assert.IsFalse(Names(selector).Contains("My List"))
+        Assert.AreEqual(0, TestDb.Scalar("SELECT COUNT(*) FROM RptEnroll WHERE ID = 'MINE'", OleGeneric.DatabaseType.Emp_Report))
+        Assert.AreEqual(0, TestDb.Scalar("SELECT COUNT(*) FROM RptProfile WHERE ID = 'MINE'", OleGeneric.DatabaseType.Emp_Report))
+        Assert.AreEqual(0, Ui.Pending)
+        selector.Close()
+    End Sub
+
 End Class
