@@ -195,10 +195,11 @@ Public Class ReportTests
     <Test>
     Public Sub CopyGetsItsOwnRowsAndLayoutAndOnlyACustomReportsNameIsEdited()
         Dim reports As String = Path.Combine(folder, "EmpReports")
+        TestDb.Exec("UPDATE RptProfile SET RptSub2 = 'EMPSEARCH.rpx', RptSub2_Comment = 'Totals' WHERE ID = 'EMPSEARCH'", OleGeneric.DatabaseType.Emp_Report)
         Dim selector As New frmReportSelector(True)
         selector.Show()
         Dim list As ListView = Ui.Member(Of ListView)(selector, "lstReports")
-        Dim source As String = Nothing, newID As String = Nothing
+        Dim source As String = Nothing, newID As String = Nothing, layouts As New List(Of String)
         Choose(list, "Employee List")
         Ui.OnDialog(Of frmCreateReport)(Sub(d)
                                             source = d.txtSourceReport.Text
@@ -211,7 +212,8 @@ Public Class ReportTests
         Dim value As Func(Of String, Object) = Function(sql) TestDb.Scalar(sql.Replace("@ID", "'" & newID & "'"), OleGeneric.DatabaseType.Emp_Report)
         Assert.AreEqual("My Employees", value("SELECT RptName FROM RptProfile WHERE ID = @ID"))
         Assert.AreEqual("EMPSEARCH", value("SELECT SourceRpt FROM RptProfile WHERE ID = @ID"))
-        Assert.AreEqual(newID & ".rpx", value("SELECT RptFormat FROM RptProfile WHERE ID = @ID"))
+        Assert.AreEqual(newID & ".rpx|" & newID & "sub4.rpx", value("SELECT RptFormat & '|' & RptSub2 FROM RptProfile WHERE ID = @ID"))
+        FileAssert.AreEqual(Path.Combine(reports, "EMPSEARCH.rpx"), Path.Combine(reports, newID & "sub4.rpx"))
         Assert.AreEqual("EMPSEARCH", value("SELECT [Group] FROM RptEnroll WHERE ID = @ID AND Product = 'EMP'"))
         FileAssert.AreEqual(Path.Combine(reports, "EMPSEARCH.rpx"), Path.Combine(reports, newID & ".rpx"))
         ' The copy is a custom report, hidden until it is shown.
@@ -221,12 +223,14 @@ Public Class ReportTests
 
         Choose(list, "My Employees")
         Ui.OnDialog(Of frmReportDetails)(Sub(d)
+                                             layouts.AddRange(d.lstLayout.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & "|" & i.SubItems(1).Text))
                                              d.txtName.Text = "Our Employees"
                                              d.txtDescription.Text = "Ours"
                                              d.chkShow.Checked = True
                                              Ui.Click(d, "cmdOK")
                                          End Sub)
         Ui.Click(selector, "cmdEdit")
+        Assert.AreEqual(New String() {"Main layout|" & newID & ".rpx", "Totals|" & newID & "sub4.rpx"}, layouts.ToArray)
         Assert.AreEqual("Our Employees|Ours", value("SELECT RptName & '|' & RptDesc FROM RptProfile WHERE ID = @ID"))
         Assert.AreEqual(True, value("SELECT Show FROM RptProfile WHERE ID = @ID"))
         Assert.Contains("Our Employees", Names(selector))

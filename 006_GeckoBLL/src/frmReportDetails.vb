@@ -73,8 +73,8 @@ Public Class frmReportDetails
         End If
 
         item = New ListViewItem
-        item.Text = FixNullString(reader.Item("RptSubSub2_Comment"))
-        item.SubItems.Add(FixNullString(reader.Item("RptSubSub2")))
+        item.Text = FixNullString(reader.Item("RptSub2_Comment"))
+        item.SubItems.Add(FixNullString(reader.Item("RptSub2")))
         If item.Text.Length > 0 Then
             lstLayout.Items.Add(item)
         End If
