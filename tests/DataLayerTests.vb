@@ -145,6 +145,7 @@ Public Class DataLayerTests
 
     <Test>
     Public Sub ReportsListSearchesCopiesAndDeletes()
+        TestDb.Exec("DELETE FROM RptEnroll", OleGeneric.DatabaseType.Emp_Report)  ' the list leaves out the demo reports
         TestDb.Exec("INSERT INTO RptProfile (ID, RptName, RptClass, RptFormat, Show, Standard) VALUES ('R1', 'Employee List', 'Notes', 'R1.rpx', TRUE, TRUE)", OleGeneric.DatabaseType.Emp_Report)
         TestDb.Exec("INSERT INTO RptProfile (ID, RptName, RptClass, Show, Standard) VALUES ('R2', 'Roster', 'Notes', TRUE, TRUE)", OleGeneric.DatabaseType.Emp_Report)
         TestDb.Exec("INSERT INTO RptEnroll (ID, [Group], Product) VALUES ('R1', 'EMPSEARCH', 'EMP')", OleGeneric.DatabaseType.Emp_Report)

@@ -53,12 +53,13 @@ Public Class ReportTests
     ''' Queues: in the selector the Print button opens, run the named report; the preview it opens
     ''' goes to preview. Returns the selector's title and the preview's document, once shown.
     ''' </summary>
-    Private Shared Function PrintReport(ByVal report As String, Optional ByVal preview As Action(Of frmReportPreview) = Nothing) As Func(Of Object())
+    Private Shared Function PrintReport(ByVal report As String, Optional ByVal preview As Action(Of frmReportPreview) = Nothing, Optional ByVal title As String = "") As Func(Of Object())
         Dim shown(2) As Object
         Ui.OnDialog(Of frmReportSelector)(Sub(s)
                                               shown(0) = s.Text
                                               shown(1) = Names(s)
                                               Choose(Ui.Member(Of ListView)(s, "lstReports"), report)
+                                              Ui.Member(Of TextBox)(s, "txtRptTitle").Text = title
                                               Ui.Click(s, "cmdPrint")
                                               s.DialogResult = DialogResult.Cancel
                                           End Sub)
@@ -142,10 +143,12 @@ Public Class ReportTests
                                                                          Catch ex As Exception
                                                                              failure = ex
                                                                          End Try
-                                                                     End Sub)
+                                                                     End Sub, "Garages")
         Ui.Click(lookup, "cmdPrint")
         Assert.AreEqual("Division ReportsManager", shown()(0))
         AssertRows(CType(shown()(2), Document), "NORTH North garage", "SOUTH South garage")
+        ' The layout's heading lines show the district and the title typed in the selector.
+        Assert.AreEqual(New String() {"Division List", "Demo School District", "Garages"}, CType(shown()(2), Document).Pages(0).Lines.Take(3).ToArray)
 
         Dim starts As String() = {"09-00-04-00", "<!DOCTYPE html>", "Division List", "{\rtf1", "%PDF-1.4", "49-49-2A-00"}
         For i As Integer = 0 To types.Length - 1
