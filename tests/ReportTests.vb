@@ -161,6 +161,16 @@ Public Class ReportTests
         ' reports it, and no success message is shown for it.
         Assert.IsInstanceOf(Of ArgumentException)(failure)
         Assert.AreEqual(6, Ui.Messages.Where(Function(m) m = "File Created Successfully.").Count)
+
+        ' A report whose layout file is missing is refused with its message, and no preview opens.
+        File.Delete(Path.Combine(folder, "EmpReports", "DIVISIONS.rpx"))
+        Ui.OnDialog(Of frmReportSelector)(Sub(s)
+                                              Choose(Ui.Member(Of ListView)(s, "lstReports"), "Division List")
+                                              Ui.Click(s, "cmdPrint")
+                                              s.DialogResult = DialogResult.Cancel
+                                          End Sub)
+        Ui.Click(lookup, "cmdPrint")
+        Assert.AreEqual("Cannot Find the Report Layout File DIVISIONS.rpx.", Ui.Messages.Last)
         Assert.AreEqual(0, Ui.Pending)
         lookup.Close()
     End Sub
