@@ -145,8 +145,8 @@ Public Class frmShiftDetails
 
         If errCount > 0 Then
             MessageBox.Show(validationFailures.ToString(), "Please Correct the Following...", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' The OK button's own DialogResult would close the form; resetting it to None keeps
-            ' the dialog open so the user can correct the input.
+            ' cmdOK sets no DialogResult of its own (under Mono a modal form closes once it is
+            ' set, even when reset to None), so None keeps the dialog open for a correction.
             DialogResult = DialogResult.None
             Return False
         Else

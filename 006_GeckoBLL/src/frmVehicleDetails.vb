@@ -170,8 +170,8 @@ Public Class frmVehicleDetails
 
         If errorMessage.Length > 0 Then
             MessageBox.Show(errorMessage.ToString, "Please Correct the Following...", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' cmdOK has DialogResult OK in the designer, so setting None here is what keeps the
-            ' dialog open after a validation error.
+            ' cmdOK sets no DialogResult of its own (under Mono a modal form closes once it is
+            ' set, even when reset to None), so only a valid entry closes the dialog with OK.
             Me.DialogResult = DialogResult.None
             Return False
         Else
