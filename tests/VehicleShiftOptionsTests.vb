@@ -75,15 +75,20 @@ Public Class VehicleShiftOptionsTests
         Assert.AreEqual(New String() {"12|School bus|Route 12"}, Rows(list).ToArray)
         Assert.AreEqual("1", Ui.Member(Of Label)(lookup, "lblTotal").Text)
 
-        ' The same number again, or no type, is refused with the form's message; nothing is added.
+        ' The same number again, or no type, is refused with the form's message; the dialog stays
+        ' open for the correction.
         Ui.OnDialog(Of frmVehicleDetails)(Sub(d)
                                               Ui.Member(Of TextBox)(d, "txtVehNumber").Text = "12"
+                                              Ui.Answer(DialogResult.OK)
+                                              Ui.Click(d, "cmdOK")
+                                              Assert.That(Ui.Messages.Last, Does.Contain("Vehicle # Already Exists.").And.Contains("Vehicle Type Cannot Be Blank."))
+                                              Assert.AreEqual(1, Count("SELECT COUNT(*) FROM VEHICLE"))
+                                              Ui.Member(Of TextBox)(d, "txtVehNumber").Text = "14"
+                                              Ui.Member(Of LookUpEdit)(d, "lueVehicleType").EditValue = "BUS"
                                               Ui.Click(d, "cmdOK")
                                           End Sub)
-        Ui.Answer(DialogResult.OK)
         Ui.Click(lookup, "cmdNew")
-        Assert.That(Ui.Messages.Last, Does.Contain("Vehicle # Already Exists.").And.Contains("Vehicle Type Cannot Be Blank."))
-        Assert.AreEqual(1, Count("SELECT COUNT(*) FROM VEHICLE"))
+        Assert.AreEqual(New String() {"12|School bus|Route 12", "14|School bus|"}, Rows(list).ToArray)
 
         ' Editing shows the stored record and writes the changes back.
         Select1(list, "12")
@@ -96,7 +101,7 @@ Public Class VehicleShiftOptionsTests
                                               Ui.Click(d, "cmdOK")
                                           End Sub)
         Ui.Click(lookup, "cmdEdit")
-        Assert.AreEqual(New String() {"12|School bus|Route 14"}, Rows(list).ToArray)
+        Assert.AreEqual("12|School bus|Route 14", Rows(list)(0))
         Assert.AreEqual(52000, Convert.ToInt32(TestDb.Scalar("SELECT MILES FROM VEHICLE WHERE VEHICLE = '12'")))
         Assert.AreEqual(Date.Today, TestDb.Scalar("SELECT INACTDATE FROM VEHICLE WHERE VEHICLE = '12'"))
 
@@ -110,7 +115,7 @@ Public Class VehicleShiftOptionsTests
         Ui.Click(lookup, "cmdDelete")
         Assert.That(Ui.Messages.Last, Does.Contain("Vehicle Record Found in Employee.").And.Contains("Employee #: D-7"))
         Assert.That(Ui.Messages.Last, Does.Contain("Vehicle Record Found in Trip Employee.").And.Contains("Vehicle Record Found in Accidents."))
-        Assert.AreEqual(1, list.Items.Count)
+        Assert.AreEqual(2, list.Items.Count)
 
         TestDb.Exec("DELETE FROM EMPLOYEE")
         TestDb.Exec("DELETE FROM TRIPEMPLOYEES")
@@ -118,9 +123,9 @@ Public Class VehicleShiftOptionsTests
         Select1(list, "12")
         Ui.Answer(DialogResult.Yes)
         Ui.Click(lookup, "cmdDelete")
-        Assert.AreEqual(0, list.Items.Count)
-        Assert.AreEqual("0", Ui.Member(Of Label)(lookup, "lblTotal").Text)
-        Assert.AreEqual(0, Count("SELECT COUNT(*) FROM VEHICLE"))
+        Assert.AreEqual(New String() {"14|School bus|"}, Rows(list).ToArray)
+        Assert.AreEqual("1", Ui.Member(Of Label)(lookup, "lblTotal").Text)
+        Assert.AreEqual(0, Count("SELECT COUNT(*) FROM VEHICLE WHERE VEHICLE = '12'"))
         Assert.IsTrue(lookup.Visible)
         Assert.AreEqual(0, Ui.Pending)
         lookup.Close()
