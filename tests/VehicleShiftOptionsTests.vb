@@ -9,9 +9,11 @@ Imports Gecko.Options
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class VehicleShiftOptionsTests
 
+    Private folder As String
+
     <SetUp>
     Public Sub MakeDatabases()
-        TestDb.Create()
+        folder = TestDb.Create()
         Ui.Reset()
     End Sub
 
@@ -203,7 +205,7 @@ Public Class VehicleShiftOptionsTests
     <Test>
     Public Sub DistrictOptionsSaveTheFieldsThePhoneDigitsAndANewLogo()
         TestDb.Exec("UPDATE DISTRICT SET DISTPHONE = '5551234567', DISTCITY = 'Salem'")
-        Dim logo As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".png")
+        Dim logo As String = Path.Combine(folder, "logo.png")
         Using picture As New Bitmap(3, 2)
             picture.Save(logo, Imaging.ImageFormat.Png)
         End Using
@@ -253,7 +255,7 @@ Public Class VehicleShiftOptionsTests
             TestDb.Exec("UPDATE DISTRICT_EMPMGMT SET " & f & " = 'm" & f & "'")
         Next
         TestDb.Exec("UPDATE DISTRICT_EMPMGMT SET PREP_TIME = 5, CRITICAL_LATE = 9, LASTBATCHID = 42, MESSAGE_BEGIN_DATE = #3/1/2024#")
-        Dim sound As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".wav")
+        Dim sound As String = Path.Combine(folder, "late.wav")
         File.WriteAllBytes(sound, New Byte() {0})
 
         Dim options As New frmDistrictOptions
@@ -274,6 +276,7 @@ Public Class VehicleShiftOptionsTests
                 Next
                 Assert.AreEqual("42", Ui.Member(Of Label)(d, "lblLastBatchID").Text)
                 Assert.AreEqual(5D, Ui.Member(Of SpinEdit)(d, "spePrepTime").Value)
+                Assert.AreEqual(9D, Ui.Member(Of SpinEdit)(d, "speCriticalLate").Value)
                 Assert.AreEqual(#3/1/2024#, Ui.Member(Of DateEdit)(d, "dteStart").DateTime)
                 ' On the check-in tab the late sound is picked with the browse button; the critical one is cleared.
                 Ui.Member(Of TabControl)(d, "TabControl1").SelectedTab = Ui.Member(Of TabPage)(d, "CheckIN")
