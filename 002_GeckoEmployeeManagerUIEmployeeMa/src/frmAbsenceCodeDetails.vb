@@ -105,6 +105,7 @@ Public Class frmAbsenceCodeDetails
     Private Sub frmReminderCategoryDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'close the connection first
         Dim theManager As New EmpManager
+        Utilities.LoadLookupEditor(luePayCode, BaseUtilities.ListType.EmployeePayCodes, theManager)
         theManager.Close()
 
         'Set events

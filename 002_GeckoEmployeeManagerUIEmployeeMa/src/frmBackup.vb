@@ -19,7 +19,7 @@ Public Class frmBackup
 
 
         ' Trim the path to not include the actual file.
-        dbPath = fullDBPath.Substring(0, fullDBPath.LastIndexOf("\"))
+        dbPath = fullDBPath.Substring(0, fullDBPath.LastIndexOfAny("\/".ToCharArray))
 
         ' default the to path
         txtPath.Text = dbPath & "\backup\"
@@ -51,10 +51,10 @@ Public Class frmBackup
                 If Not Directory.Exists(txtPath.Text.TrimEnd("\")) Then Directory.CreateDirectory(txtPath.Text.TrimEnd("\"))
 
                 Dim fi As FileInfo
-                For Each fi In db.GetFiles("*.mdb")
+                For Each fi In db.GetFiles()
                     ' Overwrite is on, so a same-named file from an earlier copy backup is
                     ' replaced.
-                    fi.CopyTo(txtPath.Text.TrimEnd("\") & "\" & fi.ToString, True)
+                    If fi.Extension.ToLower = ".mdb" Then fi.CopyTo(txtPath.Text.TrimEnd("\") & "\" & fi.Name, True)
 
                 Next
 

@@ -161,6 +161,13 @@ Partial Friend Class frmEmployeeSearch
         Me.Cursor = Cursors.Default
     End Sub
 
+    Private Sub MaintainTransactionPurge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaintainTransactionPurge.Click
+        Dim criteria As New SearchCriteria
+        PrepareSearch(criteria, Nothing, "Employee")
+        Dim frmTmp As New frmPurge(True, criteria)
+        frmTmp.ShowDialog()
+    End Sub
+
     Private Sub MaintainEmployeePurge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaintainEmployeePurge.Click
         Dim frmDeleteEmployee As New frmPurgeEmployee
         frmDeleteEmployee.ShowDialog()

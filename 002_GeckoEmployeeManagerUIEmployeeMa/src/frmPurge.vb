@@ -49,6 +49,7 @@ Public Class frmPurge
         Dim listItem As ListViewItem
         Dim recordCount As Integer = 0
         Dim purgeType As String
+        Dim employeeID As Integer
 
         ProgressBar.Value = 0
         ' Step is 1, so one PerformStep per selected employee fills the bar exactly; with no
@@ -59,19 +60,21 @@ Public Class frmPurge
         For Each listItem In Me.EmployeeAssignControl.SelectedEmployees
             If purgeTransactions Then
                 purgeType = CStr(lueType.EditValue)
+                employeeID = CInt(listItem.SubItems(3).Text)
 
                 Select Case purgeType
                     Case "ALL"
-
+                        recordCount += PurgeNotes(empCon, employeeID) + PurgeReminders(empCon, employeeID) + PurgeTraining(empCon, employeeID) + PurgeAbsences(empCon, employeeID) + PurgeAccidents(empCon, employeeID)
                     Case "Notes"
+                        recordCount += PurgeNotes(empCon, employeeID)
                     Case "Reminders"
-
+                        recordCount += PurgeReminders(empCon, employeeID)
                     Case "Training"
-
+                        recordCount += PurgeTraining(empCon, employeeID)
                     Case "Absences"
-
+                        recordCount += PurgeAbsences(empCon, employeeID)
                     Case "Accidents"
-
+                        recordCount += PurgeAccidents(empCon, employeeID)
                 End Select
 
             Else
@@ -91,6 +94,67 @@ Public Class frmPurge
         MessageBox.Show(recordCount & " Records Purged Successfully.")
         empCon.Close()
     End Sub
+
+    ''' <summary>
+    ''' Each Purge function deletes one kind of record of one employee through the manager's own
+    ''' delete for that kind, and returns how many it deleted.
+    ''' </summary>
+    Private Function PurgeNotes(ByVal empCon As EmpManager, ByVal employeeID As Integer) As Integer
+        Dim notes As DataSet = empCon.GetNotes(employeeID)
+        For Each row As DataRow In notes.Tables(0).Rows
+            row.Delete()
+        Next
+        Return empCon.UpdateNotes(notes, employeeID)
+    End Function
+
+    Private Function PurgeReminders(ByVal empCon As EmpManager, ByVal employeeID As Integer) As Integer
+        Dim count As Integer = 0
+        Dim reader As IDataReader = empCon.SearchTransactions(employeeID, New SearchCriteria, EmpManager.TransSearchType.All, Nothing)
+        While reader.Read
+            empCon.DeleteTransaction(CInt(reader("ID")))
+            count += 1
+        End While
+        reader.Close()
+        Return count
+    End Function
+
+    Private Function PurgeTraining(ByVal empCon As EmpManager, ByVal employeeID As Integer) As Integer
+        Dim count As Integer = 0
+        Dim reader As IDataReader = empCon.GetTraining(employeeID)
+        While reader.Read
+            empCon.DeleteTraining(CInt(reader("EMPTRAIN_TRANSID")))
+            count += 1
+        End While
+        reader.Close()
+        Return count
+    End Function
+
+    ''' <summary>
+    ''' Each absence is deleted with its hours taken off the employee's consumed hours.
+    ''' </summary>
+    Private Function PurgeAbsences(ByVal empCon As EmpManager, ByVal employeeID As Integer) As Integer
+        Dim count As Integer = 0
+        Dim absenceID As Integer
+        Dim reader As IDataReader = empCon.SearchAbsenceTransactions(employeeID, "ALL")
+        While reader.Read
+            absenceID = CInt(reader("EMPABSENCE_TRANSID"))
+            empCon.DeleteAbsenceTransaction(employeeID, absenceID, BaseUtilities.FixNullString(reader("ABSENCECD")), CSng(BaseUtilities.FixNullDecimal(reader("HRS"))))
+            count += 1
+        End While
+        reader.Close()
+        Return count
+    End Function
+
+    Private Function PurgeAccidents(ByVal empCon As EmpManager, ByVal employeeID As Integer) As Integer
+        Dim count As Integer = 0
+        Dim reader As IDataReader = empCon.GetAccidents(employeeID)
+        While reader.Read
+            empCon.DeleteAccident(CInt(reader("INT_ACCIDENTNUM")))
+            count += 1
+        End While
+        reader.Close()
+        Return count
+    End Function
 
     ''' <summary>
     ''' Checks every table that may still refer to the employee, so one message lists all blockers

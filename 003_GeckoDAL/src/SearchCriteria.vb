@@ -8,7 +8,7 @@ Public Class SearchCriteria
     Public Overloads Sub Add(ByVal key As String, ByVal value As Object)
         If value IsNot Nothing Then
             If value.ToString.Length > 0 Then
-                If Not (value.ToString = "1/1/0001" Or value.ToString = "1/1/01") Then
+                If Not (value.ToString = "1/1/0001" Or value.ToString = "1/1/01" Or value.ToString = Date.MinValue.ToShortDateString) Then
                     MyBase.Add(key, value)
                 End If
             End If
