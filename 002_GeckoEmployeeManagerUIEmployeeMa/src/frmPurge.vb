@@ -90,7 +90,8 @@ Public Class frmPurge
             ProgressBar.PerformStep()
         Next
 
-        ' Counts only employees that passed validation and were deleted.
+        ' Deleting counts only employees that passed validation and were deleted; purging counts
+        ' the records deleted.
         MessageBox.Show(recordCount & " Records Purged Successfully.")
         empCon.Close()
     End Sub
