@@ -16,6 +16,9 @@ Public Class MenuTests
     <SetUp>
     Public Sub MakeDatabases()
         folder = TestDb.Create()
+        ' These tests arrange their own employees and reminders.
+        TestDb.Exec("DELETE FROM EMPTRANSACTIONS")
+        TestDb.Exec("DELETE FROM EMPLOYEE")
         Ui.Reset()
         search = New frmEmployeeSearch("ADMIN", "admin")
         search.Show()
