@@ -152,12 +152,14 @@ Namespace DevExpress.XtraGrid.Columns
         End Property
 
         ''' <summary>
-        ''' The DataGridView column for this column; its Tag is this column.
+        ''' The DataGridView column for this column; its Tag is this column. A Boolean field of the
+        ''' table with no ColumnEdit gets a check box, as DevExpress gives by default.
         ''' </summary>
-        Friend Function CreateGridViewColumn() As DataGridViewColumn
+        Friend Function CreateGridViewColumn(ByVal table As DataTable) As DataGridViewColumn
             Dim column As DataGridViewColumn
             Dim format As String = m_displayFormat.EffectiveFormat
-            If TypeOf m_columnEdit Is RepositoryItemCheckEdit Then
+            Dim isBoolean As Boolean = m_columnEdit Is Nothing AndAlso Not table Is Nothing AndAlso table.Columns.Contains(m_fieldName) AndAlso table.Columns(m_fieldName).DataType Is GetType(Boolean)
+            If TypeOf m_columnEdit Is RepositoryItemCheckEdit OrElse isBoolean Then
                 column = New DataGridViewCheckBoxColumn
             Else
                 Dim textColumn As New DataGridViewTextBoxColumn

@@ -167,9 +167,14 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If column.IsShown Then shown.Add(column)
             Next
             shown.Sort(AddressOf ComparePlaces)
+            Dim table As DataTable = Nothing
+            If Not GridControl Is Nothing Then
+                table = TryCast(GridControl.DataSource, DataTable)
+                If TypeOf GridControl.DataSource Is DataView Then table = CType(GridControl.DataSource, DataView).Table
+            End If
             target.Columns.Clear()
             For Each column As GridColumn In shown
-                target.Columns.Add(column.CreateGridViewColumn())
+                target.Columns.Add(column.CreateGridViewColumn(table))
             Next
         End Sub
 
