@@ -77,7 +77,13 @@ Public Module Ui
     End Property
 
     Private Sub Handle(ByVal dialog As Form, ByVal handler As Action(Of Form))
-        handler(dialog)
+        Try
+            handler(dialog)
+        Catch ex As Exception
+            ' A failing handler closes its dialog, so the test goes on to fail instead of waiting.
+            Messages.Add("Handler failed: " & ex.ToString())
+            dialog.DialogResult = DialogResult.Cancel
+        End Try
         ' A dialog that stays open, e.g. after the program refused its input, goes to the next handler.
         If dialog.Modal AndAlso dialog.Visible AndAlso dialog.DialogResult = DialogResult.None Then dialog.Tag = Nothing
     End Sub
