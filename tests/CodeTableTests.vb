@@ -40,15 +40,20 @@ Public Class CodeTableTests
         Ui.Click(lookup, "cmdNew")
         Assert.AreEqual(New String() {"NORTH|North garage"}, Codes(lookup).ToArray)
 
-        ' The same code again is refused with the form's message, and nothing is added.
+        ' The same code again is refused with the form's message; the dialog stays open and the
+        ' corrected code is saved.
         Ui.OnDialog(Of frmGenericDetails)(Sub(d)
                                               Ui.Member(Of TextBox)(d, "txtCode").Text = "NORTH"
                                               Ui.Click(d, "cmdOK")
                                           End Sub)
         Ui.Answer(DialogResult.OK)
+        Ui.OnDialog(Of frmGenericDetails)(Sub(d)
+                                              Ui.Member(Of TextBox)(d, "txtCode").Text = "SOUTH"
+                                              Ui.Click(d, "cmdOK")
+                                          End Sub)
         Ui.Click(lookup, "cmdNew")
         Assert.That(Ui.Messages, Has.Some.Contains("Division/Garage Already Exists."))
-        Assert.AreEqual(1, Codes(lookup).Count)
+        Assert.AreEqual(New String() {"NORTH|North garage", "SOUTH|"}, Codes(lookup).ToArray)
 
         ' Editing keeps the code; deactivating stamps the inactive date.
         Select1(lookup, "NORTH")
@@ -59,7 +64,7 @@ Public Class CodeTableTests
                                               Ui.Click(d, "cmdOK")
                                           End Sub)
         Ui.Click(lookup, "cmdEdit")
-        Assert.AreEqual(New String() {"NORTH|Main garage"}, Codes(lookup).ToArray)
+        Assert.AreEqual(New String() {"NORTH|Main garage", "SOUTH|"}, Codes(lookup).ToArray)
         Assert.AreEqual(Date.Today, TestDb.Scalar("SELECT INACTDATE FROM DIVISION WHERE DIVISION = 'NORTH'"))
 
         ' A division an employee still uses is not deleted; the message names the table.
@@ -69,14 +74,14 @@ Public Class CodeTableTests
         Ui.Answer(DialogResult.OK)
         Ui.Click(lookup, "cmdDelete")
         Assert.That(Ui.Messages, Has.Some.Contains("Related Row Exists in Employees"))
-        Assert.AreEqual(1, Codes(lookup).Count)
+        Assert.AreEqual(2, Codes(lookup).Count)
 
         TestDb.Exec("DELETE FROM EMPLOYEE")
         Select1(lookup, "NORTH")
         Ui.Answer(DialogResult.Yes)
         Ui.Click(lookup, "cmdDelete")
-        Assert.AreEqual(0, Codes(lookup).Count)
-        Assert.AreEqual(0, Convert.ToInt32(TestDb.Scalar("SELECT COUNT(*) FROM DIVISION")))
+        Assert.AreEqual(New String() {"SOUTH|"}, Codes(lookup).ToArray)
+        Assert.AreEqual(1, Convert.ToInt32(TestDb.Scalar("SELECT COUNT(*) FROM DIVISION")))
         Assert.AreEqual(0, Ui.Pending)
         lookup.Close()
     End Sub

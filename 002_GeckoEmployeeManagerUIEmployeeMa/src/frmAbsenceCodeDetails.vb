@@ -90,8 +90,8 @@ Public Class frmAbsenceCodeDetails
         End If
         If validationError.Length > 0 Then
             MessageBox.Show(validationError.ToString, "Please Correct the Following...", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' cmdOK has DialogResult OK, so setting None here keeps the dialog open for the user
-            ' to correct the input.
+            ' Under Mono a button's own DialogResult closes the dialog before this check runs, so cmdOK
+            ' has none; None keeps the dialog open for the user to correct the input.
             DialogResult = Windows.Forms.DialogResult.None
             Return False
         Else

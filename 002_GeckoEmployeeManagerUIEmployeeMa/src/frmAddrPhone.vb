@@ -93,7 +93,7 @@ Public Class frmAddrPhone
 
         If msg.Length > 0 Then
             MessageBox.Show(msg.ToString, "Please Correct the Following...", MessageBoxButtons.OK, MessageBoxIcon.Stop)
-            ' cmdOK's DialogResult would close the dialog; None keeps it open.
+            ' None keeps the dialog open; OK is set only on a valid entry.
             Me.DialogResult = System.Windows.Forms.DialogResult.None
             Return False
         Else

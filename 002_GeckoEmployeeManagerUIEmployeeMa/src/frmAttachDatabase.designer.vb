@@ -63,7 +63,6 @@ Partial Class frmAttachDatabase
         'cmdAttach
         '
         Me.cmdAttach.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.cmdAttach.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdAttach.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdAttach.Location = New System.Drawing.Point(16, 178)
         Me.cmdAttach.Name = "cmdAttach"

@@ -68,8 +68,8 @@ Public Class frmAttachDatabase
         If sb.Length > 0 Then
 
             MessageBox.Show(sb.ToString, "Please Correct the Following...", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' cmdAttach's DialogResult is OK, so the form would close on click. Resetting it to
-            ' None keeps the dialog open so the user can fix the errors.
+            ' cmdAttach carries no DialogResult (under Mono it would close the form before this check),
+            ' so the form closes only on a valid entry; None keeps it open so the user can fix the errors.
             Me.DialogResult = Windows.Forms.DialogResult.None
             Return False
         Else

@@ -81,7 +81,6 @@ Partial Class frmEmpAbsence
         '
         Me.cmdOK.BackColor = System.Drawing.SystemColors.Control
         Me.cmdOK.Cursor = System.Windows.Forms.Cursors.Default
-        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdOK.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdOK.ForeColor = System.Drawing.SystemColors.ControlText
         Me.cmdOK.Location = New System.Drawing.Point(40, 224)
@@ -233,7 +232,6 @@ Partial Class frmEmpAbsence
         '
         Me.cmdNew.BackColor = System.Drawing.SystemColors.Control
         Me.cmdNew.Cursor = System.Windows.Forms.Cursors.Default
-        Me.cmdNew.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdNew.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdNew.ForeColor = System.Drawing.SystemColors.ControlText
         Me.cmdNew.Location = New System.Drawing.Point(344, 224)

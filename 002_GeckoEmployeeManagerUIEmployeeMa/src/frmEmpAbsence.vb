@@ -136,8 +136,8 @@ Public Class frmEmpAbsence
 
         If strError.Length > 0 Then
             MessageBox.Show(strError.ToString, "Please Correct the Following...", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' cmdOK carries DialogResult OK, so setting None keeps the dialog open for the user to
-            ' correct the input.
+            ' cmdOK carries no DialogResult (under Mono it would close the dialog before this check), so
+            ' setting None keeps the dialog open for the user to correct the input.
             Me.DialogResult = DialogResult.None
             Return False
         Else
@@ -176,8 +176,7 @@ Public Class frmEmpAbsence
         ' Purpose: Check the Input Then Create or Update Existing Record, Ready for New
         ' *************************************************************************
         Me.SaveData()
-        ' The New button also has DialogResult OK, and a successful save sets OK, so this reset
-        ' keeps the dialog open for another entry.
+        ' A successful save sets OK, so this reset keeps the dialog open for another entry.
         Me.DialogResult = Windows.Forms.DialogResult.None
         ' Clearing the selection fires EditValueChanged, which blanks the hours and description
         ' fields.

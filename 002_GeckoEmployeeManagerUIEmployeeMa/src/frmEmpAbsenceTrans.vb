@@ -151,8 +151,8 @@ Public Class frmEmpAbsenceTrans
         End If
         If msg.Length > 0 Then
             MessageBox.Show(msg.ToString, "Please Correct the Following...", MessageBoxButtons.OK, MessageBoxIcon.Stop)
-            ' cmdOK has DialogResult OK, so the dialog would close on an invalid entry unless this
-            ' is reset to None.
+            ' cmdOK carries no DialogResult (under Mono it would close the dialog before this check); None
+            ' keeps the dialog open on an invalid entry.
             Me.DialogResult = System.Windows.Forms.DialogResult.None
             Return False
         Else

@@ -141,8 +141,8 @@ Partial Class frmEmployeeDetails
   Private Sub cmdRoutes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdRoutes.Click
     Dim f As New frmEmployeeRoutes(employeeObject.ID)
     f.ShowDialog()
-    ' Clearing DialogResult after the routes dialog returns keeps this form from closing when it
-    ' is shown modally.
+    ' Clearing DialogResult after the routes dialog returns keeps this form open when it is shown
+    ' modally.
     Me.DialogResult = Windows.Forms.DialogResult.None
   End Sub
 
@@ -199,8 +199,7 @@ Partial Class frmEmployeeDetails
       ' any tab removed by permissions shifts the later positions down.
       If newRecord And Not saved And tabControl.SelectedIndex > 1 Then
         If SaveEmployeeData() Then
-          ' Clearing DialogResult after the save keeps this form from closing when it is shown
-          ' modally.
+          ' Clearing DialogResult after the save keeps this form open when it is shown modally.
           Me.DialogResult = Windows.Forms.DialogResult.None
         End If
       End If

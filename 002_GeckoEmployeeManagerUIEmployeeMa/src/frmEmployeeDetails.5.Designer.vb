@@ -3073,7 +3073,6 @@ Partial Friend Class frmEmployeeDetails
         '
         Me.cmdRoutes.BackColor = System.Drawing.SystemColors.Control
         Me.cmdRoutes.Cursor = System.Windows.Forms.Cursors.Default
-        Me.cmdRoutes.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdRoutes.Enabled = False
         Me.cmdRoutes.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdRoutes.ForeColor = System.Drawing.SystemColors.ControlText
@@ -3102,7 +3101,6 @@ Partial Friend Class frmEmployeeDetails
         '
         Me.cmdOK.BackColor = System.Drawing.SystemColors.Control
         Me.cmdOK.Cursor = System.Windows.Forms.Cursors.Default
-        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdOK.Enabled = False
         Me.cmdOK.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdOK.ForeColor = System.Drawing.SystemColors.ControlText

@@ -280,7 +280,6 @@ Partial Class frmGroupChange
         '
         'cmdChange
         '
-        Me.cmdChange.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdChange.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdChange.Location = New System.Drawing.Point(8, 448)
         Me.cmdChange.Name = "cmdChange"

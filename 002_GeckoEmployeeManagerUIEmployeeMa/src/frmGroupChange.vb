@@ -37,8 +37,8 @@ Public Class frmGroupChange
             ' At least one of the old start time or tract must be given to pick the runs to
             ' change.
             If (txtBeginTimeOld.Text.Length = 0) And (txtTract.Text.Length = 0) Then
-                ' cmdChange has a DialogResult of OK, so without resetting it to None this warning
-                ' would still close the dialog.
+                ' cmdChange carries no DialogResult (under Mono it would close the dialog before this check);
+                ' None keeps the dialog open after this warning.
                 Me.DialogResult = Windows.Forms.DialogResult.None
                 MessageBox.Show("Please Select Either an Old Starting Time or a Tract #.", _
                 "Make a Selection...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -71,8 +71,7 @@ Public Class frmGroupChange
 
         If errMsg.Length > 0 Then
             MessageBox.Show(errMsg.ToString, "Please Correct the Following...", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' Resetting to None keeps the dialog open; the button's own DialogResult of OK would
-            ' otherwise close it.
+            ' Resetting to None keeps the dialog open; OK is set only on a valid entry.
             Me.DialogResult = Windows.Forms.DialogResult.None
             Return False
         Else

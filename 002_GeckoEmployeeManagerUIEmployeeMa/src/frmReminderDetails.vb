@@ -181,10 +181,9 @@ Public Class frmReminderDetails
                 If nudACHIEVEDHR.Value > 0 And Not previouslyWarned Then
                     MessageBox.Show("This reminder was reopened, please verify the achieved hours and resave.")
                     previouslyWarned = True
-                    ' cmdOK carries DialogResult.OK and ValidateInput has just set OK, so this
-                    ' reset keeps the dialog open. The user must check the hours and click OK
-                    ' again. On that second click previouslyWarned skips both this prompt and the
-                    ' duplicate-reminder prompt.
+                    ' ValidateInput has just set OK, so this reset keeps the dialog open. The user must check the
+                    ' hours and click OK again. On that second click previouslyWarned skips both this prompt and
+                    ' the duplicate-reminder prompt.
                     DialogResult = Windows.Forms.DialogResult.None
                     Return
                 End If

@@ -368,8 +368,8 @@ Public Class frmReminderTypeDetails
             errorMessage.ToString, _
             "Please Correct the Following...", _
             MessageBoxButtons.OK, MessageBoxIcon.Stop)
-            ' The OK button's DialogResult is OK, so clicking it would close the form; setting
-            ' None here keeps the dialog open so the user can correct the listed errors.
+            ' The OK button carries no DialogResult (under Mono it would close the form before this check);
+            ' setting None keeps the dialog open so the user can correct the listed errors.
             Me.DialogResult = DialogResult.None
             Return False
         Else

@@ -197,7 +197,6 @@ Partial Class frmRouteDetails
         '
         'cmdOK
         '
-        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdOK.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdOK.Location = New System.Drawing.Point(224, 240)
         Me.cmdOK.Name = "cmdOK"

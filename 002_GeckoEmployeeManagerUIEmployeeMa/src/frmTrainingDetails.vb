@@ -112,7 +112,7 @@ Public Class frmTrainingDetails
             SaveTraining()
             Me.DialogResult = DialogResult.OK
         Else
-            ' cmdOK's DialogResult is OK; None keeps the dialog open for the correction.
+            ' None keeps the dialog open for the correction; OK is set only on a valid entry.
             Me.DialogResult = DialogResult.None
         End If
     End Sub

@@ -81,7 +81,7 @@ Public Class frmTrainingGroupDetails
             SaveGroup()
             Me.DialogResult = DialogResult.OK
         Else
-            ' cmdOK's DialogResult is OK; None keeps the dialog open for the correction.
+            ' None keeps the dialog open for the correction; OK is set only on a valid entry.
             Me.DialogResult = DialogResult.None
         End If
     End Sub

@@ -209,8 +209,8 @@ Public Class frmGroupProdPermDetailsBase
             MessageBox.Show(errMessage.ToString, _
                     "Please Correct the Following...", _
                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' cmdOK has DialogResult OK, so the form would close after the click. Setting None
-            ' keeps it open.
+            ' cmdOK carries no DialogResult (under Mono it would close the form before this check);
+            ' setting None keeps it open.
             Me.DialogResult = DialogResult.None
             Return False
         End If

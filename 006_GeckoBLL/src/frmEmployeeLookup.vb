@@ -99,7 +99,7 @@ Public Class frmEmployeeLookup
         If TakeSelection() Then
             Me.DialogResult = DialogResult.OK
         Else
-            ' cmdOK has DialogResult OK; None keeps the dialog open.
+            ' None keeps the dialog open; OK is set only when an employee is chosen.
             Me.DialogResult = DialogResult.None
         End If
     End Sub

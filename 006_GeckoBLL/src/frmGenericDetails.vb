@@ -125,8 +125,8 @@ Public Class frmGenericDetails
         If errorMessage.Length > 0 Then
             MessageBox.Show(errorMessage.ToString, "Please Correct the Following...", _
                                     MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' Clearing DialogResult keeps the dialog open, because cmdOK's DialogResult of OK
-            ' would otherwise close it.
+            ' Clearing DialogResult keeps the dialog open; cmdOK carries no DialogResult, because under
+            ' Mono it would close the dialog before this check.
             Me.DialogResult = DialogResult.None
             Return False
         Else

@@ -174,7 +174,6 @@ Partial Class frmUserDetails
         '
         'cmdOK
         '
-        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdOK.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdOK.Location = New System.Drawing.Point(5, 256)
         Me.cmdOK.Name = "cmdOK"

@@ -60,7 +60,7 @@ Public Class frmUserDetails
         If SaveUser() Then
             Me.DialogResult = DialogResult.OK
         Else
-            ' cmdOK has DialogResult OK; None keeps the dialog open.
+            ' None keeps the dialog open; OK is set only on a valid entry.
             Me.DialogResult = DialogResult.None
         End If
     End Sub
