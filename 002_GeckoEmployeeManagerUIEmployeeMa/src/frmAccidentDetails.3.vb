@@ -314,12 +314,17 @@ Partial Public Class frmAccidentDetails
     ''' the file may have moved or been deleted since it was chosen.
     ''' </summary>
     Private Sub llbAttachment_LinkClicked(ByVal sender As System.Object, _
-                                          ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+                                          ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llbAttachment1.LinkClicked, llbAttachment2.LinkClicked, llbAttachment3.LinkClicked
         If IO.File.Exists(CStr(e.Link.LinkData)) Then
             System.Diagnostics.Process.Start(CStr(e.Link.LinkData))
         Else
             MessageBox.Show("File Does Not Exist.")
         End If
+    End Sub
+
+    Private Sub cmdShowAcc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdShowAcc.Click
+        Dim m As New MapPointWrapper
+        m.LocateSingleAddress("Accident " & txtAccidentNum.Text, txtADDR1.Text, txtCity.Text, txtZip.Text, 201)
     End Sub
 #End Region
 
