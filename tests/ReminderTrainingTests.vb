@@ -17,7 +17,7 @@ Public Class ReminderTrainingTests
         Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
         Exec("INSERT INTO EMPLOYEE (EMPNUM, EMPNUM_DISTRICT, LASTNAME, FIRSTNAME, EMPTYPE, ACTIVE, BIRTHDAY, CERTDATE, LICEXPDATE) VALUES (1, '100', 'Smith', 'Anna', 'DRV', TRUE, #4/9/1980#, #3/1/2015#, #10/31/2030#)")
         Exec("INSERT INTO EMPLOYEE (EMPNUM, EMPNUM_DISTRICT, LASTNAME, FIRSTNAME, EMPTYPE, ACTIVE, BIRTHDAY, CERTDATE, LICEXPDATE) VALUES (2, '101', 'Jones', 'Bob', 'DRV', TRUE, #12/2/1975#, #6/15/2018#, #5/1/2029#)")
-        Exec("INSERT INTO REMINDER (CATEGORY, TYPE, DESCRIPTION, WARNING_PD, ACTIVE, RQDHR, AUTOSCHEDULE, NEXTTRANTYPE, DUE_EVERY, NEXTTRANDTBASEDON) VALUES ('TRAINING', 'CPR', 'CPR class', 10, TRUE, 8, 'Y', 'CPR', 365, 'COMPLETEDT')")
+        Exec("INSERT INTO REMINDER (CATEGORY, TYPE, DESCRIPTION, WARNING_PD, ACTIVE, RQDHR, AUTOSCHEDULE, NEXTTRANTYPE, DUE_EVERY, NEXTTRANDTBASEDON) VALUES ('TRAINING', 'CPR', 'CPR class', 10, TRUE, 8, 'C', 'CPR', 365, 'COMPLETEDT')")
     End Sub
 
     ''' <summary>A date n days from today as a Jet literal.</summary>
@@ -53,6 +53,16 @@ Public Class ReminderTrainingTests
         main.Show()
         Ui.Member(Of TabControl)(main, "tabMain").SelectedIndex = tab
         Return main
+    End Function
+
+    ''' <summary>The employee's record as Edit on the main window opens it, with the signed-in user's permissions, on one tab.</summary>
+    Private Shared Function Employee(ByVal empnum As Integer, ByVal tab As String) As frmEmployeeDetails
+        Dim main As New frmEmployeeSearch("ADMIN", "admin")
+        main.Show()
+        Dim details As New frmEmployeeDetails(empnum, Ui.Member(Of ArrayList)(main, "permissions"))
+        details.Show()
+        Ui.Member(Of TabControl)(details, "tabControl").SelectedTab = Ui.Member(Of TabPage)(details, tab)
+        Return details
     End Function
 
     <Test>
@@ -99,5 +109,85 @@ Public Class ReminderTrainingTests
         Assert.AreEqual(0, Ui.Pending)
         main.Close()
     End Sub
+
+    <Test>
+    Public Sub AnEmployeesReminderIsAddedEditedAndCompletingItSchedulesTheNext()
+        Dim details As frmEmployeeDetails = Employee(1, "tabReminders")
+        Ui.Member(Of RadioButton)(details, "radAll").Checked = True
+        ' A reminder without a type is refused and the dialog stays open for the correction.
+        Ui.OnDialog(Of frmReminderDetails)(Sub(d)
+                                               Ui.Member(Of ReminderControl)(d, "reminderControl").CategoryControl.EditValue = "TRAINING"
+                                               Ui.Answer(DialogResult.OK)
+                                               Ui.Click(d, "cmdOK")
+                                               Ui.Member(Of ReminderControl)(d, "reminderControl").TypeControl.EditValue = "CPR"
+                                               Ui.Member(Of DateEdit)(d, "dteDUEDT").EditValue = New Date(2027, 3, 1)
+                                               Ui.Click(d, "cmdOK")
+                                           End Sub)
+        Ui.Click(details, "cmdAddTransaction")
+        Assert.That(Ui.Messages(0), Does.Contain("Type Cannot Be Blank."))
+        Assert.AreEqual(New String() {"CPR"}, Col(details, "lstTransactions", 1))
+        Assert.AreEqual(8, Convert.ToDouble(TestDb.Scalar("SELECT RQDHR FROM EMPTRANSACTIONS")))
+
+        ' Completing it opens the next CPR reminder, due DUE_EVERY days after the completion.
+        SelectRows(details, "lstTransactions", 1, "CPR")
+        Dim nextDue As Date
+        Ui.OnDialog(Of frmReminderDetails)(Sub(d)
+                                               Ui.Member(Of TextBox)(d, "txtComment").Text = "Done at the depot"
+                                               Ui.Member(Of CheckBox)(d, "chkCOMPLETED").Checked = True
+                                               Ui.Member(Of DateEdit)(d, "dteCOMPLETEDT").EditValue = New Date(2027, 2, 20)
+                                               Ui.Click(d, "cmdOK")
+                                           End Sub)
+        Ui.OnDialog(Of frmReminderDetails)(Sub(d)
+                                               nextDue = Ui.Member(Of DateEdit)(d, "dteDUEDT").DateTime
+                                               Ui.Click(d, "cmdOK")
+                                           End Sub)
+        Ui.Click(details, "cmdEditTransaction")
+        Assert.AreEqual(New Date(2028, 2, 20), nextDue)
+        Assert.AreEqual(2, Ui.Member(Of ListView)(details, "lstTransactions").Items.Count)
+        Assert.AreEqual("Done at the depot", TestDb.Scalar("SELECT COMMENT FROM EMPTRANSACTIONS WHERE COMPLETED = TRUE AND AUTOSCHEDNEXTTRAN IS NOT NULL"))
+        Assert.AreEqual(New Date(2028, 2, 20), TestDb.Scalar("SELECT DUEDT FROM EMPTRANSACTIONS WHERE COMPLETED = FALSE AND RQDHR = 8"))
+        Assert.AreEqual(0, Ui.Pending)
+    End Sub
+
+    <Test>
+    Public Sub GroupReminderIsScheduledForTheChosenEmployeesByEachKindOfDueDate()
+        Dim main As frmEmployeeSearch = MainWindow(1)
+        Dim kinds As String() = {"rbDAY", "rbBIRTHDAY", "rbCERTDATE", "rbANNIVERSARYCERTDATE", "rbLICEXPDATE"}
+        Ui.OnDialog(Of frmReminderGroupDetails)(
+            Sub(d)
+                Ui.Member(Of EmployeeAssignControl)(d, "employeeControl").AddAllButton.PerformClick()
+                Ui.Member(Of ReminderControl)(d, "reminderControl").CategoryControl.EditValue = "LicenseCert"
+                Ui.Member(Of ReminderControl)(d, "reminderControl").TypeControl.EditValue = "LICENSE"
+                ' Without a kind of due date nothing is scheduled.
+                Ui.Answer(DialogResult.OK)
+                Ui.Click(d, "cmdSchedule")
+                Ui.Member(Of DateEdit)(d, "dteDUEDT").EditValue = New Date(2027, 1, 15)
+                For Each kind As String In kinds
+                    Ui.Member(Of RadioButton)(d, kind).Checked = True
+                    Ui.Answer(DialogResult.OK)
+                    Ui.Click(d, "cmdSchedule")
+                Next
+                Ui.Click(d, "cmdExit")
+            End Sub)
+        Ui.Click(main, "cmdGroupReminder")
+        Assert.That(Ui.Messages(0), Does.Contain("Please Select A Due Date Type."))
+        Assert.That(Ui.Messages(1), Does.Contain("2 Transactions Created Successfully."))
+        Dim dues As New List(Of String)
+        For Each empnum As Integer In {1, 2}
+            For Each due As String In TestDb.Column(OleGeneric.GetDataReader("SELECT DUEDT FROM EMPTRANSACTIONS WHERE EMPNUM = " & empnum & " ORDER BY ID"))
+                dues.Add(CDate(due).ToString("M/d/yyyy", CultureInfo.InvariantCulture))
+            Next
+        Next
+        Assert.AreEqual(New String() {"1/15/2027", Anniversary(4, 9), "3/1/2015", Anniversary(3, 1), "10/31/2030",
+                                      "1/15/2027", Anniversary(12, 2), "6/15/2018", Anniversary(6, 15), "5/1/2029"}, dues.ToArray)
+        Assert.AreEqual(0, Ui.Pending)
+    End Sub
+
+    ''' <summary>The day's next date after today.</summary>
+    Private Shared Function Anniversary(ByVal month As Integer, ByVal day As Integer) As String
+        Dim due As New Date(Date.Today.Year, month, day)
+        If due <= Date.Today Then due = due.AddDays(365)
+        Return due.ToString("M/d/yyyy", CultureInfo.InvariantCulture)
+    End Function
 
 End Class

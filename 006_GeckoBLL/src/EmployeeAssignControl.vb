@@ -158,7 +158,7 @@ Public Class EmployeeAssignControl
         Dim item As ListViewItem
 
         ' each item, remove from available and add to selected
-        For Each item In lstAvailEmps.Items
+        For Each item In New ArrayList(lstAvailEmps.Items)
             lstAvailEmps.Items.Remove(item)
             lstSelEmps.Items.Add(item)
         Next
@@ -170,7 +170,7 @@ Public Class EmployeeAssignControl
         Dim item As ListViewItem
 
         ' each item, remove from selected and add to available
-        For Each item In lstSelEmps.Items
+        For Each item In New ArrayList(lstSelEmps.Items)
             lstSelEmps.Items.Remove(item)
             lstAvailEmps.Items.Add(item)
         Next
@@ -234,7 +234,7 @@ Public Class EmployeeAssignControl
         Else
 
             ' each item, remove from available and add to selected
-            For Each item In lstAvailEmps.SelectedItems
+            For Each item In New ArrayList(lstAvailEmps.SelectedItems)
                 lstAvailEmps.Items.Remove(item)
                 lstSelEmps.Items.Add(item)
             Next
@@ -258,7 +258,7 @@ Public Class EmployeeAssignControl
         Else
 
             ' each item is removed and added back to the other listview
-            For Each item In lstSelEmps.SelectedItems
+            For Each item In New ArrayList(lstSelEmps.SelectedItems)
                 lstSelEmps.Items.Remove(item)
                 lstAvailEmps.Items.Add(item)
             Next
