@@ -18,6 +18,7 @@ Public Class ReminderTrainingTests
         Exec("INSERT INTO EMPLOYEE (EMPNUM, EMPNUM_DISTRICT, LASTNAME, FIRSTNAME, EMPTYPE, ACTIVE, BIRTHDAY, CERTDATE, LICEXPDATE) VALUES (1, '100', 'Smith', 'Anna', 'DRV', TRUE, #4/9/1980#, #3/1/2015#, #10/31/2030#)")
         Exec("INSERT INTO EMPLOYEE (EMPNUM, EMPNUM_DISTRICT, LASTNAME, FIRSTNAME, EMPTYPE, ACTIVE, BIRTHDAY, CERTDATE, LICEXPDATE) VALUES (2, '101', 'Jones', 'Bob', 'DRV', TRUE, #12/2/1975#, #6/15/2018#, #5/1/2029#)")
         Exec("INSERT INTO REMINDER (CATEGORY, TYPE, DESCRIPTION, WARNING_PD, ACTIVE, RQDHR, AUTOSCHEDULE, NEXTTRANTYPE, DUE_EVERY, NEXTTRANDTBASEDON) VALUES ('TRAINING', 'CPR', 'CPR class', 10, TRUE, 8, 'C', 'CPR', 365, 'COMPLETEDT')")
+        Exec("INSERT INTO REMINDER (CATEGORY, TYPE, DESCRIPTION, WARNING_PD, ACTIVE) VALUES ('TRAINING', 'BTW', 'Behind the wheel', 10, TRUE)")
     End Sub
 
     ''' <summary>A date n days from today as a Jet literal.</summary>
@@ -189,5 +190,190 @@ Public Class ReminderTrainingTests
         If due <= Date.Today Then due = due.AddDays(365)
         Return due.ToString("M/d/yyyy", CultureInfo.InvariantCulture)
     End Function
+
+    ''' <summary>The values in order, for lists whose order is not the point.</summary>
+    Private Shared Function Sorted(ByVal values As String()) As String()
+        Array.Sort(values)
+        Return values
+    End Function
+
+    <Test>
+    Public Sub TrainingIsFoundByCodeInstructorLocationHoursDatesAndGroupAndDeleted()
+        Exec("INSERT INTO TRAININGCODE (TRAININGCODECAT, TRAININGCODE, ACTIVE) VALUES ('TRAINING', 'BTW', TRUE)")
+        Exec("INSERT INTO TRAININGGROUP (GROUPID, TRAININGDT, TRAININGCODE, INSTR_EMPNUM, LOCATION, HRS) VALUES (7, #2/10/2026#, 'CPR', 1, 'Garage', 8)")
+        Exec("INSERT INTO EMPTRAIN_TRANS (EMPTRAIN_TRANSID, EMPNUM, INSTR_EMPNUM, TRAININGDT, HRS, LOCATION, TRAININGCODE) VALUES (1, 1, 2, #1/10/2026#, 4, 'Depot', 'CPR')")
+        Exec("INSERT INTO EMPTRAIN_TRANS (EMPTRAIN_TRANSID, EMPNUM, INSTR_EMPNUM, TRAININGDT, HRS, LOCATION, TRAININGCODE, GROUPID) VALUES (2, 2, 1, #2/10/2026#, 8, 'Garage', 'CPR', 7)")
+        Exec("INSERT INTO EMPTRAIN_TRANS (EMPTRAIN_TRANSID, EMPNUM, INSTR_EMPNUM, TRAININGDT, HRS, LOCATION, TRAININGCODE, GROUPID) VALUES (3, 1, 2, #3/10/2026#, 2, 'North depot', 'BTW', 7)")
+        Dim main As frmEmployeeSearch = MainWindow(2)
+        Ui.Member(Of ComboBox)(main, "cmbTrainingSort1").SelectedIndex = 1
+        Ui.Member(Of LookUpEdit)(main, "lueTRAININGCODE").EditValue = "CPR"
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"1", "2"}, Col(main, "lstTraining", 17))
+        Ui.Member(Of LookUpEdit)(main, "lueTRAININGCODE").EditValue = Nothing
+        Ui.Member(Of EmployeeLookupControl)(main, "trainingEmployeeLookupControl").LookupControl.EditValue = "101"
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"1", "3"}, Col(main, "lstTraining", 17))
+        Ui.Member(Of EmployeeLookupControl)(main, "trainingEmployeeLookupControl").LookupControl.EditValue = Nothing
+        Ui.Member(Of TextBox)(main, "txtLocation").Text = "depot"
+        Ui.Member(Of CheckBox)(main, "chkTrainingSearchEntire").Checked = True
+        Ui.Member(Of TextBox)(main, "txtMinHrs").Text = "3"
+        Ui.Member(Of TextBox)(main, "txtMaxHrs").Text = "5"
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"1"}, Col(main, "lstTraining", 17))
+        Ui.Member(Of TextBox)(main, "txtLocation").Text = ""
+        Ui.Member(Of TextBox)(main, "txtMinHrs").Text = ""
+        Ui.Member(Of TextBox)(main, "txtMaxHrs").Text = ""
+        Ui.Member(Of DateEdit)(main, "dteTrainingStart").EditValue = New Date(2026, 2, 1)
+        Ui.Member(Of DateEdit)(main, "dteTrainingEnd").EditValue = New Date(2026, 3, 31)
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"2", "3"}, Col(main, "lstTraining", 17))
+
+        ' The Group: button and the Training Type: label pick a class and a code from their lists.
+        Ui.OnDialog(Of frmTrainingGroupLookup)(Sub(d)
+                                                   SelectRows(d, "lstTraining", 0, "7")
+                                                   Ui.Click(d, "cmdPrint")
+                                               End Sub)
+        Ui.Click(main, "cmdGroup")
+        Ui.OnDialog(Of frmTrainingCodeLookup)(Sub(d)
+                                                  SelectRows(d, "lstCodes", 1, "BTW")
+                                                  Ui.Click(d, "cmdPrint")
+                                              End Sub)
+        Ui.Run(Ui.Member(Of Label)(main, "Label7"), "OnClick", EventArgs.Empty)
+        Ui.Member(Of DateEdit)(main, "dteTrainingStart").EditValue = Nothing
+        Ui.Member(Of DateEdit)(main, "dteTrainingEnd").EditValue = Nothing
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"3"}, Col(main, "lstTraining", 17))
+
+        SelectRows(main, "lstTraining", 17)
+        Ui.Answer(DialogResult.OK)
+        Ui.Click(main, "cmdDeleteTraining")
+        Assert.AreEqual(3, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS"))
+        SelectRows(main, "lstTraining", 17, "3")
+        Ui.Answer(DialogResult.Yes)
+        Ui.Click(main, "cmdDeleteTraining")
+        Assert.AreEqual(0, Ui.Member(Of ListView)(main, "lstTraining").Items.Count)
+        Assert.AreEqual(2, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS"))
+        Assert.AreEqual(0, Ui.Pending)
+    End Sub
+
+    <Test>
+    Public Sub AnEmployeesTrainingIsAddedAppliedToAReminderEditedAndDeletedWithWarnings()
+        Exec("INSERT INTO EMPTRANSACTIONS (ID, EMPNUM, CATEGORY, TYPE, DUEDT, COMPLETED, RQDHR) VALUES (10, 1, 'TRAINING', 'CPR', #6/1/2027#, FALSE, 8)")
+        Exec("INSERT INTO EMPTRAIN_TRANS (EMPTRAIN_TRANSID, EMPNUM, INSTR_EMPNUM, TRAININGDT, HRS, LOCATION, TRAININGCODE, GROUPID) VALUES (20, 1, 2, #1/10/2026#, 2, 'Garage', 'BTW', 7)")
+        Dim details As frmEmployeeDetails = Employee(1, "tabTraining")
+        Ui.OnDialog(Of frmTrainingDetails)(Sub(d)
+                                               Ui.Member(Of LookUpEdit)(d, "lueTRAININGCODE").EditValue = "CPR"
+                                               Ui.Member(Of NumericUpDown)(d, "nudHRS").Value = 8
+                                               ' Without an instructor nothing is saved.
+                                               Ui.Answer(DialogResult.OK)
+                                               Ui.Click(d, "cmdApplyHours")
+                                               Ui.Member(Of LookUpEdit)(d, "lueInstructor").EditValue = "101"
+                                               Ui.Member(Of TextBox)(d, "txtLOCATION").Text = "Depot"
+                                               Ui.OnDialog(Of frmTrainingApply)(Sub(a)
+                                                                                    SelectRows(a, "lstTransactions", 7, "10")
+                                                                                    Ui.Click(a, "cmdApply")
+                                                                                End Sub)
+                                               Ui.Click(d, "cmdApplyHours")
+                                           End Sub)
+        Ui.Click(details, "cmdAddTrain")
+        Assert.That(Ui.Messages(0), Does.Contain("Instructor Cannot Be Blank."))
+        Assert.AreEqual(2, Ui.Member(Of ListView)(details, "lstTraining").Items.Count)
+        ' The reminder got the hours, is complete, and the next CPR reminder is due a year later.
+        Assert.AreEqual(8, Convert.ToDouble(TestDb.Scalar("SELECT ACHIEVEDHR FROM EMPTRANSACTIONS WHERE ID = 10")))
+        Assert.AreEqual(True, TestDb.Scalar("SELECT COMPLETED FROM EMPTRANSACTIONS WHERE ID = 10"))
+        Assert.AreEqual(Date.Today.AddDays(365), TestDb.Scalar("SELECT DUEDT FROM EMPTRANSACTIONS WHERE ID <> 10"))
+
+        ' Applied hours can no longer be changed; the rest of the record can.
+        SelectRows(details, "lstTraining", 3, "Depot")
+        Ui.OnDialog(Of frmTrainingDetails)(Sub(d)
+                                               Assert.IsFalse(Ui.Member(Of NumericUpDown)(d, "nudHRS").Enabled)
+                                               Ui.Member(Of TextBox)(d, "txtLOCATION").Text = "Main depot"
+                                               Ui.Click(d, "cmdOK")
+                                           End Sub)
+        Ui.Click(details, "cmdEditTrain")
+        Assert.AreEqual(New String() {"Garage", "Main depot"}, Sorted(Col(details, "lstTraining", 3)))
+
+        ' Deleting warns about applied hours and about leaving a class.
+        SelectRows(details, "lstTraining", 3, "Garage", "Main depot")
+        Ui.Answer(DialogResult.Yes)
+        Ui.Answer(DialogResult.OK)
+        Ui.Answer(DialogResult.Yes)
+        Ui.Click(details, "cmdDelTrain")
+        Assert.That(Ui.Messages(2), Does.Contain("part of a group"))
+        Assert.That(Ui.Messages(3), Does.Contain("already been applied"))
+        Assert.AreEqual(0, Ui.Member(Of ListView)(details, "lstTraining").Items.Count)
+        Assert.AreEqual(0, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS"))
+        Assert.AreEqual(0, Ui.Pending)
+    End Sub
+
+    <Test>
+    Public Sub ATrainingClassIsCreatedAppliedShrunkAndDeletedOnlyWhenUnused()
+        Exec("INSERT INTO EMPTRANSACTIONS (ID, EMPNUM, CATEGORY, TYPE, DUEDT, COMPLETED, RQDHR) VALUES (10, 1, 'TRAINING', 'CPR', #6/1/2027#, FALSE, 8)")
+        Dim main As frmEmployeeSearch = MainWindow(2)
+        Ui.OnDialog(Of frmTrainingGroupLookup)(
+            Sub(l)
+                Ui.OnDialog(Of frmTrainingGroupDetails)(Sub(d)
+                                                            Ui.Member(Of EmployeeAssignControl)(d, "employeeControl").AddAllButton.PerformClick()
+                                                            Ui.Member(Of LookUpEdit)(d, "lueTRAININGCODE").EditValue = "CPR"
+                                                            Ui.Member(Of LookUpEdit)(d, "lueInstructor").EditValue = "101"
+                                                            Ui.Member(Of TextBox)(d, "txtLOCATION").Text = "Room 5"
+                                                            Ui.Member(Of NumericUpDown)(d, "nudHRS").Value = 8
+                                                            Ui.Click(d, "cmdOK")
+                                                        End Sub)
+                Ui.Click(l, "cmdNew")
+                Assert.AreEqual(New String() {"Room 5"}, Col(l, "lstTraining", 4))
+                Assert.AreEqual(2, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE GROUPID IS NOT NULL"))
+
+                ' Only Anna has an open CPR reminder to take the class hours.
+                Ui.OnDialog(Of frmTrainingGroupDetails)(Sub(d)
+                                                            Ui.OnDialog(Of frmTrainingGroupApply)(Sub(a)
+                                                                                                      SelectRows(a, "lstReminders", 1, "CPR")
+                                                                                                      Ui.Click(a, "cmdApply")
+                                                                                                  End Sub)
+                                                            Ui.Answer(DialogResult.OK)
+                                                            Ui.Click(d, "cmdApplyHours")
+                                                        End Sub)
+                SelectRows(l, "lstTraining", 4, "Room 5")
+                Ui.Click(l, "cmdEdit")
+                Assert.That(Ui.Messages(0), Does.Contain("1 of 2 Employees Had Training Hours Applied."))
+                Assert.AreEqual(8, Convert.ToDouble(TestDb.Scalar("SELECT ACHIEVEDHR FROM EMPTRANSACTIONS WHERE ID = 10")))
+
+                ' Bob leaves the class and his training row goes; the class is still in use.
+                Ui.OnDialog(Of frmTrainingGroupDetails)(Sub(d)
+                                                            Dim members As ListView = Ui.Member(Of EmployeeAssignControl)(d, "employeeControl").SelectedEmployeeList
+                                                            For Each item As ListViewItem In members.Items
+                                                                item.Selected = item.SubItems(3).Text = "2"
+                                                            Next
+                                                            Ui.Member(Of EmployeeAssignControl)(d, "employeeControl").RemoveButton.PerformClick()
+                                                            Ui.Click(d, "cmdOK")
+                                                        End Sub)
+                SelectRows(l, "lstTraining", 4, "Room 5")
+                Ui.Click(l, "cmdEdit")
+                Assert.AreEqual(0, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE EMPNUM = 2"))
+                SelectRows(l, "lstTraining", 4, "Room 5")
+                Ui.Answer(DialogResult.Yes)
+                Ui.Answer(DialogResult.OK)
+                Ui.Click(l, "cmdDelete")
+                Assert.That(Ui.Messages(1), Does.Contain("you must first delete the individual employee training"))
+                Assert.AreEqual(1, Ui.Member(Of ListView)(l, "lstTraining").Items.Count)
+
+                ' With every member removed, Anna keeps her applied training outside the class.
+                Ui.OnDialog(Of frmTrainingGroupDetails)(Sub(d)
+                                                            Ui.Member(Of EmployeeAssignControl)(d, "employeeControl").RemoveAllButton.PerformClick()
+                                                            Ui.Click(d, "cmdOK")
+                                                        End Sub)
+                SelectRows(l, "lstTraining", 4, "Room 5")
+                Ui.Click(l, "cmdEdit")
+                SelectRows(l, "lstTraining", 4, "Room 5")
+                Ui.Answer(DialogResult.Yes)
+                Ui.Click(l, "cmdDelete")
+                Assert.AreEqual(0, Ui.Member(Of ListView)(l, "lstTraining").Items.Count)
+                Ui.Click(l, "cmdExit")
+            End Sub)
+        Ui.Click(main, "cmdGroupTraining")
+        Assert.AreEqual(0, Count("SELECT COUNT(*) FROM TRAININGGROUP"))
+        Assert.AreEqual(1, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE EMPNUM = 1 AND GROUPID IS NULL AND HRSAPPLIEDDT IS NOT NULL"))
+        Assert.AreEqual(0, Ui.Pending)
+    End Sub
 
 End Class

@@ -380,7 +380,7 @@ Partial Friend Class frmEmployeeSearch
 
     End Sub
 
-    Private Sub cmdTrainingCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdTrainingCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
 
         Dim lookup As New frmTrainingCodeLookup("TRAINING")
 
