@@ -285,12 +285,14 @@ Public Class ReminderTrainingTests
 
         ' Applied hours can no longer be changed; the rest of the record can.
         SelectRows(details, "lstTraining", 3, "Depot")
+        Dim hoursOpen As Boolean = True
         Ui.OnDialog(Of frmTrainingDetails)(Sub(d)
-                                               Assert.IsFalse(Ui.Member(Of NumericUpDown)(d, "nudHRS").Enabled)
+                                               hoursOpen = Ui.Member(Of NumericUpDown)(d, "nudHRS").Enabled
                                                Ui.Member(Of TextBox)(d, "txtLOCATION").Text = "Main depot"
                                                Ui.Click(d, "cmdOK")
                                            End Sub)
         Ui.Click(details, "cmdEditTrain")
+        Assert.IsFalse(hoursOpen)
         Assert.AreEqual(New String() {"Garage", "Main depot"}, Sorted(Col(details, "lstTraining", 3)))
 
         ' Deleting warns about applied hours and about leaving a class.
@@ -310,6 +312,8 @@ Public Class ReminderTrainingTests
     Public Sub ATrainingClassIsCreatedAppliedShrunkAndDeletedOnlyWhenUnused()
         Exec("INSERT INTO EMPTRANSACTIONS (ID, EMPNUM, CATEGORY, TYPE, DUEDT, COMPLETED, RQDHR) VALUES (10, 1, 'TRAINING', 'CPR', #6/1/2027#, FALSE, 8)")
         Dim main As frmEmployeeSearch = MainWindow(2)
+        ' What the class list and the database show after each step, checked once the window closed.
+        Dim seen As New List(Of String)
         Ui.OnDialog(Of frmTrainingGroupLookup)(
             Sub(l)
                 Ui.OnDialog(Of frmTrainingGroupDetails)(Sub(d)
@@ -321,8 +325,7 @@ Public Class ReminderTrainingTests
                                                             Ui.Click(d, "cmdOK")
                                                         End Sub)
                 Ui.Click(l, "cmdNew")
-                Assert.AreEqual(New String() {"Room 5"}, Col(l, "lstTraining", 4))
-                Assert.AreEqual(2, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE GROUPID IS NOT NULL"))
+                seen.Add(String.Join(",", Col(l, "lstTraining", 4)) & " " & Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE GROUPID IS NOT NULL"))
 
                 ' Only Anna has an open CPR reminder to take the class hours.
                 Ui.OnDialog(Of frmTrainingGroupDetails)(Sub(d)
@@ -335,27 +338,23 @@ Public Class ReminderTrainingTests
                                                         End Sub)
                 SelectRows(l, "lstTraining", 4, "Room 5")
                 Ui.Click(l, "cmdEdit")
-                Assert.That(Ui.Messages(0), Does.Contain("1 of 2 Employees Had Training Hours Applied."))
-                Assert.AreEqual(8, Convert.ToDouble(TestDb.Scalar("SELECT ACHIEVEDHR FROM EMPTRANSACTIONS WHERE ID = 10")))
 
                 ' Bob leaves the class and his training row goes; the class is still in use.
                 Ui.OnDialog(Of frmTrainingGroupDetails)(Sub(d)
-                                                            Dim members As ListView = Ui.Member(Of EmployeeAssignControl)(d, "employeeControl").SelectedEmployeeList
-                                                            For Each item As ListViewItem In members.Items
+                                                            Dim members As EmployeeAssignControl = Ui.Member(Of EmployeeAssignControl)(d, "employeeControl")
+                                                            For Each item As ListViewItem In members.SelectedEmployees
                                                                 item.Selected = item.SubItems(3).Text = "2"
                                                             Next
-                                                            Ui.Member(Of EmployeeAssignControl)(d, "employeeControl").RemoveButton.PerformClick()
+                                                            members.RemoveButton.PerformClick()
                                                             Ui.Click(d, "cmdOK")
                                                         End Sub)
                 SelectRows(l, "lstTraining", 4, "Room 5")
                 Ui.Click(l, "cmdEdit")
-                Assert.AreEqual(0, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE EMPNUM = 2"))
                 SelectRows(l, "lstTraining", 4, "Room 5")
                 Ui.Answer(DialogResult.Yes)
                 Ui.Answer(DialogResult.OK)
                 Ui.Click(l, "cmdDelete")
-                Assert.That(Ui.Messages(1), Does.Contain("you must first delete the individual employee training"))
-                Assert.AreEqual(1, Ui.Member(Of ListView)(l, "lstTraining").Items.Count)
+                seen.Add(String.Join(",", Col(l, "lstTraining", 4)) & " " & Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE GROUPID IS NOT NULL"))
 
                 ' With every member removed, Anna keeps her applied training outside the class.
                 Ui.OnDialog(Of frmTrainingGroupDetails)(Sub(d)
@@ -367,12 +366,17 @@ Public Class ReminderTrainingTests
                 SelectRows(l, "lstTraining", 4, "Room 5")
                 Ui.Answer(DialogResult.Yes)
                 Ui.Click(l, "cmdDelete")
-                Assert.AreEqual(0, Ui.Member(Of ListView)(l, "lstTraining").Items.Count)
+                seen.Add(String.Join(",", Col(l, "lstTraining", 4)) & " " & Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE GROUPID IS NOT NULL"))
                 Ui.Click(l, "cmdExit")
             End Sub)
         Ui.Click(main, "cmdGroupTraining")
+        Assert.AreEqual(New String() {"Room 5 2", "Room 5 1", " 0"}, seen.ToArray)
+        Assert.AreEqual("1 of 2 Employees Had Training Hours Applied.", Ui.Messages(0))
+        Assert.That(Ui.Messages(2), Does.Contain("you must first delete the individual employee training"))
+        Assert.AreEqual(8, Convert.ToDouble(TestDb.Scalar("SELECT ACHIEVEDHR FROM EMPTRANSACTIONS WHERE ID = 10")))
         Assert.AreEqual(0, Count("SELECT COUNT(*) FROM TRAININGGROUP"))
-        Assert.AreEqual(1, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE EMPNUM = 1 AND GROUPID IS NULL AND HRSAPPLIEDDT IS NOT NULL"))
+        Assert.AreEqual(1, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE EMPNUM = 1 AND HRSAPPLIEDDT IS NOT NULL"))
+        Assert.AreEqual(1, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS"))
         Assert.AreEqual(0, Ui.Pending)
     End Sub
 
