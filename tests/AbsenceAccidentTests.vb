@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Globalization
 Imports DevExpress.XtraEditors
 Imports Gecko.EmployeeManager.UI.EmployeeManager
@@ -187,6 +188,155 @@ Public Class AbsenceAccidentTests
         Assert.That(Ui.Messages(2), Does.Contain("2 records Update."))
         Dim maxima As List(Of String) = TestDb.Column(OleGeneric.GetDataReader("SELECT EMPNUM & ABSENCECD & '=' & MAXHRS FROM EMPABSENCE ORDER BY EMPNUM, ABSENCECD"))
         Assert.AreEqual(New String() {"1SICK=50", "1VAC=90", "2SICK=50", "2VAC=90"}, maxima.ToArray)
+        Assert.AreEqual(0, Ui.Pending)
+    End Sub
+
+    Private Shared Sub AddAccident(ByVal id As Integer, ByVal empnum As Integer, ByVal day As String, ByVal time As String, ByVal type As String, ByVal vehicle As String, ByVal user1 As String, ParamArray factors As String())
+        TestDb.Exec("INSERT INTO ACCIDENTS (INT_ACCIDENTNUM, ACCIDENTNUM, EMPNUM, ACCIDENTDT, ACCIDENT_TIME, ACCIDENT_TYPE, VEHICLE, USER1, ADDR1, CITY) VALUES (" & id & ", 'A" & id & "', " & empnum & ", #" & day & "#, #" & time & "#, '" & type & "', '" & vehicle & "', '" & user1 & "', '" & id & " Main St', 'Springfield')")
+        For Each factor As String In factors
+            TestDb.Exec("INSERT INTO ACCIDENT_CONTRIBUTORS (INT_ACCIDENTNUM, CONTRIBUTOR) VALUES (" & id & ", '" & factor & "')")
+        Next
+    End Sub
+
+    Private Shared Sub AccidentCodes()
+        TestDb.Exec("INSERT INTO ACCIDENT_TYPE (ACCIDENT_TYPE, DESCRIPTION, ACTIVE) VALUES ('REAR', 'Rear end', TRUE)")
+        TestDb.Exec("INSERT INTO ACCIDENT_TYPE (ACCIDENT_TYPE, DESCRIPTION, ACTIVE) VALUES ('SIDE', 'Side swipe', TRUE)")
+        TestDb.Exec("INSERT INTO VEHICLE (VEHICLE, VEHDESC, ACTIVE) VALUES ('BUS7', 'Bus 7', TRUE)")
+        TestDb.Exec("INSERT INTO VEHICLE (VEHICLE, VEHDESC, ACTIVE) VALUES ('BUS9', 'Bus 9', TRUE)")
+        TestDb.Exec("INSERT INTO CONTRIBUTOR (CONTRIBUTOR, DESCRIPTION, ACTIVE) VALUES ('SPEED', 'Speeding', TRUE)")
+        TestDb.Exec("INSERT INTO CONTRIBUTOR (CONTRIBUTOR, DESCRIPTION, ACTIVE) VALUES ('ICE', 'Icy road', TRUE)")
+        TestDb.Exec("UPDATE DISTRICT_EMPMGMT SET ACCUSERCAPT1 = 'Weather'")
+    End Sub
+
+    <Test>
+    Public Sub AccidentsAreFoundByTheirFieldsAndTimesFromTheClockAndDeleted()
+        AccidentCodes()
+        AddAccident(1, 1, "3/2/2026", "7:30:00 AM", "REAR", "BUS7", "Rain", "SPEED")
+        AddAccident(2, 2, "3/9/2026", "9:15:00 AM", "SIDE", "BUS9", "Snow", "ICE", "SPEED")
+        AddAccident(3, 1, "4/1/2026", "2:45:00 PM", "REAR", "BUS9", "Rain")
+        Dim main As frmEmployeeSearch = MainWindow(4)
+        Ui.Member(Of DateEdit)(main, "dteAccidentStart").EditValue = New Date(2026, 3, 1)
+        Ui.Member(Of DateEdit)(main, "dteAccidentEnd").EditValue = New Date(2026, 3, 31)
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"1", "2"}, Col(main, "lstAccidents", 7))
+        Ui.Member(Of DateEdit)(main, "dteAccidentStart").EditValue = Nothing
+        Ui.Member(Of DateEdit)(main, "dteAccidentEnd").EditValue = Nothing
+
+        ' A time the clock cannot read stops the search; the clock's buttons give 8:00 AM to 1:00 PM.
+        Ui.Member(Of TextBox)(main, "txtBeginTime").Text = "8 in the morning"
+        Ui.Answer(DialogResult.OK)
+        Ui.Click(main, "cmdSearch")
+        Assert.That(Ui.Messages(0), Does.Contain("Begin Time In Incorrect Format."))
+        Ui.Member(Of TextBox)(main, "txtBeginTime").Text = ""
+        Ui.OnDialog(Of frmTimeClock)(Sub(c)
+                                         Ui.Click(c, "cmdHour8")
+                                         Ui.Click(c, "cmdOK")
+                                     End Sub)
+        Ui.Click(main, "cmdBeginClock")
+        Ui.OnDialog(Of frmTimeClock)(Sub(c)
+                                         Ui.Click(c, "cmdHour1")
+                                         Ui.Click(c, "cmdPM")
+                                         Ui.Click(c, "cmdOK")
+                                     End Sub)
+        Ui.Click(main, "cmdEndClock")
+        Assert.AreEqual("1:00 PM", Ui.Member(Of TextBox)(main, "txtEndTime").Text)
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"2"}, Col(main, "lstAccidents", 7))
+        Ui.Member(Of TextBox)(main, "txtBeginTime").Text = ""
+        Ui.Member(Of TextBox)(main, "txtEndTime").Text = ""
+
+        Ui.Member(Of LookUpEdit)(main, "lueAccidentType").EditValue = "REAR"
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"1", "3"}, Col(main, "lstAccidents", 7))
+        Ui.Member(Of LookUpEdit)(main, "lueAccidentType").EditValue = Nothing
+        Ui.Member(Of LookUpEdit)(main, "lueAccidentVehicle").EditValue = "BUS9"
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"2", "3"}, Col(main, "lstAccidents", 7))
+        Ui.Member(Of LookUpEdit)(main, "lueAccidentVehicle").EditValue = Nothing
+        Dim factors As ListBox = Ui.Member(Of ListBox)(main, "lstFactors")
+        factors.SelectedIndex = factors.FindStringExact("SPEED")
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"1", "2"}, Col(main, "lstAccidents", 7))
+        factors.ClearSelected()
+        Ui.Member(Of LookUpEdit)(main, "lueAccidentUser1").EditValue = "Rain"
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"1", "3"}, Col(main, "lstAccidents", 7))
+
+        SelectRows(main, "lstAccidents", 7, "3")
+        Ui.Answer(DialogResult.Yes)
+        Ui.Click(main, "cmdDeleteAccident")
+        Assert.AreEqual(New String() {"1"}, Col(main, "lstAccidents", 7))
+        Assert.AreEqual(2, Count("SELECT COUNT(*) FROM ACCIDENTS"))
+        Assert.AreEqual(0, Ui.Pending)
+    End Sub
+
+    ''' <summary>Chooses a file in the open-file dialog, as a user types its name and clicks Open.</summary>
+    Private Shared Sub PickFile(ByVal dialog As Form, ByVal file As String)
+        Dim controls As New List(Of Control) From {dialog}
+        For i As Integer = 0 To Integer.MaxValue
+            If i >= controls.Count Then Exit For
+            controls.AddRange(controls(i).Controls.Cast(Of Control)())
+        Next
+        controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+    End Sub
+
+    <Test>
+    Public Sub AnAccidentIsAddedEditedWithFactorsPhotoAndUserFieldsAndShownOnTheMap()
+        AccidentCodes()
+        Dim photo As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".png")
+        Using picture As New Drawing.Bitmap(4, 4)
+            picture.Save(photo, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim details As frmEmployeeDetails = Employee(1, "tabAccidents")
+        Ui.OnDialog(Of frmAccidentDetails)(Sub(d)
+                                               Ui.Member(Of DateEdit)(d, "dteAccidentDate").EditValue = New Date(2026, 5, 4)
+                                               Ui.Member(Of TextBox)(d, "txtTime").Text = "quarter past"
+                                               ' A time the form cannot read is refused.
+                                               Ui.Answer(DialogResult.OK)
+                                               Ui.Click(d, "cmdOK")
+                                               Ui.Member(Of TextBox)(d, "txtTime").Text = "7:45 AM"
+                                               Ui.Member(Of TextBox)(d, "txtADDR1").Text = "12 Elm St"
+                                               Ui.Member(Of TextBox)(d, "txtCity").Text = "Springfield"
+                                               Ui.Member(Of TextBox)(d, "txtZip").Text = "62701"
+                                               Ui.Member(Of LookUpEdit)(d, "lueAccidentType").EditValue = "REAR"
+                                               Ui.Member(Of TextBox)(d, "txtUSER1").Text = "Fog"
+                                               SelectRows(d, "lstPotentialFactors", 0, "ICE")
+                                               Ui.Click(d, "cmdAdd")
+                                               Ui.Member(Of TabControl)(d, "TabControl1").SelectedTab = Ui.Member(Of TabPage)(d, "TabPage4")
+                                               Ui.OnDialog(Sub(f As Form) PickFile(f, photo))
+                                               Ui.Click(d, "cmdBrowse1")
+                                               Ui.Click(d, "cmdOK")
+                                           End Sub)
+        Ui.Click(details, "cmdAddAccident")
+        Assert.That(Ui.Messages(0), Does.Contain("Time In Incorrect Format."))
+        Assert.AreEqual(New String() {"REAR"}, Col(details, "lstAccidents", 2))
+
+        ' Editing loads what was saved; the map shows the accident's address.
+        Dim loaded As String = ""
+        Dim map As String = ""
+        SelectRows(details, "lstAccidents", 2, "REAR")
+        Ui.OnDialog(Of frmAccidentDetails)(Sub(d)
+                                               loaded = Ui.Member(Of TextBox)(d, "txtUSER1").Text & " " & Ui.Member(Of TextBox)(d, "txtTime").Text & " " &
+                                                        (Ui.Member(Of PictureBox)(d, "imgPHOTO1").Image IsNot Nothing) & " " & String.Join(",", Col(d, "lstApplicableFactors", 0))
+                                               SelectRows(d, "lstPotentialFactors", 0, "SPEED")
+                                               Ui.Click(d, "cmdAdd")
+                                               Ui.Member(Of TextBox)(d, "txtUSER1").Text = "Fog and ice"
+                                               Ui.Member(Of TabControl)(d, "TabControl1").SelectedTab = Ui.Member(Of TabPage)(d, "TabPage4")
+                                               Ui.Click(d, "cmdClear1")
+                                               Ui.Click(d, "cmdShowAcc")
+                                               For Each open As Form In Application.OpenForms
+                                                   If open.Text.Contains("Records Found") Then map = open.Text & " " & String.Join(",", Col(open, "list", 2))
+                                               Next
+                                               Ui.Click(d, "cmdOK")
+                                           End Sub)
+        Ui.Click(details, "cmdEditAccident")
+        Assert.AreEqual("Fog 7:45 AM True ICE", loaded)
+        Assert.AreEqual("1 of 1 Records Found. 12 Elm St, Springfield, 62701", map)
+        Assert.AreEqual("Fog and ice", TestDb.Scalar("SELECT USER1 FROM ACCIDENTS"))
+        Assert.AreEqual(0, Count("SELECT COUNT(*) FROM ACCIDENTS WHERE ATTACH1 IS NOT NULL"))
+        File.Delete(photo)
+        Assert.AreEqual(New String() {"ICE", "SPEED"}, TestDb.Column(OleGeneric.GetDataReader("SELECT CONTRIBUTOR FROM ACCIDENT_CONTRIBUTORS ORDER BY CONTRIBUTOR")).ToArray)
         Assert.AreEqual(0, Ui.Pending)
     End Sub
 
