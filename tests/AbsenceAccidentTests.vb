@@ -12,50 +12,11 @@ Public Class AbsenceAccidentTests
 
     <SetUp>
     Public Sub MakeDatabases()
-        TestDb.Create()
-        Ui.Reset()
-        ' The program reads and writes dates the US way (its search criteria skip "1/1/0001").
-        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        Screens.Fresh()
         TestDb.Exec("INSERT INTO EMPLOYEE (EMPNUM, EMPNUM_DISTRICT, LASTNAME, FIRSTNAME, EMPTYPE, ACTIVE, VEHICLE) VALUES (1, '100', 'Smith', 'Anna', 'DRV', TRUE, 'BUS7')")
         TestDb.Exec("INSERT INTO EMPLOYEE (EMPNUM, EMPNUM_DISTRICT, LASTNAME, FIRSTNAME, EMPTYPE, ACTIVE) VALUES (2, '101', 'Jones', 'Bob', 'DRV', TRUE)")
         TestDb.Exec("INSERT INTO ABSENCE (ABSENCECD, DESCRIPTION, ACTIVE, MAXHRS) VALUES ('VAC', 'Vacation', TRUE, 80)")
     End Sub
-
-    Private Shared Function Count(ByVal sql As String) As Integer
-        Return Convert.ToInt32(TestDb.Scalar(sql))
-    End Function
-
-    ''' <summary>One column of every row of a list view.</summary>
-    Private Shared Function Col(ByVal owner As Form, ByVal list As String, ByVal column As Integer) As String()
-        Dim values As New List(Of String)
-        For Each item As ListViewItem In Ui.Member(Of ListView)(owner, list).Items
-            values.Add(item.SubItems(column).Text)
-        Next
-        Return values.ToArray
-    End Function
-
-    Private Shared Sub SelectRows(ByVal owner As Form, ByVal list As String, ByVal column As Integer, ParamArray values As String())
-        For Each item As ListViewItem In Ui.Member(Of ListView)(owner, list).Items
-            item.Selected = Array.IndexOf(values, item.SubItems(column).Text) >= 0
-        Next
-    End Sub
-
-    Private Shared Function MainWindow(ByVal tab As Integer) As frmEmployeeSearch
-        Dim main As New frmEmployeeSearch("ADMIN", "admin")
-        main.Show()
-        Ui.Member(Of TabControl)(main, "tabMain").SelectedIndex = tab
-        Return main
-    End Function
-
-    ''' <summary>The employee's record as Edit on the main window opens it, with the signed-in user's permissions, on one tab.</summary>
-    Private Shared Function Employee(ByVal empnum As Integer, ByVal tab As String) As frmEmployeeDetails
-        Dim main As New frmEmployeeSearch("ADMIN", "admin")
-        main.Show()
-        Dim details As New frmEmployeeDetails(empnum, Ui.Member(Of ArrayList)(main, "permissions"))
-        details.Show()
-        Ui.Member(Of TabControl)(details, "tabControl").SelectedTab = Ui.Member(Of TabPage)(details, tab)
-        Return details
-    End Function
 
     <Test>
     Public Sub AbsencesAreFoundByCodeDatesWeekdaysAndOveruseAndDeletedWithRecalculation()

@@ -11,10 +11,7 @@ Public Class ReminderTrainingTests
 
     <SetUp>
     Public Sub MakeDatabases()
-        TestDb.Create()
-        Ui.Reset()
-        ' The program reads and writes dates the US way (its search criteria skip "1/1/0001").
-        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        Screens.Fresh()
         Exec("INSERT INTO EMPLOYEE (EMPNUM, EMPNUM_DISTRICT, LASTNAME, FIRSTNAME, EMPTYPE, ACTIVE, BIRTHDAY, CERTDATE, LICEXPDATE) VALUES (1, '100', 'Smith', 'Anna', 'DRV', TRUE, #4/9/1980#, #3/1/2015#, #10/31/2030#)")
         Exec("INSERT INTO EMPLOYEE (EMPNUM, EMPNUM_DISTRICT, LASTNAME, FIRSTNAME, EMPTYPE, ACTIVE, BIRTHDAY, CERTDATE, LICEXPDATE) VALUES (2, '101', 'Jones', 'Bob', 'DRV', TRUE, #12/2/1975#, #6/15/2018#, #5/1/2029#)")
         Exec("INSERT INTO REMINDER (CATEGORY, TYPE, DESCRIPTION, WARNING_PD, ACTIVE, RQDHR, AUTOSCHEDULE, NEXTTRANTYPE, DUE_EVERY, NEXTTRANDTBASEDON) VALUES ('TRAINING', 'CPR', 'CPR class', 10, TRUE, 8, 'C', 'CPR', 365, 'COMPLETEDT')")
@@ -29,42 +26,6 @@ Public Class ReminderTrainingTests
     Private Shared Sub Exec(ByVal sql As String)
         TestDb.Exec(sql)
     End Sub
-
-    Private Shared Function Count(ByVal sql As String) As Integer
-        Return Convert.ToInt32(TestDb.Scalar(sql))
-    End Function
-
-    ''' <summary>One column of every row of a list view.</summary>
-    Private Shared Function Col(ByVal owner As Form, ByVal list As String, ByVal column As Integer) As String()
-        Dim values As New List(Of String)
-        For Each item As ListViewItem In Ui.Member(Of ListView)(owner, list).Items
-            values.Add(item.SubItems(column).Text)
-        Next
-        Return values.ToArray
-    End Function
-
-    Private Shared Sub SelectRows(ByVal owner As Form, ByVal list As String, ByVal column As Integer, ParamArray values As String())
-        For Each item As ListViewItem In Ui.Member(Of ListView)(owner, list).Items
-            item.Selected = Array.IndexOf(values, item.SubItems(column).Text) >= 0
-        Next
-    End Sub
-
-    Private Shared Function MainWindow(ByVal tab As Integer) As frmEmployeeSearch
-        Dim main As New frmEmployeeSearch("ADMIN", "admin")
-        main.Show()
-        Ui.Member(Of TabControl)(main, "tabMain").SelectedIndex = tab
-        Return main
-    End Function
-
-    ''' <summary>The employee's record as Edit on the main window opens it, with the signed-in user's permissions, on one tab.</summary>
-    Private Shared Function Employee(ByVal empnum As Integer, ByVal tab As String) As frmEmployeeDetails
-        Dim main As New frmEmployeeSearch("ADMIN", "admin")
-        main.Show()
-        Dim details As New frmEmployeeDetails(empnum, Ui.Member(Of ArrayList)(main, "permissions"))
-        details.Show()
-        Ui.Member(Of TabControl)(details, "tabControl").SelectedTab = Ui.Member(Of TabPage)(details, tab)
-        Return details
-    End Function
 
     <Test>
     Public Sub RemindersAreFoundByCategoryTypeAndDueStateSortedAndDeleted()
@@ -381,3 +342,52 @@ Public Class ReminderTrainingTests
     End Sub
 
 End Class
+
+''' <summary>What the reminder, training, absence and accident tests do with the program's windows.</summary>
+Friend Module Screens
+
+    Public Function Count(ByVal sql As String) As Integer
+        Return Convert.ToInt32(TestDb.Scalar(sql))
+    End Function
+
+    ''' <summary>One column of every row of a list view.</summary>
+    Public Function Col(ByVal owner As Form, ByVal list As String, ByVal column As Integer) As String()
+        Dim values As New List(Of String)
+        For Each item As ListViewItem In Ui.Member(Of ListView)(owner, list).Items
+            values.Add(item.SubItems(column).Text)
+        Next
+        Return values.ToArray
+    End Function
+
+    Public Sub SelectRows(ByVal owner As Form, ByVal list As String, ByVal column As Integer, ParamArray values As String())
+        For Each item As ListViewItem In Ui.Member(Of ListView)(owner, list).Items
+            item.Selected = Array.IndexOf(values, item.SubItems(column).Text) >= 0
+        Next
+    End Sub
+
+    Public Function MainWindow(ByVal tab As Integer) As frmEmployeeSearch
+        Dim main As New frmEmployeeSearch("ADMIN", "admin")
+        main.Show()
+        Ui.Member(Of TabControl)(main, "tabMain").SelectedIndex = tab
+        Return main
+    End Function
+
+    ''' <summary>The employee's record as Edit on the main window opens it, with the signed-in user's permissions, on one tab.</summary>
+    Public Function Employee(ByVal empnum As Integer, ByVal tab As String) As frmEmployeeDetails
+        Dim main As New frmEmployeeSearch("ADMIN", "admin")
+        main.Show()
+        Dim details As New frmEmployeeDetails(empnum, Ui.Member(Of ArrayList)(main, "permissions"))
+        details.Show()
+        Ui.Member(Of TabControl)(details, "tabControl").SelectedTab = Ui.Member(Of TabPage)(details, tab)
+        Return details
+    End Function
+
+    ''' <summary>A fresh set of demo databases, with the program's US dates.</summary>
+    Public Sub Fresh()
+        TestDb.Create()
+        Ui.Reset()
+        ' The program reads and writes dates the US way (its search criteria skip "1/1/0001").
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+    End Sub
+
+End Module
