@@ -42,13 +42,14 @@ Public Class ReminderTrainingTests
         Ui.Click(main, "cmdSearch")
         Assert.AreEqual(New String() {"3", "2"}, Col(main, "lstTransactions", 10))
         Ui.Member(Of LookUpEdit)(main, "lueCategory").EditValue = Nothing
+        Ui.Member(Of DateEdit)(main, "dteDueStart").EditValue = Date.Today.AddDays(-200)
         Ui.Member(Of RadioButton)(main, "radOverdue").Checked = True
         Ui.Click(main, "cmdSearch")
         Assert.AreEqual(New String() {"3"}, Col(main, "lstTransactions", 10))
         Ui.Member(Of NumericUpDown)(main, "nudDueWithin").Value = 20
         Ui.Click(main, "cmdSearch")
         Assert.AreEqual(New String() {"1"}, Col(main, "lstTransactions", 10))
-        Ui.Member(Of DateEdit)(main, "dteDueStart").EditValue = Date.Today.AddDays(-200)
+        ' Choosing the end of the due range selects the range search.
         Ui.Member(Of DateEdit)(main, "dteDueEnd").EditValue = Date.Today
         Ui.Click(main, "cmdSearch")
         Assert.AreEqual(New String() {"4", "3"}, Col(main, "lstTransactions", 10))

@@ -252,7 +252,7 @@ Partial Friend Class frmEmployeeSearch
         radDueDt.Checked = True
     End Sub
 
-    Private Sub dteDueEnd_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dteDueStart.EditValueChanged
+    Private Sub dteDueEnd_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dteDueEnd.EditValueChanged
         radDueDt.Checked = True
     End Sub
 
