@@ -386,9 +386,10 @@ Friend Module Screens
     ''' <summary>A fresh set of demo databases, with the program's US dates.</summary>
     Public Sub Fresh()
         TestDb.Create()
+        ' These tests arrange their own employees and reminders.
+        TestDb.Exec("DELETE FROM EMPTRANSACTIONS")
+        TestDb.Exec("DELETE FROM EMPLOYEE")
         Ui.Reset()
-        ' The program reads and writes dates the US way (its search criteria skip "1/1/0001").
-        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
     End Sub
 
 End Module
