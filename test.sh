@@ -5,6 +5,7 @@ set -uo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all FONTCONFIG_FILE=$PWD/fonts.conf
 export LANG=en_US.UTF-8  # the program writes and checks US short dates (M/d/yyyy)
+export MONO_GC_PARAMS=nursery-size=64m  # fewer collections, so fonts are seldom finalized while the tests run
 export MONO_REGISTRY_PATH=$(mktemp -d)  # the tests' registry values stay out of the machine's
 dotnet build TOM.sln -nologo -v q -clp:ErrorsOnly || exit 1
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')

@@ -21,6 +21,10 @@ Public Module Ui
         For Each open As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
             open.Dispose()
         Next
+        ' libgdiplus frees fonts unsafely when the finalizer thread releases them while this thread
+        ' makes new ones, so the last test's garbage is finalized here, while this thread waits.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         If watcher Is Nothing Then
             watcher = New Timer With {.Interval = 20}
             watcher.Start()
