@@ -93,8 +93,6 @@ Public Class frmAddrPhone
 
         If msg.Length > 0 Then
             MessageBox.Show(msg.ToString, "Please Correct the Following...", MessageBoxButtons.OK, MessageBoxIcon.Stop)
-            ' None keeps the dialog open; OK is set only on a valid entry.
-            Me.DialogResult = System.Windows.Forms.DialogResult.None
             Return False
         Else
             Me.DialogResult = System.Windows.Forms.DialogResult.OK

@@ -117,8 +117,6 @@ Public Class frmTrainingCodeDetails
 
         If errorMessage.Length > 0 Then
             MessageBox.Show(errorMessage.ToString, "Please Correct the Following...", MessageBoxButtons.OK, MessageBoxIcon.Stop)
-            ' None keeps the dialog open for the correction; OK is set only on a valid entry.
-            Me.DialogResult = DialogResult.None
             Return False
         Else
             Me.DialogResult = DialogResult.OK

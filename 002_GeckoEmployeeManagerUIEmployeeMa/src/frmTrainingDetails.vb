@@ -111,9 +111,6 @@ Public Class frmTrainingDetails
         If ValidateInput() Then
             SaveTraining()
             Me.DialogResult = DialogResult.OK
-        Else
-            ' None keeps the dialog open for the correction; OK is set only on a valid entry.
-            Me.DialogResult = DialogResult.None
         End If
     End Sub
 

@@ -80,9 +80,6 @@ Public Class frmTrainingGroupDetails
         If ValidateInput() Then
             SaveGroup()
             Me.DialogResult = DialogResult.OK
-        Else
-            ' None keeps the dialog open for the correction; OK is set only on a valid entry.
-            Me.DialogResult = DialogResult.None
         End If
     End Sub
 

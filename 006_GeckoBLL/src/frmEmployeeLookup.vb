@@ -98,9 +98,6 @@ Public Class frmEmployeeLookup
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         If TakeSelection() Then
             Me.DialogResult = DialogResult.OK
-        Else
-            ' None keeps the dialog open; OK is set only when an employee is chosen.
-            Me.DialogResult = DialogResult.None
         End If
     End Sub
 

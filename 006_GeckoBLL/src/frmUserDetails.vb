@@ -59,9 +59,6 @@ Public Class frmUserDetails
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         If SaveUser() Then
             Me.DialogResult = DialogResult.OK
-        Else
-            ' None keeps the dialog open; OK is set only on a valid entry.
-            Me.DialogResult = DialogResult.None
         End If
     End Sub
 
