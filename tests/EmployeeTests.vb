@@ -23,10 +23,6 @@ Public Class EmployeeTests
         Return details
     End Function
 
-    Private Shared Function Count(ByVal sql As String) As Integer
-        Return Convert.ToInt32(TestDb.Scalar(sql))
-    End Function
-
     ''' <summary>The first row of a query, its values joined by "|" (dates as yyyy-MM-dd, times as HH:mm).</summary>
     Private Shared Function Row(ByVal sql As String) As String
         Dim reader As IDataReader = OleGeneric.GetDataReader(sql)

@@ -47,10 +47,6 @@ Public Class MenuTests
         Next
     End Sub
 
-    Private Shared Function Count(ByVal sql As String) As Integer
-        Return Convert.ToInt32(TestDb.Scalar(sql))
-    End Function
-
     <Test>
     Public Sub AbsenceCodesAreAddedEditedDeactivatedOnceAndDeletedWhenUnused()
         TestDb.Exec("INSERT INTO PAY_CODE (ACTIVITY_CODE, ACTDESC, ACTIVE) VALUES ('PTO', 'Paid time off', TRUE)")

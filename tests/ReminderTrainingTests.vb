@@ -347,10 +347,6 @@ End Class
 ''' <summary>What the reminder, training, absence and accident tests do with the program's windows.</summary>
 Friend Module Screens
 
-    Public Function Count(ByVal sql As String) As Integer
-        Return Convert.ToInt32(TestDb.Scalar(sql))
-    End Function
-
     ''' <summary>One column of every row of a list view.</summary>
     Public Function Col(ByVal owner As Form, ByVal list As String, ByVal column As Integer) As String()
         Dim values As New List(Of String)
@@ -383,7 +379,7 @@ Friend Module Screens
         Return details
     End Function
 
-    ''' <summary>A fresh set of demo databases, with the program's US dates.</summary>
+    ''' <summary>A fresh set of demo databases, without the seeded employees and reminders.</summary>
     Public Sub Fresh()
         TestDb.Create()
         ' These tests arrange their own employees and reminders.

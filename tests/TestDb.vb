@@ -37,6 +37,11 @@ Public Module TestDb
         Return OleGeneric.ExecuteScalar(sql, database)
     End Function
 
+    ''' <summary>A count that a query gives.</summary>
+    Public Function Count(ByVal sql As String) As Integer
+        Return Convert.ToInt32(Scalar(sql))
+    End Function
+
     ''' <summary>The first column of every row a reader gives, as text.</summary>
     Public Function Column(ByVal reader As IDataReader, Optional ByVal name As String = Nothing) As List(Of String)
         Dim values As New List(Of String)

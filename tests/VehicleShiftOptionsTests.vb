@@ -27,10 +27,6 @@ Public Class VehicleShiftOptionsTests
         Next
     End Sub
 
-    Private Shared Function Count(ByVal sql As String) As Integer
-        Return Convert.ToInt32(TestDb.Scalar(sql))
-    End Function
-
     ''' <summary>Presses the clock's buttons, in order, then OK.</summary>
     Private Shared Sub Clock(ByVal ParamArray buttons As String())
         Ui.OnDialog(Of frmTimeClock)(Sub(c)
