@@ -109,25 +109,11 @@ Public Class frmPurge
     End Function
 
     Private Function PurgeReminders(ByVal empCon As EmpManager, ByVal employeeID As Integer) As Integer
-        Dim count As Integer = 0
-        Dim reader As IDataReader = empCon.SearchTransactions(employeeID, New SearchCriteria, EmpManager.TransSearchType.All, Nothing)
-        While reader.Read
-            empCon.DeleteTransaction(CInt(reader("ID")))
-            count += 1
-        End While
-        reader.Close()
-        Return count
+        Return DeleteEach(empCon.SearchTransactions(employeeID, New SearchCriteria, EmpManager.TransSearchType.All, Nothing), "ID", AddressOf empCon.DeleteTransaction)
     End Function
 
     Private Function PurgeTraining(ByVal empCon As EmpManager, ByVal employeeID As Integer) As Integer
-        Dim count As Integer = 0
-        Dim reader As IDataReader = empCon.GetTraining(employeeID)
-        While reader.Read
-            empCon.DeleteTraining(CInt(reader("EMPTRAIN_TRANSID")))
-            count += 1
-        End While
-        reader.Close()
-        Return count
+        Return DeleteEach(empCon.GetTraining(employeeID), "EMPTRAIN_TRANSID", AddressOf empCon.DeleteTraining)
     End Function
 
     ''' <summary>
@@ -147,10 +133,16 @@ Public Class frmPurge
     End Function
 
     Private Function PurgeAccidents(ByVal empCon As EmpManager, ByVal employeeID As Integer) As Integer
+        Return DeleteEach(empCon.GetAccidents(employeeID), "INT_ACCIDENTNUM", AddressOf empCon.DeleteAccident)
+    End Function
+
+    ''' <summary>
+    ''' Deletes the record of each row a list gives, by its key column, and returns how many.
+    ''' </summary>
+    Private Function DeleteEach(ByVal reader As IDataReader, ByVal keyColumn As String, ByVal delete As Action(Of Integer)) As Integer
         Dim count As Integer = 0
-        Dim reader As IDataReader = empCon.GetAccidents(employeeID)
         While reader.Read
-            empCon.DeleteAccident(CInt(reader("INT_ACCIDENTNUM")))
+            delete(CInt(reader(keyColumn)))
             count += 1
         End While
         reader.Close()
