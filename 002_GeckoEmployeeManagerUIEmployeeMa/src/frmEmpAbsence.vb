@@ -141,7 +141,6 @@ Public Class frmEmpAbsence
             Me.DialogResult = DialogResult.None
             Return False
         Else
-            Me.DialogResult = DialogResult.OK
             Return True
         End If
 
@@ -151,14 +150,14 @@ Public Class frmEmpAbsence
 
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        Me.SaveData()
+        If Me.SaveData() Then Me.DialogResult = DialogResult.OK
     End Sub
 
-    Private Sub SaveData()
+    Private Function SaveData() As Boolean
         ' *************************************************************************
         ' Purpose: Check the Input Then Create or Update Existing Record
         ' *************************************************************************
-        If Not Me.ValidateInput() Then Exit Sub
+        If Not Me.ValidateInput() Then Return False
 
         Dim empManager As New EmpManager
 
@@ -169,15 +168,14 @@ Public Class frmEmpAbsence
         End If
 
         empManager.Close()
-    End Sub
+        Return True
+    End Function
 
     Private Sub cmdNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdNew.Click
         ' *************************************************************************
         ' Purpose: Check the Input Then Create or Update Existing Record, Ready for New
         ' *************************************************************************
         Me.SaveData()
-        ' A successful save sets OK, so this reset keeps the dialog open for another entry.
-        Me.DialogResult = Windows.Forms.DialogResult.None
         ' Clearing the selection fires EditValueChanged, which blanks the hours and description
         ' fields.
         Utilities.SelectItemInLookupEditor(Me.lueABSENCECD, "")

@@ -125,7 +125,7 @@ Partial Class frmEmployeeDetails
   End Sub
 
   Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-    SaveEmployeeData()
+    If SaveEmployeeData() Then Me.DialogResult = Windows.Forms.DialogResult.OK
   End Sub
 
   ''' <summary>
@@ -198,10 +198,7 @@ Partial Class frmEmployeeDetails
       ' Moving further saves the employee first. The index counts only the tabs that remain, so
       ' any tab removed by permissions shifts the later positions down.
       If newRecord And Not saved And tabControl.SelectedIndex > 1 Then
-        If SaveEmployeeData() Then
-          ' Clearing DialogResult after the save keeps this form open when it is shown modally.
-          Me.DialogResult = Windows.Forms.DialogResult.None
-        End If
+        SaveEmployeeData()
       End If
 
       ' disable print button if notes screen

@@ -198,6 +198,9 @@ Partial Friend Class frmEmployeeDetails
 					' Clearing newRecord makes the next save take the update path instead of
 					' creating a second record.
 					newRecord = False
+					recordID = OleGeneric.GetLastPrimaryKey("EMPLOYEE", "EMPNUM")
+					employeeDistrictID = txtSTUID.Text
+					previousPin = txtPIN.Text
 					employeeObject = New EmployeeDetails
 					employeeObject.ID = recordID
 					employeeObject.LastName = txtLastName.Text

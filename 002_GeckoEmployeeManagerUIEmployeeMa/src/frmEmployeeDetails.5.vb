@@ -204,7 +204,6 @@ Partial Friend Class frmEmployeeDetails
             Me.DialogResult = Windows.Forms.DialogResult.None
             Return False
         End If
-        Me.DialogResult = Windows.Forms.DialogResult.OK
         Return True
     End Function
 

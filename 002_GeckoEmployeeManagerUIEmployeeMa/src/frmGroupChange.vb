@@ -48,6 +48,7 @@ Public Class frmGroupChange
                 manager.ChangeRouteGroup(Me.employeeID, Me.txtBeginTimeOld.Text, Me.txtTract.Text, Me.txtBeginTimeNew.Text, Me.txtEndTimeNew.Text, Me.txtDescription.Text)
 
                 manager.Close()
+                Me.DialogResult = Windows.Forms.DialogResult.OK
             End If
 
         End If
@@ -75,7 +76,6 @@ Public Class frmGroupChange
             Me.DialogResult = Windows.Forms.DialogResult.None
             Return False
         Else
-            Me.DialogResult = Windows.Forms.DialogResult.OK
             Return True
         End If
     End Function

@@ -170,6 +170,7 @@ Public Class frmReminderDetails
                 If empManager.HasOpenReminder(employeeObject.ID, reminderControl.CategoryControl.EditValue.ToString(), reminderControl.TypeControl.EditValue.ToString()) And Not previouslyWarned Then
                     Dim result As DialogResult = MessageBox.Show("This employee already has an open reminder for this category and type. Are you sure you want to reopen this reminder?", "Duplicate Reminder Found!", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                     If result = DialogResult.No Then
+                        DialogResult = Windows.Forms.DialogResult.OK
                         Return
                     End If
                 End If
@@ -181,10 +182,8 @@ Public Class frmReminderDetails
                 If nudACHIEVEDHR.Value > 0 And Not previouslyWarned Then
                     MessageBox.Show("This reminder was reopened, please verify the achieved hours and resave.")
                     previouslyWarned = True
-                    ' ValidateInput has just set OK, so this reset keeps the dialog open. The user must check the
-                    ' hours and click OK again. On that second click previouslyWarned skips both this prompt and
-                    ' the duplicate-reminder prompt.
-                    DialogResult = Windows.Forms.DialogResult.None
+                    ' The dialog stays open: the user must check the hours and click OK again. On that
+                    ' second click previouslyWarned skips both this prompt and the duplicate-reminder prompt.
                     Return
                 End If
             End If
@@ -261,6 +260,7 @@ Public Class frmReminderDetails
                 empManager.UpdateTransaction(command)
             End If
             empManager.Close()
+            Me.DialogResult = DialogResult.OK
         End If
     End Sub
 
@@ -342,7 +342,6 @@ Public Class frmReminderDetails
             Me.DialogResult = DialogResult.None
             Return False
         Else
-            Me.DialogResult = DialogResult.OK
             Return True
         End If
 

@@ -127,13 +127,12 @@ Public Class frmTrainingApply
             "the list and click 'Apply Training Hours'."
             Dim result As DialogResult = MessageBox.Show(msg, "Are You Sure?", _
              MessageBoxButtons.OKCancel, MessageBoxIcon.Question)
-            ' The button's DialogResult is Cancel, so the form would close after this handler.
-            ' Resetting it to None keeps the dialog open when the user picks OK. Picking Cancel in
-            ' the message box leaves Cancel and the dialog closes.
+            ' Picking OK keeps the dialog open; picking Cancel in the message box closes it.
             If result = Windows.Forms.DialogResult.OK Then
                 'don't close the form
-                Me.DialogResult = Windows.Forms.DialogResult.None
+                Exit Sub
             End If
         End If
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
 End Class

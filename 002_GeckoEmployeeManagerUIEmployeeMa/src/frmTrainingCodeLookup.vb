@@ -36,7 +36,6 @@ Public Class frmTrainingCodeLookup
         Me.cmdDelete.Visible = False
         Me.lueCATEGORY.Enabled = False
         Me.cmdPrint.Text = "OK"
-        Me.cmdPrint.DialogResult = Windows.Forms.DialogResult.OK
         Me.cmdExit.Text = "Cancel"
         Me.AcceptButton = Me.cmdPrint
     End Sub
@@ -174,7 +173,8 @@ Public Class frmTrainingCodeLookup
             ' OK without a selection keeps the dialog open.
             If Me.lstCodes.SelectedItems.Count <= 0 Then
                 BaseUtilities.DisplayNoSelectionMessage("a Training Code", "OK")
-                Me.DialogResult = Windows.Forms.DialogResult.None
+            Else
+                Me.DialogResult = Windows.Forms.DialogResult.OK
             End If
         Else
             Utilities.SetupReportselector("Training Code Reports", "TRAINING_CODES", Nothing)

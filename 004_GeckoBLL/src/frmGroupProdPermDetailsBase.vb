@@ -82,6 +82,7 @@ Public Class frmGroupProdPermDetailsBase
 
             End If
 
+            Me.DialogResult = DialogResult.OK
         End If
     End Sub
 
@@ -216,7 +217,6 @@ Public Class frmGroupProdPermDetailsBase
         End If
 
         'No Errors
-        Me.DialogResult = DialogResult.OK
         Return True
 
     End Function

@@ -88,8 +88,6 @@ Public Class frmVehicleLookup
             ' Release the DB Connection
             empCon.Close()
         End If
-        ' ValidateDelete sets DialogResult to OK after each passing check, which would close this
-        ' form once the handler returns. Resetting it here keeps the lookup open after a delete.
         DialogResult = DialogResult.None         'make sure we dont' exit at this stage
     End Sub
 
@@ -132,9 +130,6 @@ Public Class frmVehicleLookup
             DialogResult = DialogResult.None         'make sure we dont' exit at this stage
             Return False
         End If
-        ' This alone would close the form if shown modally. cmdDelete_Click overrides it with None
-        ' afterwards.
-        DialogResult = DialogResult.OK
         Return True
     End Function
 
