@@ -125,11 +125,11 @@ Partial Friend Class frmEmployeeSearch
         Me.Cursor = Cursors.WaitCursor
 
 
-        Dim tempName As String = OleGeneric.GetConnectionString(OleGeneric.DatabaseType.Emp_Main).ToLower.Replace("trip.mdb", "temp.mdb")
+        Dim tempName As String = Replace(OleGeneric.GetConnectionString(OleGeneric.DatabaseType.Emp_Main), "trip.mdb", "temp.mdb", Compare:=CompareMethod.Text)
         Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine
         Dim subKey As Microsoft.Win32.RegistryKey = key.OpenSubKey(RegKeys.EMP, False)
         Dim databaseName As String = subKey.GetValue("EmpManager").ToString
-        Dim tempName2 As String = databaseName.ToLower.Replace("trip.mdb", "temp.mdb")
+        Dim tempName2 As String = Replace(databaseName, "trip.mdb", "temp.mdb", Compare:=CompareMethod.Text)
         If (System.IO.File.Exists(tempName2)) Then
             System.IO.File.Delete(tempName2)
         End If
@@ -207,7 +207,7 @@ Partial Friend Class frmEmployeeSearch
 
     Private Sub cmdAccidentsShowMap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAccidentsShowMap.Click
         Dim searchCrit As New Gecko.DAL.SearchCriteria
-        PrepareSearch(searchCrit, Nothing, "Accident")
+        PrepareSearch(searchCrit, Nothing, "Accidents")
         Dim empMgr As New EmpManager
         empMgr.CreateAccidentQuery(searchCrit)
 

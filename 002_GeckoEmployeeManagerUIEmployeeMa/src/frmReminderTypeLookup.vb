@@ -9,7 +9,7 @@ Public Class frmReminderTypeLookup
 
     Private Sub frmReminderLookup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim empCon As New EmpManager
-        Utilities.LoadLookupEditor(Me.lueCATEGORY, BaseUtilities.ListType.ReminderType, empCon)
+        Utilities.LoadLookupEditor(Me.lueCATEGORY, BaseUtilities.ListType.ReminderCategory, empCon)
         empCon.Close()
         LoadReminderList()
     End Sub

@@ -51,7 +51,7 @@ Public Class frmUpdateAbsenceHours
             If rbReset.Checked Then
                 dlgResult = MessageBox.Show("Are you sure you want to set the maximum hours for absence type " & Convert.ToString(lueABSENCECD.EditValue).ToLower() & " to " & nudMax.Value & ", for all the selected employees?", "Are You Sure?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             Else
-                dlgResult = MessageBox.Show("Are you sure you want to add " & nudMax.Value & " to the selected employees' maximum " & Convert.ToString(lueABSENCECD.EditValue).ToLower() & " hours?", "Are You Sure?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                dlgResult = MessageBox.Show("Are you sure you want to add " & NumericUpDown1.Value & " to the selected employees' maximum " & Convert.ToString(lueABSENCECD.EditValue).ToLower() & " hours?", "Are You Sure?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             End If
             If dlgResult = DialogResult.Yes Then
                 'update the employee(s)' absence hours
@@ -76,7 +76,7 @@ Public Class frmUpdateAbsenceHours
                             ' set and add wording in the confirmation prompts.
                             empMan.UpdateMaxHours(id, absenceCode, Convert.ToSingle(nudMax.Value), False)
                         Else
-                            empMan.UpdateMaxHours(id, absenceCode, Convert.ToSingle(nudMax.Value), True)
+                            empMan.UpdateMaxHours(id, absenceCode, Convert.ToSingle(NumericUpDown1.Value), True)
                         End If
                     Else
                         If rbReset.Checked Then
@@ -85,7 +85,7 @@ Public Class frmUpdateAbsenceHours
                             ' In add mode, an employee without this absence type gets a record
                             ' first, so the following UpdateMaxHours has a maximum to raise.
                             empMan.CreateAbsenceFromDBase(id, absenceCode)
-                            empMan.UpdateMaxHours(id, absenceCode, Convert.ToSingle(nudMax.Value), True)
+                            empMan.UpdateMaxHours(id, absenceCode, Convert.ToSingle(NumericUpDown1.Value), True)
                         End If
                     End If
                     ' Lets the progress bar repaint while the loop holds the UI thread.

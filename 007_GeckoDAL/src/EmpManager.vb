@@ -34,9 +34,9 @@ Public Class EmpManager
                     whereClause.Append("ACCIDENTDT <= #" & searchCriteria.GetValueString(i) & "# AND ")
                 Case "AccidentLocation"
                     If ((searchCriteria.Item("AccidentSearchEntire")))
-                        whereClause.Append("ACCIDENTS.ADDR1 LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' OR ACCIDENTS.ADDR2 LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' OR ACCIDENTS.CITY LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' OR ACCIDENTS.STATE LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' AND ")
+                        whereClause.Append("(ACCIDENTS.ADDR1 LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' OR ACCIDENTS.ADDR2 LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' OR ACCIDENTS.CITY LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' OR ACCIDENTS.STATE LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%') AND ")
                     Else
-                        whereClause.Append("ACCIDENTS.ADDR1 LIKE '" & SqlText(searchCriteria.GetValueString(i)) & "%' OR ACCIDENTS.ADDR2 LIKE '" & SqlText(searchCriteria.GetValueString(i)) & "' OR ACCIDENTS.CITY LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' OR ACCIDENTS.STATE LIKE '" & SqlText(searchCriteria.GetValueString(i)) & "%' AND ")
+                        whereClause.Append("(ACCIDENTS.ADDR1 LIKE '" & SqlText(searchCriteria.GetValueString(i)) & "%' OR ACCIDENTS.ADDR2 LIKE '" & SqlText(searchCriteria.GetValueString(i)) & "' OR ACCIDENTS.CITY LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' OR ACCIDENTS.STATE LIKE '" & SqlText(searchCriteria.GetValueString(i)) & "%') AND ")
                     End If
                 Case "AccidentEmployee"
                     whereClause.Append("ACCIDENTS.EMPNUM = " & searchCriteria.GetValueString(i) & " AND ")
@@ -68,11 +68,12 @@ Public Class EmpManager
                     whereClause.Append("ACCIDENTS.PREVENTABLE = " & searchCriteria.GetValueString(i) & " AND ")
                 Case "AccidentFactors"
                     values = DirectCast(searchCriteria.GetByIndex(i), ArrayList)
+                    whereClause.Append("(")
                     For Each additonal In values
                         whereClause.Append("ACCIDENT_CONTRIBUTORS.CONTRIBUTOR = '" & SqlText(additonal) & "' OR ")
                     Next
                     whereClause.Remove(whereClause.Length - 4, 4)
-                    whereClause.Append(" AND ")
+                    whereClause.Append(") AND ")
                 Case "AccidentUser1"
                     whereClause.Append("ACCIDENTS.USER1 = '" & SqlText(searchCriteria.GetValueString(i)) & "' AND ")
                 Case "AccidentUser2"
@@ -151,9 +152,9 @@ Public Class EmpManager
                     whereClause.Append(") AND ")
                 Case "Address"
                     If ((searchCriteria.Item("SearchEntire")))
-                        whereClause.Append("EMPLOYEE.ADDR1 LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' OR EMPLOYEE.ADDR2 LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' AND ")
+                        whereClause.Append("(EMPLOYEE.ADDR1 LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%' OR EMPLOYEE.ADDR2 LIKE '%" & SqlText(searchCriteria.GetValueString(i)) & "%') AND ")
                     Else
-                        whereClause.Append("EMPLOYEE.ADDR1 LIKE '" & SqlText(searchCriteria.GetValueString(i)) & "%' OR EMPLOYEE.ADDR2 LIKE '" & SqlText(searchCriteria.GetValueString(i)) & "%' AND ")
+                        whereClause.Append("(EMPLOYEE.ADDR1 LIKE '" & SqlText(searchCriteria.GetValueString(i)) & "%' OR EMPLOYEE.ADDR2 LIKE '" & SqlText(searchCriteria.GetValueString(i)) & "%') AND ")
                     End If
                 Case "Vehicle"
                     whereClause.Append("EMPLOYEE.VEHICLE = '" & SqlText(searchCriteria.GetValueString(i)) & "' AND ")
@@ -238,18 +239,21 @@ Public Class EmpManager
             key = searchCriteria.GetKeyString(i)
             Select Case key
                 Case "AbsenceCode"
-                    whereClause.Append("EMPABSENCE_TRANS.ABSENCECD = '" & SqlText(searchCriteria.GetValueString(i)) & "' AND ")
+                    If searchCriteria.GetValueString(i) <> "ALL" Then
+                        whereClause.Append("EMPABSENCE_TRANS.ABSENCECD = '" & SqlText(searchCriteria.GetValueString(i)) & "' AND ")
+                    End If
                 Case "AbsenceStart"
                     whereClause.Append("ABSENCEDATE >= #" & searchCriteria.GetValueString(i) & "# AND ")
                 Case "AbsenceEnd"
                     whereClause.Append("ABSENCEDATE <= #" & searchCriteria.GetValueString(i) & "# AND ")
                 Case "DayOfWeek"
                     values = DirectCast(searchCriteria.GetByIndex(i), ArrayList)
+                    whereClause.Append("(")
                     For Each additonal In values
                         whereClause.Append("DATEPART('w', ABSENCEDATE) = " & additonal & " OR ")
                     Next
                     whereClause.Remove(whereClause.Length - 4, 4)
-                    whereClause.Append(" AND ")
+                    whereClause.Append(") AND ")
                 Case "UsdHrsGTMxHrs"
                     whereClause.Append("EMPABSENCE.CONSUMEDHRS > EMPABSENCE.MAXHRS AND ")
             End Select
