@@ -43,6 +43,15 @@ Public Class AbsenceAccidentTests
         days.SetSelected(0, True)
         Ui.Click(main, "cmdSearch")
         Assert.AreEqual(New String() {"1", "4"}, Col(main, "lstAbsences", 9))
+        ' Two weekdays with a code: the code holds for both days; All is every code.
+        days.SetSelected(4, True)
+        Ui.Member(Of LookUpEdit)(main, "lueAbsenceCodes").EditValue = "VAC"
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"4"}, Col(main, "lstAbsences", 9))
+        Ui.Member(Of LookUpEdit)(main, "lueAbsenceCodes").EditValue = "ALL"
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"3", "1", "4"}, Col(main, "lstAbsences", 9))
+        Ui.Member(Of LookUpEdit)(main, "lueAbsenceCodes").EditValue = Nothing
         days.ClearSelected()
         Ui.Member(Of CheckBox)(main, "chkHrsUsedGTMxHrs").Checked = True
         Ui.Click(main, "cmdSearch")
@@ -103,10 +112,12 @@ Public Class AbsenceAccidentTests
         Assert.AreEqual(New String() {"6"}, Col(details, "lstAbsences", 2))
         Assert.AreEqual(New String() {"40", "6", "34"}, Hours(details))
 
+        ' New saves and keeps the dialog open for the next entry.
         Ui.OnDialog(Of frmEmpAbsence)(Sub(d)
                                           Ui.Member(Of TextBox)(d, "txtMax").Text = "48"
-                                          Ui.Click(d, "cmdOK")
+                                          Ui.Click(d, "cmdNew")
                                       End Sub)
+        Ui.OnDialog(Of frmEmpAbsence)(Sub(d) Ui.Click(d, "cmdExit"))
         Ui.Click(details, "cmdEMPABSENCE")
         Assert.AreEqual(New String() {"48", "6", "42"}, Hours(details))
         Assert.AreEqual(6, Convert.ToDouble(TestDb.Scalar("SELECT CONSUMEDHRS FROM EMPABSENCE WHERE EMPNUM = 1 AND ABSENCECD = 'SICK'")))
@@ -139,7 +150,7 @@ Public Class AbsenceAccidentTests
                                                   Ui.Member(Of EmployeeAssignControl)(d, "EmployeeAssignControl").AddAllButton.PerformClick()
                                                   Ui.Member(Of LookUpEdit)(d, "lueABSENCECD").EditValue = "VAC"
                                                   Ui.Member(Of RadioButton)(d, "rbAdd").Checked = True
-                                                  Ui.Member(Of NumericUpDown)(d, "nudMax").Value = 10
+                                                  Ui.Member(Of NumericUpDown)(d, "NumericUpDown1").Value = 5
                                                   Ui.Answer(DialogResult.Yes)
                                                   Ui.Answer(DialogResult.OK)
                                                   Ui.Click(d, "cmdUpdate")
@@ -147,8 +158,9 @@ Public Class AbsenceAccidentTests
         Ui.Click(main, "cmdUpdateAbsenceHours")
         Assert.That(Ui.Messages(0), Does.Contain("Must select a method for maximum hours."))
         Assert.That(Ui.Messages(2), Does.Contain("2 records Update."))
+        Assert.That(Ui.Messages(3), Does.Contain("add 5 to"))
         Dim maxima As List(Of String) = TestDb.Column(OleGeneric.GetDataReader("SELECT EMPNUM & ABSENCECD & '=' & MAXHRS FROM EMPABSENCE ORDER BY EMPNUM, ABSENCECD"))
-        Assert.AreEqual(New String() {"1SICK=50", "1VAC=90", "2SICK=50", "2VAC=90"}, maxima.ToArray)
+        Assert.AreEqual(New String() {"1SICK=50", "1VAC=85", "2SICK=50", "2VAC=85"}, maxima.ToArray)
         Assert.AreEqual(0, Ui.Pending)
     End Sub
 
@@ -218,7 +230,18 @@ Public Class AbsenceAccidentTests
         factors.SelectedIndex = factors.FindStringExact("SPEED")
         Ui.Click(main, "cmdSearch")
         Assert.AreEqual(New String() {"1", "2"}, Col(main, "lstAccidents", 7))
+        ' Two factors or a location with a type: the type holds for each.
+        factors.SetSelected(factors.FindStringExact("ICE"), True)
+        Ui.Member(Of LookUpEdit)(main, "lueAccidentType").EditValue = "REAR"
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"1"}, Col(main, "lstAccidents", 7))
         factors.ClearSelected()
+        Ui.Member(Of TextBox)(main, "txtAccidentLocation").Text = "Springfield"
+        Ui.Member(Of LookUpEdit)(main, "lueAccidentType").EditValue = "SIDE"
+        Ui.Click(main, "cmdSearch")
+        Assert.AreEqual(New String() {"2"}, Col(main, "lstAccidents", 7))
+        Ui.Member(Of TextBox)(main, "txtAccidentLocation").Text = ""
+        Ui.Member(Of LookUpEdit)(main, "lueAccidentType").EditValue = Nothing
         Ui.Member(Of LookUpEdit)(main, "lueAccidentUser1").EditValue = "Rain"
         Ui.Click(main, "cmdSearch")
         Assert.AreEqual(New String() {"1", "3"}, Col(main, "lstAccidents", 7))

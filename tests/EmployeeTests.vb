@@ -69,10 +69,14 @@ Public Class EmployeeTests
         Ui.Click(main, "cmdNew")
         Assert.AreEqual("Baker|3 Pine Rd|3 Pine Rd|7788|XL|2024-08-19", Row("SELECT LASTNAME, ADDR1, MAILADDR1, PIN, USER1, HIREDATE FROM EMPLOYEE WHERE EMPNUM = 104"))
 
-        ' Found by name, edited (the record loads into the form), and saved.
+        ' Found by name and address (either address line, with the name holding for both), edited
+        ' (the record loads into the form), and saved.
+        TestDb.Exec("UPDATE EMPLOYEE SET ADDR2 = '3 Pine Rd' WHERE EMPNUM = 101")
         Ui.Member(Of TextBox)(main, "txtLastName").Text = "Bak"
+        Ui.Member(Of TextBox)(main, "txtAddress").Text = "3 Pine"
         Ui.Click(main, "cmdSearch")
         Assert.AreEqual({"2001"}, list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+        Ui.Member(Of TextBox)(main, "txtAddress").Text = ""
         SelectRow(list, 0)
         Ui.OnDialog(Of frmEmployeeDetails)(Sub(d)
                                                Assert.AreEqual("XL", Ui.Member(Of TextBox)(d, "txtUser1").Text)
@@ -101,6 +105,25 @@ Public Class EmployeeTests
         Assert.AreEqual(0, list.Items.Count)
         Assert.AreEqual(0, Count("SELECT COUNT(*) FROM EMPLOYEE WHERE EMPNUM = 104"))
         Assert.AreEqual(0, Count("SELECT COUNT(*) FROM EMPNOTES WHERE EMPNUM = 104"))
+
+        ' The next new employee gets a new number. Moving to the Notes tab saves it and keeps the
+        ' window open; OK saves the later change under that number and lists the employee.
+        Ui.OnDialog(Of frmEmployeeDetails)(Sub(d)
+                                               Ui.Member(Of TextBox)(d, "txtSTUID").Text = "2002"
+                                               Ui.Member(Of TextBox)(d, "txtFirstName").Text = "Ana"
+                                               Ui.Member(Of TextBox)(d, "txtLastName").Text = "Baker"
+                                               Ui.Member(Of DateEdit)(d, "dteHIREDATE").EditValue = New Date(2024, 8, 19)
+                                               Ui.Member(Of LookUpEdit)(d, "lueEMPTYPE").EditValue = "DRV"
+                                               Ui.Member(Of TabControl)(d, "tabControl").SelectedTab = Ui.Member(Of TabPage)(d, "tabNotes")
+                                           End Sub)
+        Ui.OnDialog(Of frmEmployeeDetails)(Sub(d)
+                                               Ui.Member(Of TextBox)(d, "txtFirstName").Text = "Anna"
+                                               Ui.Click(d, "cmdOK")
+                                           End Sub)
+        Ui.Click(main, "cmdNew")
+        Assert.AreEqual("Anna", TestDb.Scalar("SELECT FIRSTNAME FROM EMPLOYEE WHERE EMPNUM = 105"))
+        Assert.AreEqual(0, Count("SELECT COUNT(*) FROM EMPLOYEE WHERE EMPNUM = 104"))
+        Assert.AreEqual({"2002"}, list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
         Assert.AreEqual(0, Ui.Pending)
         main.Close()
     End Sub
@@ -132,6 +155,7 @@ Public Class EmployeeTests
                                                Ui.Click(r, "cmdOK")
                                            End Sub)
         Ui.Click(details, "cmdOK")
+        Assert.AreEqual("(217)555-0101", TestDb.Scalar("SELECT PHONE FROM EMPLOYEE WHERE EMPNUM = 101"))
         Assert.AreEqual(True, TestDb.Scalar("SELECT COMPLETED FROM EMPTRANSACTIONS WHERE ID = 101"))
         Assert.AreEqual(Date.Today, TestDb.Scalar("SELECT COMPLETEDT FROM EMPTRANSACTIONS WHERE ID = 101"))
         Assert.AreEqual(New Date(2029, 6, 30), TestDb.Scalar("SELECT DUEDT FROM EMPTRANSACTIONS WHERE EMPNUM = 101 AND TYPE = 'LICENSE' AND COMPLETED = FALSE"))
@@ -249,11 +273,16 @@ Public Class EmployeeTests
                 Assert.AreEqual("Mon|07:00|08:15|North run,Tue|07:00|08:15|North run,Wed|07:00|08:15|North run,Thu|07:00|08:15|North run", runs())
                 Assert.AreEqual(4, list.Items.Count)
 
-                ' The runs starting at 7:00 get new times and description together.
+                ' The runs starting at 7:00 get new times and description together; without an old
+                ' time or tract the dialog warns and stays open.
                 Ui.OnDialog(Of frmGroupChange)(Sub(d)
-                                                   Ui.Member(Of TextBox)(d, "txtBeginTimeOld").Text = "7:00 AM"
                                                    Ui.Member(Of TextBox)(d, "txtBeginTimeNew").Text = "6:45 AM"
                                                    Ui.Member(Of TextBox)(d, "txtEndTimeNew").Text = "8:00 AM"
+                                                   Ui.Click(d, "cmdChange")
+                                               End Sub)
+                Ui.Answer(DialogResult.OK)
+                Ui.OnDialog(Of frmGroupChange)(Sub(d)
+                                                   Ui.Member(Of TextBox)(d, "txtBeginTimeOld").Text = "7:00 AM"
                                                    Ui.Member(Of TextBox)(d, "txtDescription").Text = "Early run"
                                                    Ui.Click(d, "cmdChange")
                                                End Sub)

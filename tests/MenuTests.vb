@@ -152,6 +152,10 @@ Public Class MenuTests
                 Ui.Answer(DialogResult.Yes)
                 Ui.Click(l, "cmdDelete")
                 lists.Add(Rows(l, "lstReminders"))
+                ' The Category filter lists the categories and shows only the chosen one's types.
+                Ui.Member(Of LookUpEdit)(l, "lueCATEGORY").EditValue = "LicenseCert"
+                lists.Add(Ui.Member(Of LookUpEdit)(l, "lueCATEGORY").Controls.OfType(Of ComboBox)().First().Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToList())
+                lists.Add(Rows(l, "lstReminders"))
                 Ui.Click(l, "cmdExit")
             End Sub)
         Ui.Run(search, "FileRemindersTypesItem_Click", Nothing, EventArgs.Empty)
@@ -159,9 +163,12 @@ Public Class MenuTests
         Assert.That(lists(0), Has.Some.StartsWith("TRAINING|CPR|21|"))
         Assert.AreEqual(New String() {"CPR card"}, lists(1).ToArray)
         Assert.That(Ui.Messages, Has.Some.Contains("Related Row Exists in Employee Reminders"))
-        Assert.AreEqual(1, lists(2).Count)
-        Assert.That(lists(2)(0), Does.StartWith("LicenseCert|LICENSE|"))
-        Assert.AreEqual(1, Count("SELECT COUNT(*) FROM REMINDER"))
+        Assert.That(lists(2), Has.None.Contains("|CPR|"))
+        Assert.That(lists(2), Has.Some.StartsWith("LicenseCert|LICENSE|"))
+        Assert.AreEqual(0, Count("SELECT COUNT(*) FROM REMINDER WHERE TYPE = 'CPR'"))
+        Assert.That(lists(3), [Is].SupersetOf({"LicenseCert", "TRAINING"}))
+        Assert.AreEqual(1, lists(4).Count)
+        Assert.That(lists(4)(0), Does.StartWith("LicenseCert|LICENSE|"))
         Assert.AreEqual(0, Ui.Pending)
     End Sub
 
@@ -194,9 +201,12 @@ Public Class MenuTests
     Public Sub RepairCompactReportsCompletionAndKeepsTheData()
         AddEmployee(1)
         AddEmployee(2)
+        ' The databases' folder has a capital letter (TestDb); a second run finds no temp.mdb left.
         Ui.Answer(DialogResult.OK)
         Ui.Run(search, "MaintainRepairCompactItem_Click", Nothing, EventArgs.Empty)
-        Assert.AreEqual(New String() {"Repair/Compact Complete."}, Ui.Messages.ToArray)
+        Ui.Answer(DialogResult.OK)
+        Ui.Run(search, "MaintainRepairCompactItem_Click", Nothing, EventArgs.Empty)
+        Assert.AreEqual(New String() {"Repair/Compact Complete.", "Repair/Compact Complete."}, Ui.Messages.ToArray)
         Assert.AreEqual(2, Count("SELECT COUNT(*) FROM EMPLOYEE"))
         Assert.IsFalse(File.Exists(Path.Combine(folder, "temp.mdb")))
     End Sub
@@ -391,6 +401,10 @@ Public Class MenuTests
         Assert.AreEqual(New String() {"Selected Employees|1|Yes"}, MapShown("1 of 1 Records Found.").ToArray)
         Ui.Run(search, "cmdAccidentsShowMap_Click", Nothing, EventArgs.Empty)
         Assert.AreEqual(New String() {"Accidents|7|Yes", "Accidents|8|No", "Accidents|9|No"}, MapShown("1 of 3 Records Found.").OrderBy(Function(r) r).ToArray)
+        ' The Accidents tab's criteria choose the accidents shown.
+        Ui.Member(Of DateEdit)(search, "dteAccidentEnd").EditValue = New Date(2024, 3, 3)
+        Ui.Run(search, "cmdAccidentsShowMap_Click", Nothing, EventArgs.Empty)
+        Assert.AreEqual(New String() {"Accidents|7|Yes"}, MapShown("1 of 1 Records Found.").ToArray)
         Assert.AreEqual(0, Ui.Messages.Count)
     End Sub
 

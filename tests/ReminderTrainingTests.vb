@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Globalization
 Imports DevExpress.XtraEditors
 Imports Gecko.EmployeeManager.UI.EmployeeManager
@@ -36,6 +37,9 @@ Public Class ReminderTrainingTests
         Dim main As frmEmployeeSearch = MainWindow(1)
         ' The window opens on the Warning search, earliest due first.
         Assert.AreEqual(New String() {"3", "1"}, Col(main, "lstTransactions", 10))
+        ' The category list offers the seeded categories.
+        Dim categories As ComboBox = Ui.Member(Of LookUpEdit)(main, "lueCategory").Controls.OfType(Of ComboBox)().First()
+        Assert.That(categories.Items.Cast(Of Object)().Select(Function(i) i.ToString()), [Is].SupersetOf({"LicenseCert", "TRAINING"}))
 
         Ui.Member(Of LookUpEdit)(main, "lueCategory").EditValue = "TRAINING"
         Ui.Member(Of RadioButton)(main, "radPending").Checked = True
@@ -109,6 +113,23 @@ Public Class ReminderTrainingTests
         Assert.AreEqual(2, Ui.Member(Of ListView)(details, "lstTransactions").Items.Count)
         Assert.AreEqual("Done at the depot", TestDb.Scalar("SELECT COMMENT FROM EMPTRANSACTIONS WHERE COMPLETED = TRUE AND AUTOSCHEDNEXTTRAN IS NOT NULL"))
         Assert.AreEqual(New Date(2028, 2, 20), TestDb.Scalar("SELECT DUEDT FROM EMPTRANSACTIONS WHERE COMPLETED = FALSE AND RQDHR = 8"))
+
+        ' Reopening one with achieved hours asks to check them, keeps the dialog open, and saves on
+        ' the next OK.
+        TestDb.Exec("UPDATE EMPTRANSACTIONS SET ACHIEVEDHR = 4 WHERE COMPLETED = TRUE")
+        SelectRows(details, "lstTransactions", 1)
+        Ui.Member(Of ListView)(details, "lstTransactions").Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(5).Text <> "").Selected = True
+        Ui.OnDialog(Of frmReminderDetails)(Sub(d)
+                                               Ui.Member(Of CheckBox)(d, "chkCOMPLETED").Checked = False
+                                               Ui.Member(Of DateEdit)(d, "dteCOMPLETEDT").EditValue = Nothing
+                                               Ui.Click(d, "cmdOK")
+                                           End Sub)
+        Ui.Answer(DialogResult.Yes)
+        Ui.Answer(DialogResult.OK)
+        Ui.OnDialog(Of frmReminderDetails)(Sub(d) Ui.Click(d, "cmdOK"))
+        Ui.Click(details, "cmdEditTransaction")
+        Assert.That(Ui.Messages.Last, Does.Contain("please verify the achieved hours"))
+        Assert.AreEqual(0, Count("SELECT COUNT(*) FROM EMPTRANSACTIONS WHERE COMPLETED = TRUE"))
         Assert.AreEqual(0, Ui.Pending)
     End Sub
 
@@ -196,6 +217,9 @@ Public Class ReminderTrainingTests
                                                    Ui.Click(d, "cmdPrint")
                                                End Sub)
         Ui.Click(main, "cmdGroup")
+        ' OK without a pick says so and keeps the list open.
+        Ui.OnDialog(Of frmTrainingCodeLookup)(Sub(d) Ui.Click(d, "cmdPrint"))
+        Ui.Answer(DialogResult.OK)
         Ui.OnDialog(Of frmTrainingCodeLookup)(Sub(d)
                                                   SelectRows(d, "lstCodes", 1, "BTW")
                                                   Ui.Click(d, "cmdPrint")

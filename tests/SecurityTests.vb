@@ -215,17 +215,23 @@ Public Class SecurityTests
         lookup.Show()
         Assert.AreEqual(0, Rows(lookup).Count)
 
-        ' Adding a product to a new group saves the group at once.
+        ' Adding a product to a new group saves the group at once, and the dialog stays open for
+        ' the next product.
+        Arrange("INSERT INTO TMSCP (PRODUCT, DESCRIPTION) VALUES ('TRP', 'Field Trip')")
+        Arrange("INSERT INTO TMSCPP (PERM, PRODUCT, PERM_DESC) VALUES ('TRP100', 'TRP', 'Trips')")
         Ui.OnDialog(Of frmGroupProdPermDetails)(Sub(g)
                                                     Ui.Member(Of TextBox)(g, "txtGroupID").Text = "DRIVERS"
                                                     Ui.Member(Of TextBox)(g, "txtDesc").Text = "Drivers"
                                                     AddProduct(g, "EMP")
                                                     Assert.IsFalse(Ui.Member(Of TextBox)(g, "txtGroupID").Enabled)
+                                                End Sub)
+        Ui.OnDialog(Of frmGroupProdPermDetails)(Sub(g)
+                                                    AddProduct(g, "TRP")
                                                     Ui.Click(g, "cmdOK")
                                                 End Sub)
         Ui.Click(lookup, "cmdNew")
         Assert.AreEqual(New String() {"DRIVERS|Drivers"}, Rows(lookup).ToArray)
-        Assert.AreEqual(48, Convert.ToInt32(Sec("SELECT COUNT(*) FROM TMSCG_PP WHERE TMGSC1 = 'DRIVERS' AND AUTHORITY = FALSE")))
+        Assert.AreEqual(49, Convert.ToInt32(Sec("SELECT COUNT(*) FROM TMSCG_PP WHERE TMGSC1 = 'DRIVERS' AND AUTHORITY = FALSE")))
         Assert.AreEqual(True, Sec("SELECT ACTIVE FROM TMSCG WHERE TMGSC1 = 'DRIVERS'"))
 
         ' The same id again is refused.
@@ -241,7 +247,7 @@ Public Class SecurityTests
         ' A new id moves the group's permissions with it.
         Select1(lookup, "DRIVERS")
         Ui.OnDialog(Of frmGroupProdPermDetails)(Sub(g)
-                                                    Assert.AreEqual(1, Ui.Member(Of ListBox)(g, "lstSelectedProducts").Items.Count)
+                                                    Assert.AreEqual(2, Ui.Member(Of ListBox)(g, "lstSelectedProducts").Items.Count)
                                                     Ui.Member(Of TextBox)(g, "txtGroupID").Text = "BUS"
                                                     Ui.Member(Of TextBox)(g, "txtDesc").Text = "Bus drivers"
                                                     Ui.Member(Of CheckBox)(g, "chkActive").Checked = False
@@ -249,7 +255,7 @@ Public Class SecurityTests
                                                 End Sub)
         Ui.Click(lookup, "cmdEdit")
         Assert.AreEqual(New String() {"BUS|Bus drivers"}, Rows(lookup).ToArray)
-        Assert.AreEqual(48, Convert.ToInt32(Sec("SELECT COUNT(*) FROM TMSCG_PP WHERE TMGSC1 = 'BUS'")))
+        Assert.AreEqual(49, Convert.ToInt32(Sec("SELECT COUNT(*) FROM TMSCG_PP WHERE TMGSC1 = 'BUS'")))
         Assert.AreEqual(False, Sec("SELECT ACTIVE FROM TMSCG WHERE TMGSC1 = 'BUS'"))
 
         ' A group in use is deleted with its permissions; its users keep theirs.

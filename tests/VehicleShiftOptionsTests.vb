@@ -124,9 +124,22 @@ Public Class VehicleShiftOptionsTests
         Assert.AreEqual(New String() {"14|School bus|"}, Rows(list).ToArray)
         Assert.AreEqual("1", Ui.Member(Of Label)(lookup, "lblTotal").Text)
         Assert.AreEqual(0, Count("SELECT COUNT(*) FROM VEHICLE WHERE VEHICLE = '12'"))
-        Assert.IsTrue(lookup.Visible)
-        Assert.AreEqual(0, Ui.Pending)
         lookup.Close()
+
+        ' Shown modally, as the File menu shows it, the lookup stays open after a delete.
+        Dim left As Integer = -1
+        Ui.OnDialog(Of frmVehicleLookup)(Sub(l)
+                                             Select1(Ui.Member(Of ListView)(l, "lstVehicles"), "14")
+                                             Ui.Click(l, "cmdDelete")
+                                         End Sub)
+        Ui.Answer(DialogResult.Yes)
+        Ui.OnDialog(Of frmVehicleLookup)(Sub(l)
+                                             left = Ui.Member(Of ListView)(l, "lstVehicles").Items.Count
+                                             Ui.Click(l, "cmdExit")
+                                         End Sub)
+        Call New frmVehicleLookup().ShowDialog()
+        Assert.AreEqual(0, left)
+        Assert.AreEqual(0, Ui.Pending)
     End Sub
 
     <Test>
