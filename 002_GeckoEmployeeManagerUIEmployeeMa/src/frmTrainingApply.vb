@@ -16,6 +16,9 @@ Public Class frmTrainingApply
     ByVal warnOnCancel As Boolean)
         MyBase.New()
         InitializeComponent()
+        ' Mono gives a form's CancelButton the DialogResult Cancel, which closes the form before
+        ' cmdCancel_Click can keep it open; the handler sets Cancel itself.
+        cmdCancel.DialogResult = DialogResult.None
         Me.employeeID = employeeID
         Me.warnOnCancel = warnOnCancel
     End Sub
