@@ -342,6 +342,19 @@ Public Class ReminderTrainingTests
                 Ui.Click(l, "cmdDelete")
                 seen.Add(String.Join(",", Col(l, "lstTraining", 4)) & " " & Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE GROUPID IS NOT NULL"))
 
+                ' Bob, added again after the hours were applied, must have them applied too: his first
+                ' Cancel is taken back (the apply dialog stays open), the second leaves him outside the class.
+                Ui.OnDialog(Of frmTrainingGroupDetails)(Sub(d)
+                                                            Ui.Member(Of EmployeeAssignControl)(d, "employeeControl").AddAllButton.PerformClick()
+                                                            Ui.OnDialog(Of frmTrainingApply)(Sub(a) Ui.Click(a, "cmdCancel"))
+                                                            Ui.Answer(DialogResult.OK)
+                                                            Ui.OnDialog(Of frmTrainingApply)(Sub(a) Ui.Click(a, "cmdCancel"))
+                                                            Ui.Answer(DialogResult.Cancel)
+                                                            Ui.Click(d, "cmdOK")
+                                                        End Sub)
+                SelectRows(l, "lstTraining", 4, "Room 5")
+                Ui.Click(l, "cmdEdit")
+
                 ' With every member removed, Anna keeps her applied training outside the class.
                 Ui.OnDialog(Of frmTrainingGroupDetails)(Sub(d)
                                                             Ui.Member(Of EmployeeAssignControl)(d, "employeeControl").RemoveAllButton.PerformClick()
@@ -362,7 +375,8 @@ Public Class ReminderTrainingTests
         Assert.AreEqual(8, Convert.ToDouble(TestDb.Scalar("SELECT ACHIEVEDHR FROM EMPTRANSACTIONS WHERE ID = 10")))
         Assert.AreEqual(0, Count("SELECT COUNT(*) FROM TRAININGGROUP"))
         Assert.AreEqual(1, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS WHERE EMPNUM = 1 AND HRSAPPLIEDDT IS NOT NULL"))
-        Assert.AreEqual(1, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS"))
+        Assert.AreEqual(2, Count("SELECT COUNT(*) FROM EMPTRAIN_TRANS"))
+        Assert.AreEqual(2, Ui.Messages.Where(Function(m) m.Contains("in order for this employee to stay in the group")).Count)
         Assert.AreEqual(0, Ui.Pending)
     End Sub
 
