@@ -163,9 +163,11 @@ Public Class MenuTests
         Assert.That(lists(0), Has.Some.StartsWith("TRAINING|CPR|21|"))
         Assert.AreEqual(New String() {"CPR card"}, lists(1).ToArray)
         Assert.That(Ui.Messages, Has.Some.Contains("Related Row Exists in Employee Reminders"))
+        ' LICENSE is kept, and the seeded SAFETY type is left as it is.
+        Assert.AreEqual(2, lists(2).Count)
         Assert.That(lists(2), Has.None.Contains("|CPR|"))
         Assert.That(lists(2), Has.Some.StartsWith("LicenseCert|LICENSE|"))
-        Assert.AreEqual(0, Count("SELECT COUNT(*) FROM REMINDER WHERE TYPE = 'CPR'"))
+        Assert.AreEqual(2, Count("SELECT COUNT(*) FROM REMINDER"))
         Assert.That(lists(3), [Is].SupersetOf({"LicenseCert", "TRAINING"}))
         Assert.AreEqual(1, lists(4).Count)
         Assert.That(lists(4)(0), Does.StartWith("LicenseCert|LICENSE|"))
