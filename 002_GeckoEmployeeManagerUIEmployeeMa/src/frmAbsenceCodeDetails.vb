@@ -66,6 +66,7 @@ Public Class frmAbsenceCodeDetails
             End If
 
             Dim theManager As New EmpManager
+            Try
             If newRecord Then
                 theManager.CreateAbsenceCode(alParms)
             Else
@@ -74,7 +75,9 @@ Public Class frmAbsenceCodeDetails
                 alParms.Add(OleGeneric.GetParameter("ABSENCECD", absenceCode))
                 theManager.UpdateAbsenceCode(alParms)
             End If
-            theManager.Close()
+            Finally
+                theManager.Close()
+            End Try
 
         End If
     End Sub
