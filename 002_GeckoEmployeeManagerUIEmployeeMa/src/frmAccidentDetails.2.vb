@@ -172,9 +172,10 @@ Partial Public Class frmAccidentDetails
             items = item.SubItems
             tmpString = FixNullString(oData.Item("DESCRIPTION"))
             items.Add(FixNullString(tmpString))
-            If Not lstPotentialFactors.Items.Contains(item) Then
-                lstApplicableFactors.Items.Add(item)
-            End If
+            For i As Integer = lstPotentialFactors.Items.Count - 1 To 0 Step -1
+                If lstPotentialFactors.Items(i).Text = item.Text Then lstPotentialFactors.Items.RemoveAt(i)
+            Next
+            lstApplicableFactors.Items.Add(item)
         End While
         oData.Close()
         oMgr.Close()
