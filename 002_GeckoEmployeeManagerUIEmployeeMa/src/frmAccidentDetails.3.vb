@@ -178,6 +178,14 @@ Partial Public Class frmAccidentDetails
             End If
         End If
 
+        If lueEmployees.EditValue Is Nothing Then
+            If stBuilder.Length <= 0 Then
+                lueEmployees.Focus()
+            End If
+
+            stBuilder.Append("Employee Must Be Selected." & vbCrLf)
+        End If
+
         ' A blank time is allowed; a non-blank one is lowercased before matching.
         If txtTime.Text.Length > 0 Then
             If Not Regex.IsMatch(txtTime.Text.ToLower, BaseUtilities.TimeRegEx) Then
@@ -244,32 +252,44 @@ Partial Public Class frmAccidentDetails
         Dim fileDialog As New OpenFileDialog
         Dim dResult As DialogResult
         Dim link As LinkLabel
+        Dim oldImage As Image = Nothing
 
         dResult = fileDialog.ShowDialog()
 
         If dResult = Windows.Forms.DialogResult.OK Then
+            Dim newImage As Image = LoadImageFile(fileDialog.FileName)
+            If newImage Is Nothing Then
+                Exit Sub
+            End If
             ' imagetext is set to the slot before the chosen one so GetNextImage shows the photo
             ' just loaded. Example: Browse2 sets "1", then GetNextImage shows photo 2 and sets
             ' "2".
             Select Case DirectCast(sender, Button).Name
                 Case "cmdBrowse1"
                     link = llbAttachment1
-                    imgPHOTO1.Image = Image.FromFile(fileDialog.FileName)
+                    oldImage = imgPHOTO1.Image
+                    imgPHOTO1.Image = newImage
                     image1Changed = True
                     imagetext.Text = ""
 
                 Case "cmdBrowse2"
                     link = llbAttachment2
-                    imgPHOTO2.Image = Image.FromFile(fileDialog.FileName)
+                    oldImage = imgPHOTO2.Image
+                    imgPHOTO2.Image = newImage
                     image2Changed = True
                     imagetext.Text = "1"
 
                 Case "cmdBrowse3"
                     link = llbAttachment3
-                    imgPHOTO3.Image = Image.FromFile(fileDialog.FileName)
+                    oldImage = imgPHOTO3.Image
+                    imgPHOTO3.Image = newImage
                     image3Changed = True
                     imagetext.Text = "2"
             End Select
+
+            If oldImage IsNot Nothing Then
+                oldImage.Dispose()
+            End If
 
             GetNextImage()
 
@@ -372,6 +392,15 @@ Partial Public Class frmAccidentDetails
                 imagetext.Text = "1"
         End Select
     End Sub
+
+    Private Function LoadImageFile(ByVal path As String) As Image
+        Try
+            Return Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
+        Catch ex As ArgumentException
+            MessageBox.Show("File Is Not A Valid Image.")
+            Return Nothing
+        End Try
+    End Function
 
     Private Sub cmdNext_Click(ByVal sender As System.Object, _
                               ByVal e As System.EventArgs) Handles cmdNext.Click
