@@ -65,10 +65,13 @@ Public Class frmBackup
 
         Catch ex As IOException
             MessageBox.Show(ex.ToString, "Backup Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Catch ex As UnauthorizedAccessException
+            MessageBox.Show(ex.ToString, "Backup Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Cursor = Cursors.Default
         End Try
 
 
-        Cursor = Cursors.Default
     End Sub
 
     Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
