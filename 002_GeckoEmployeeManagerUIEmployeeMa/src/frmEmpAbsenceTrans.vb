@@ -140,7 +140,7 @@ Public Class frmEmpAbsenceTrans
 
     Private Function ValidateInput() As Boolean
         Dim msg As New StringBuilder
-        If CStr(lueABSENCECD.EditValue) Is "" Or lueABSENCECD.EditValue Is Nothing Then
+        If CStr(lueABSENCECD.EditValue) = "" Or lueABSENCECD.EditValue Is Nothing Then
             ' Only the first blank field gets focus.
             If msg.Length = 0 Then Me.lueABSENCECD.Focus()
             msg.Append("Type Cannot Be Blank." + ControlChars.CrLf)
