@@ -334,8 +334,10 @@ Partial Class frmEmployeeDetails
 
 #End Region
   Private Sub chkActive_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkActive.CheckedChanged
-    ' Runs on every change of chkActive, whether it is checked or cleared.
-    dteINACTDATE.EditValue = DateTime.Now.ToShortDateString
+    ' The inactive date is set to today only when the user clears chkActive.
+    If Not isLoading AndAlso Not chkActive.Checked Then
+      dteINACTDATE.EditValue = DateTime.Now.ToShortDateString
+    End If
   End Sub
 
 #Region " Transaction Functions "
