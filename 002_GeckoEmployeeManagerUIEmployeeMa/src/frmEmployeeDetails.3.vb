@@ -19,6 +19,7 @@ Partial Friend Class frmEmployeeDetails
 
 			If ValidateInput() Then
 				data = New EmpManager()
+				Try
 				Dim parameters As New ArrayList()
 				Dim stream As New MemoryStream()
 
@@ -38,7 +39,7 @@ Partial Friend Class frmEmployeeDetails
 				End If
 
 				'check for a supervisor
-				If Not employeeLookupControl.LookupControl.EditValue Is Nothing And Not employeeLookupControl.LookupControl.EditValue Is "" Then
+				If Not employeeLookupControl.LookupControl.EditValue Is Nothing AndAlso employeeLookupControl.LookupControl.EditValue.ToString <> "" Then
 
 					'We've got a supervisor
 
@@ -257,8 +258,10 @@ Partial Friend Class frmEmployeeDetails
 
 				' The manager is only created on the valid path, so nothing needs closing when
 				' validation fails.
-				data.Close()
 				stream.Close()
+				Finally
+				data.Close()
+				End Try
 
 				Return True
 			Else
