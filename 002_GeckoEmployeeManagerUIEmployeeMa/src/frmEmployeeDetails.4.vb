@@ -119,9 +119,11 @@ Partial Friend Class frmEmployeeDetails
 
                 Dim memArray As Byte() = _dtrEmployee("PHOTO")
 
-                ' memStream is a form-level stream, so the bytes are written at its current
-                ' position.
+                ' memStream is a form-level stream, so it is emptied before the bytes are
+                ' written and rewound before decoding.
+                memStream.SetLength(0)
                 memStream.Write(memArray, 0, memArray.Length)
+                memStream.Position = 0
 
                 imgPHOTO.Image = Image.FromStream(memStream)
 
