@@ -253,6 +253,7 @@ Partial Friend Class frmEmployeeSearch
         splash.Close()
         splash.Dispose()
         m_empCon.Close()
+        v_empCon.Close()
 
     End Sub
 
@@ -347,6 +348,7 @@ Partial Friend Class frmEmployeeSearch
 
         ' ShowDialog blocks until the group dialog closes.
         lookup.ShowDialog()
+        lookup.Dispose()
 
     End Sub
 
