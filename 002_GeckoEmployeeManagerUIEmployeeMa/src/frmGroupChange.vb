@@ -45,9 +45,11 @@ Public Class frmGroupChange
             Else
                 Dim manager As New EmpManager
 
-                manager.ChangeRouteGroup(Me.employeeID, Me.txtBeginTimeOld.Text, Me.txtTract.Text, Me.txtBeginTimeNew.Text, Me.txtEndTimeNew.Text, Me.txtDescription.Text)
-
-                manager.Close()
+                Try
+                    manager.ChangeRouteGroup(Me.employeeID, Me.txtBeginTimeOld.Text, Me.txtTract.Text, Me.txtBeginTimeNew.Text, Me.txtEndTimeNew.Text, Me.txtDescription.Text)
+                Finally
+                    manager.Close()
+                End Try
                 Me.DialogResult = Windows.Forms.DialogResult.OK
             End If
 
