@@ -56,6 +56,9 @@ Public Class frmReminderGroupDetails
             Dim reminderType As String = BaseUtilities.FixNullString(Me.reminderControl.TypeControl.EditValue)
             Dim reminderCategory As String = BaseUtilities.FixNullString(Me.reminderControl.CategoryControl.EditValue)
             Dim mgr As New EmpManager
+            Me.cmdSchedule.Enabled = False
+            Me.employeeControl.Enabled = False
+            Try
             For Each item As ListViewItem In Me.employeeControl.SelectedEmployees
                 If Me.rbDAY.Checked Then
                     ' The fourth column's text of each selected row is passed as the last argument
@@ -76,6 +79,10 @@ Public Class frmReminderGroupDetails
                 System.Windows.Forms.Application.DoEvents()
                 Me.progressBar.PerformStep()
             Next
+            Finally
+                Me.employeeControl.Enabled = True
+                Me.cmdSchedule.Enabled = True
+            End Try
             mgr.Close()
             Me.progressBar.Visible = False
             Windows.Forms.MessageBox.Show(Me.employeeControl.SelectedEmployees.Count & " Transactions Created Successfully.", "Operation Successful", MessageBoxButtons.OK, MessageBoxIcon.Information)
