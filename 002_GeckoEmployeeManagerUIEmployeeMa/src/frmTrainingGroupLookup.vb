@@ -101,6 +101,8 @@ Public Class frmTrainingGroupLookup
             Me.lstTraining.Items.Add(item)
             i += 1
         End While
+        dr.Close()
+        dal.Close()
         ' The total is the number of rows read, so it always matches the list.
         Me.lblTotal.Text = i.ToString
     End Sub
