@@ -134,8 +134,11 @@ Public Class OleGeneric
         command.Connection = dbConnection
 
         dbConnection.Open()
-        command.ExecuteNonQuery()
-        dbConnection.Close()
+        Try
+            command.ExecuteNonQuery()
+        Finally
+            dbConnection.Close()
+        End Try
     End Sub
 #End Region
 
@@ -147,8 +150,11 @@ Public Class OleGeneric
         dbCommand.Connection = dbConnection
 
         dbConnection.Open()
-        dbCommand.ExecuteNonQuery()
-        dbConnection.Close()
+        Try
+            dbCommand.ExecuteNonQuery()
+        Finally
+            dbConnection.Close()
+        End Try
     End Sub
 #End Region
 
@@ -181,9 +187,12 @@ Public Class OleGeneric
         dbConnection.Open()
 
         Dim dbCommand As OleDbCommand = New OleDbCommand(query, dbConnection)
-        Dim returnValue As Object = dbCommand.ExecuteScalar
-
-        dbConnection.Close()
+        Dim returnValue As Object = Nothing
+        Try
+            returnValue = dbCommand.ExecuteScalar
+        Finally
+            dbConnection.Close()
+        End Try
 
         Return returnValue
     End Function
