@@ -335,8 +335,11 @@ Public Class OleGeneric
         Dim connection As OleDbConnection = OleGeneric.GetConnection(database)
         command.Connection = connection
         connection.Open()
-        command.ExecuteNonQuery()
-        connection.Close()
+        Try
+            command.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
     End Sub
 
     ''' -----------------------------------------------------------------------------
@@ -351,8 +354,11 @@ Public Class OleGeneric
         Dim command As New OleDbCommand(query)
         command.Connection = connection
         connection.Open()
-        command.ExecuteNonQuery()
-        connection.Close()
+        Try
+            command.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
     End Sub
 
     ''' -----------------------------------------------------------------------------
@@ -368,8 +374,12 @@ Public Class OleGeneric
         Dim connection As OleDbConnection = OleGeneric.GetConnection(database)
         connection.Open()
         Dim command As New OleDbCommand(query, connection)
-        Dim value As Object = command.ExecuteScalar
-        connection.Close()
+        Dim value As Object
+        Try
+            value = command.ExecuteScalar
+        Finally
+            connection.Close()
+        End Try
         Return value
     End Function
 
@@ -408,36 +418,42 @@ Public Class OleGeneric
     Public Shared Function GetConnectionString(ByRef database As DatabaseType) As String
         Select Case database
             Case DatabaseType.Emp_Main
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Registry.LocalMachine.OpenSubKey(RegKeys.EMP, False).GetValue(RegKeys.EMP_MAIN).ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue(RegKeys.EMP, RegKeys.EMP_MAIN)
             Case DatabaseType.Emp_Security
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Registry.LocalMachine.OpenSubKey(RegKeys.EMP, False).GetValue(RegKeys.EMP_SECURITY).ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue(RegKeys.EMP, RegKeys.EMP_SECURITY)
             Case DatabaseType.Emp_Report, DatabaseType.Emp_Reports
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Registry.LocalMachine.OpenSubKey(RegKeys.EMP, False).GetValue(RegKeys.EMP_REPORTS).ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue(RegKeys.EMP, RegKeys.EMP_REPORTS)
 
             Case DatabaseType.Stu_Routing
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Student Conduct\\", False).GetValue("Route").ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Student Conduct\\", "Route")
 
             Case DatabaseType.Pay_Main
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", False).GetValue("Main").ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", "Main")
             Case DatabaseType.Pay_Log
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", False).GetValue("Log").ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", "Log")
             Case DatabaseType.Pay_Trip
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", False).GetValue("Trip").ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", "Trip")
             Case DatabaseType.Pay_Report
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", False).GetValue("Reports").ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", "Reports")
             Case DatabaseType.Pay_History
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", False).GetValue("History").ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", "History")
             Case DatabaseType.Pay_Security
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", False).GetValue("Security").ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", "Security")
             Case DatabaseType.Pay_Reports
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Registry.LocalMachine.OpenSubKey(RegKeys.PAY, False).GetValue(RegKeys.PAY_REPORTS).ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue(RegKeys.PAY, RegKeys.PAY_REPORTS)
             Case DatabaseType.Pay_Enroll
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Registry.LocalMachine.OpenSubKey(RegKeys.PAY, False).GetValue(RegKeys.PAY_SYSTEM).ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue(RegKeys.PAY, RegKeys.PAY_SYSTEM)
             Case DatabaseType.Pay_System
-                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", False).GetValue("System").ToString
+                Return "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + GetRegistryValue("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Payroll Management\\", "System")
 
         End Select
         Return Nothing
+    End Function
+
+    Private Shared Function GetRegistryValue(ByVal subKeyName As String, ByVal valueName As String) As String
+        Using key As RegistryKey = Registry.LocalMachine.OpenSubKey(subKeyName, False)
+            Return key.GetValue(valueName).ToString
+        End Using
     End Function
 
     ''' -----------------------------------------------------------------------------
@@ -525,6 +541,7 @@ Public Class OleGeneric
             Dim cat As New ADOX.Catalog
             Dim connect As New ADODB.Connection
             connect.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + linkedDatabaseName)
+            Try
             cat.ActiveConnection = connect
 
             For Each tableName As String In tables
@@ -541,7 +558,9 @@ Public Class OleGeneric
                 tbl.Properties.Item("Jet OLEDB:Create Link").Value = True
                 cat.Tables.Append(tbl)
             Next
-            connect.Close()
+            Finally
+                connect.Close()
+            End Try
             cat = Nothing
             connect = Nothing
         Catch ex As Exception
@@ -642,7 +661,8 @@ Public Class OleGeneric
         Dim jet As New JRO.JetEngine
         jet.CompactDatabase(GetConnectionString(database), dbCompactString)
         If File.Exists(tempDB) Then
-            File.Delete(tempDB)
+            File.Delete(dbSource)
+            File.Move(tempDB, dbSource)
         End If
     End Sub
 
