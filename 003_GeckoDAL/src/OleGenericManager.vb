@@ -132,12 +132,14 @@ Public MustInherit Class OleGenericManager
     Public Sub CommitTrans()
         If Me.transaction IsNot Nothing Then
             Me.transaction.Commit()
+            Me.transaction = Nothing
         End If
     End Sub
 
     Public Sub RollBackTrans()
         If Me.transaction IsNot Nothing Then
             Me.transaction.Rollback()
+            Me.transaction = Nothing
         End If
     End Sub
 
