@@ -44,8 +44,13 @@ Public Class OleLogin
             Dim query As String = "SELECT COUNT(*) FROM TMSCU WHERE TMSC1 = '" & Replace(username, "'", "''") & "' AND isNull(TMSC2)"
             count = ExecuteScalar(query)
         Else
-            Dim query As String = "SELECT COUNT(*) FROM TMSCU WHERE TMSC1 = '" & Replace(username, "'", "''") & "' AND TMSC2 = '" & Replace(password, "'", "''") & "'"
-            count = ExecuteScalar(query)
+            Dim query As String = "SELECT TMSC2 FROM TMSCU WHERE TMSC1 = '" & Replace(username, "'", "''") & "' AND TMSC2 = '" & Replace(password, "'", "''") & "'"
+            count = 0
+            Using reader As IDataReader = GetDataReader(query)
+                While reader.Read()
+                    If String.Equals(reader.GetValue(0).ToString(), password, StringComparison.Ordinal) Then count = 1
+                End While
+            End Using
         End If
 
 
