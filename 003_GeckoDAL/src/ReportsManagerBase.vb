@@ -13,7 +13,7 @@ Public MustInherit Class ReportsManagerBase
     ''' </summary>
     ''' <returns>IDataReader</returns>
     Public Function GetReportGroupsList() As IDataReader
-        Return GetDataReader("SELECT GROUP, DESCRIPTION FROM RptGroup WHERE ACTIVE = TRUE")
+        Return GetDataReader("SELECT [GROUP], DESCRIPTION FROM RptGroup WHERE ACTIVE = TRUE")
     End Function
 
     ''' <summary>
@@ -27,10 +27,10 @@ Public MustInherit Class ReportsManagerBase
 
 #Region " CRUD "
     Public Function SearchReportsList(ByVal searchCriteria As SearchCriteria) As IDataReader
-        Dim sql As New Text.StringBuilder("SELECT RptName, RptDesc, RptClass, IIF(Standard, 0, 1), Group, RptProfile.ID " & _
+        Dim sql As New Text.StringBuilder("SELECT RptName, RptDesc, RptClass, IIF(Standard, 0, 1), [Group], RptProfile.ID " & _
                                   "FROM RptProfile INNER JOIN RptEnroll on RptProfile.ID = RptEnroll.ID")
         Dim where As New Text.StringBuilder(" WHERE ")
-        Dim orderBy As New Text.StringBuilder(" ORDER BY Group ASC, RptClass ASC, RptName ASC")
+        Dim orderBy As New Text.StringBuilder(" ORDER BY [Group] ASC, RptClass ASC, RptName ASC")
         Dim i As Integer
 
 
