@@ -130,8 +130,11 @@ Public Class SqlGeneric
         command.Connection = dbConnection
 
         dbConnection.Open()
-        command.ExecuteNonQuery()
-        dbConnection.Close()
+        Try
+            command.ExecuteNonQuery()
+        Finally
+            dbConnection.Close()
+        End Try
     End Sub
 #End Region
 
@@ -143,8 +146,11 @@ Public Class SqlGeneric
         dbCommand.Connection = dbConnection
 
         dbConnection.Open()
-        dbCommand.ExecuteNonQuery()
-        dbConnection.Close()
+        Try
+            dbCommand.ExecuteNonQuery()
+        Finally
+            dbConnection.Close()
+        End Try
     End Sub
 #End Region
 
@@ -176,13 +182,14 @@ Public Class SqlGeneric
     Public Shared Function ExecuteScalar(ByRef query As String, ByRef database As DatabaseType) As Object
         Dim dbConnection As SqlConnection = GetConnection(database)
         dbConnection.Open()
+        Try
+            Dim dbCommand As SqlCommand = New SqlCommand(query, dbConnection)
+            Dim returnValue As Object = dbCommand.ExecuteScalar
 
-        Dim dbCommand As SqlCommand = New SqlCommand(query, dbConnection)
-        Dim returnValue As Object = dbCommand.ExecuteScalar
-
-        dbConnection.Close()
-
-        Return returnValue
+            Return returnValue
+        Finally
+            dbConnection.Close()
+        End Try
     End Function
 #End Region
 
@@ -204,7 +211,7 @@ Public Class SqlGeneric
         Dim query As String = "SELECT COUNT(*) FROM " & tableName
         Dim tableCount As Object = ExecuteScalar(query, dbaseType)
 
-        If Convert.ToInt16(tableCount) = 0 Then
+        If Convert.ToInt32(tableCount) = 0 Then
             Return True
         Else
             Return False
