@@ -48,7 +48,11 @@ Public Class MapPointWrapper
             ' Marked saved, the map closes without a save prompt.
             CType(application.ActiveMap, MapPoint._Map).Saved = True
         Catch ex As Exception
-            MessageBox.Show("MapPoint Installation Not Detected.")
+            If application Is Nothing Then
+                MessageBox.Show("MapPoint Installation Not Detected.")
+            Else
+                MessageBox.Show("Unable to locate addresses: " & ex.Message)
+            End If
 
             Try
                 If Not application Is Nothing Then
