@@ -42,7 +42,7 @@ Public Class frmGroupLookupBase
         Dim tmpStr1, tmpStr2 As String
         ' Check to see if anything is selected
         If lstGroups.SelectedItems.Count <= 0 Then
-            tmpStr1 = "User"
+            tmpStr1 = ColumnHeader1.Text
             tmpStr2 = "Edit"
             BaseUtilities.DisplayNoSelectionMessage(tmpStr1, tmpStr2)
             Exit Sub
@@ -59,7 +59,7 @@ Public Class frmGroupLookupBase
         Dim o As ListViewItem
 
         If lstGroups.SelectedItems.Count <= 0 Then
-            tmpStr1 = "User"
+            tmpStr1 = ColumnHeader1.Text
             tmpStr2 = "Delete"
             BaseUtilities.DisplayNoSelectionMessage(tmpStr1, tmpStr2)
             Exit Sub
