@@ -157,10 +157,10 @@ Public Class ReportTests
             Assert.AreEqual(starts(i), head, types(i))
         Next
         StringAssert.Contains("SOUTH  South garage", File.ReadAllText(Path.Combine(folder, "radText")))
-        ' The form has no check of its own: the export throws, the program's exception handler
-        ' reports it, and no success message is shown for it.
-        Assert.IsInstanceOf(Of ArgumentException)(failure)
+        ' The export without a file name shows its error in a message; no success message is shown for it.
+        Assert.IsNull(failure)
         Assert.AreEqual(6, Ui.Messages.Where(Function(m) m = "File Created Successfully.").Count)
+        Assert.AreEqual(7, Ui.Messages.Count)
 
         ' A report whose layout file is missing is refused with its message, and no preview opens.
         File.Delete(Path.Combine(folder, "EmpReports", "DIVISIONS.rpx"))

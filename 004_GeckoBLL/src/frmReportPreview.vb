@@ -37,7 +37,7 @@ Public Class frmReportPreview
     End Sub
 
     Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
-        Dim dlgSave As New SaveFileDialog()
+        Using dlgSave As New SaveFileDialog()
 
         ' The filter follows the type checked now. The export uses whichever type is checked when
         ' Export is clicked, which may differ.
@@ -60,12 +60,14 @@ Public Class frmReportPreview
         If dr = DialogResult.OK Then
             Me.txtFileName.Text = dlgSave.FileName
         End If
+        End Using
     End Sub
 
     Private Sub cmdExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExport.Click
 
         Dim expt As Object = Nothing
 
+        Try
         If Me.radExcel.Checked Then
             expt = New DataDynamics.ActiveReports.Export.Xls.XlsExport()
             CType(expt, DataDynamics.ActiveReports.Export.Xls.XlsExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
@@ -88,6 +90,9 @@ Public Class frmReportPreview
 
         ' This is reached only if the export call returns without throwing.
         MessageBox.Show("File Created Successfully.", "File Created.", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Export Failed.", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub frmReportPreview_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
