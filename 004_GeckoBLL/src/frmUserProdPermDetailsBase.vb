@@ -72,6 +72,7 @@ Public Class frmUserProdPermDetailsBase
                         Me.dataTable.RejectChanges()
                         Me.DialogResult = DialogResult.Ignore
                         Me.Close()
+                        Exit Sub
                     End If
                 Else
                     'permission exists on the group for this product
