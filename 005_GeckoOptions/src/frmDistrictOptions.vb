@@ -78,6 +78,7 @@ Public Class frmDistrictOptions
                 Dim bytes() As Byte = CType(dataReader.Item("DISTLOGO2"), Byte())
 
                 memStream.Write(bytes, 0, bytes.Length)
+                memStream.Position = 0
 
                 imgDISTLOGO.Image = Image.FromStream(memStream)
 
@@ -151,7 +152,14 @@ Public Class frmDistrictOptions
         If blnRetVal = DialogResult.OK Then
             ' This flag makes OK send the logo bytes.
             imageChanged = True
-            imgDISTLOGO.Image = Image.FromFile(PictureBrowse.FileName)
+            Dim oldImage As Image = imgDISTLOGO.Image
+            Try
+                imgDISTLOGO.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(PictureBrowse.FileName)))
+            Catch ex As ArgumentException
+                MessageBox.Show("File Is Not A Valid Image.")
+                Return
+            End Try
+            If Not oldImage Is Nothing Then oldImage.Dispose()
         End If
 
     End Sub
