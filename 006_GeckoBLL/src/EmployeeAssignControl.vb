@@ -197,6 +197,7 @@ Public Class EmployeeAssignControl
         End If
 
         ' Perform the sort with these new sort options.
+        If lstSelEmps.ListViewItemSorter Is Nothing Then lstSelEmps.ListViewItemSorter = lvwColumnSorterSelected
         lstSelEmps.Sort()
     End Sub
 
@@ -220,6 +221,7 @@ Public Class EmployeeAssignControl
         End If
 
         ' Perform the sort with these new sort options.
+        If lstAvailEmps.ListViewItemSorter Is Nothing Then lstAvailEmps.ListViewItemSorter = lvwColumnSorterAvailable
         lstAvailEmps.Sort()
     End Sub
 
