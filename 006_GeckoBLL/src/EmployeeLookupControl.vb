@@ -132,6 +132,7 @@ Partial Public Class EmployeeLookupControl
             ' EmployeeNumber must match the Code column, because ValueMember is "Code".
             lueEmployee.EditValue = frmLookup.EmployeeNumber
         End If
+        frmLookup.Dispose()
 
     End Sub
 
