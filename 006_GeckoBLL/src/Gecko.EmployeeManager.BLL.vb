@@ -237,6 +237,7 @@ Public Class Utilities
             Next
         End While
 
+        reader.Close()
         em.Close()
         empMgr.Close()
     End Sub
@@ -860,9 +861,14 @@ Public Class Utilities
         Dim empCon, secureCon, repCon As String
         ' "NULL" is the default returned when the value is missing, so a stored value of "NULL" is
         ' treated the same as a missing one.
-        empCon = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Employee Management\\").GetValue("EmpManager", "NULL").ToString
-        repCon = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Employee Management\\").GetValue("Reports", "NULL").ToString
-        secureCon = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Employee Management\\").GetValue("Security", "NULL").ToString
+        Dim regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Employee Management\\", False)
+        If regKey Is Nothing Then
+            Return False
+        End If
+        empCon = regKey.GetValue("EmpManager", "NULL").ToString
+        repCon = regKey.GetValue("Reports", "NULL").ToString
+        secureCon = regKey.GetValue("Security", "NULL").ToString
+        regKey.Close()
 
         'Check for empCon path
         If empCon = "NULL" Then
