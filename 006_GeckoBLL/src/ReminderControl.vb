@@ -28,11 +28,14 @@ Partial Public Class ReminderControl
             Dim m As EmpManager
             Dim hours_req As String
             m = New EmpManager
-            ' Both lookups must hold a value, since ToString on a Nothing EditValue throws.
-            ' Category goes first, then type.
-            hours_req = BaseUtilities.FixNullString(m.GetReminderHours(Me.lueCAT.EditValue.ToString(), Me.lueType.EditValue.ToString()))
-            m.Close()
-            Return hours_req
+            Try
+                ' Both lookups must hold a value, since ToString on a Nothing EditValue throws.
+                ' Category goes first, then type.
+                hours_req = BaseUtilities.FixNullString(m.GetReminderHours(Me.lueCAT.EditValue.ToString(), Me.lueType.EditValue.ToString()))
+                Return hours_req
+            Finally
+                m.Close()
+            End Try
         End Get
     End Property
 
