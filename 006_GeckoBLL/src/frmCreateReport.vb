@@ -26,11 +26,6 @@ Public Class frmCreateReport
         ' first sub-layout as "<guid>sub.rpx".
         Dim TestID As Guid = Guid.NewGuid
         newID = TestID.ToString
-        Dim tmgr As New Gecko.DAL.ReportsManager
-        ' The database copy happens before any layout file is copied, so the new record
-        ' already exists if a later file copy throws.
-        tmgr.CopyReport(recordID, txtName.Text, newID)
-        tmgr.Close()
         ' Stored file names are appended to this folder by plain concatenation, so the
         ' ReportsFolder value must end with a path separator.
         Dim Report As String = Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Employee Management\\").GetValue("ReportsFolder").ToString
@@ -74,6 +69,11 @@ Public Class frmCreateReport
         If File.Exists(Report & reportList(11).ToString) Then
             File.Copy(Report & reportList(11).ToString, Report & newID & "sub11.rpx")
         End If
+        Dim tmgr As New Gecko.DAL.ReportsManager
+        ' The database copy happens after every layout file is copied, so no new record
+        ' is created if a file copy throws.
+        tmgr.CopyReport(recordID, txtName.Text, newID)
+        tmgr.Close()
     End Sub
     ''' <summary>
     ''' The order of these Adds fixes which suffix each layout gets in CreateReport. For
@@ -81,24 +81,28 @@ Public Class frmCreateReport
     ''' Only the first row returned for recordID is read.
     ''' </summary>
     Protected Overrides Function LoadReportList() As IDataReader
-        Dim reader As IDataReader
+        Dim reader As IDataReader = Nothing
         Dim tmgr As New Gecko.DAL.ReportsManager
-        reader = tmgr.GetReportDetails(recordID)
-        reader.Read()
-        txtSourceReport.Text = FixNullString(reader.Item("RptName"))
-        reportList.Add(FixNullString(reader.Item("RptFormat")))
-        reportList.Add(FixNullString(reader.Item("RptSub")))
-        reportList.Add(FixNullString(reader.Item("RptSubSub")))
-        reportList.Add(FixNullString(reader.Item("RptSubSub2")))
-        reportList.Add(FixNullString(reader.Item("RptSub2")))
-        reportList.Add(FixNullString(reader.Item("RptSubSub_2")))
-        reportList.Add(FixNullString(reader.Item("RptSubSub_2_2")))
-        reportList.Add(FixNullString(reader.Item("RptSub4")))
-        reportList.Add(FixNullString(reader.Item("RptSub5")))
-        reportList.Add(FixNullString(reader.Item("RptSub6")))
-        reportList.Add(FixNullString(reader.Item("RptSub7")))
-        reportList.Add(FixNullString(reader.Item("RptSub8")))
-        reader.Close()
+        Try
+            reader = tmgr.GetReportDetails(recordID)
+            reader.Read()
+            txtSourceReport.Text = FixNullString(reader.Item("RptName"))
+            reportList.Add(FixNullString(reader.Item("RptFormat")))
+            reportList.Add(FixNullString(reader.Item("RptSub")))
+            reportList.Add(FixNullString(reader.Item("RptSubSub")))
+            reportList.Add(FixNullString(reader.Item("RptSubSub2")))
+            reportList.Add(FixNullString(reader.Item("RptSub2")))
+            reportList.Add(FixNullString(reader.Item("RptSubSub_2")))
+            reportList.Add(FixNullString(reader.Item("RptSubSub_2_2")))
+            reportList.Add(FixNullString(reader.Item("RptSub4")))
+            reportList.Add(FixNullString(reader.Item("RptSub5")))
+            reportList.Add(FixNullString(reader.Item("RptSub6")))
+            reportList.Add(FixNullString(reader.Item("RptSub7")))
+            reportList.Add(FixNullString(reader.Item("RptSub8")))
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            tmgr.Close()
+        End Try
     End Function
 #End Region
 
