@@ -42,11 +42,14 @@ Public Class frmFormDesigner
 
             newds.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & connectionString & ";Persist Security Info=False"
             ' The layout's own data source is replaced by one pointing at the configured
-            ' database, and the layout's SQL text is carried over. The cast assumes the loaded
-            ' layout uses an OleDB data source.
-            newds.SQL = CType(Designer1.Report.DataSource, DataDynamics.ActiveReports.DataSources.OleDBDataSource).SQL
+            ' database, and the layout's SQL text is carried over. The replacement is only made
+            ' when the loaded layout uses an OleDB data source.
+            Dim oldds As DataDynamics.ActiveReports.DataSources.OleDBDataSource = TryCast(Designer1.Report.DataSource, DataDynamics.ActiveReports.DataSources.OleDBDataSource)
+            If oldds IsNot Nothing Then
+                newds.SQL = oldds.SQL
 
-            Designer1.Report.DataSource = newds
+                Designer1.Report.DataSource = newds
+            End If
 
             Me.isCustom = isCustom
             Me.filePath = rpPath & fileName
