@@ -154,13 +154,16 @@ Public Class frmGenericDetails
 
         Dim genericData As IDataReader
         genericData = DAL.EmpManager.GetGenericDetails(genericValues.tableName, genericValues.keyField, genericID)
-        genericData.Read()
-
-        txtCode.Text = FixNullString(genericData(genericValues.keyField))
-        txtDescription.Text = FixNullString(genericData(genericValues.descField))
-        previouslyActive = FixNullBoolean(genericData("ACTIVE"))
-        chkActive.Checked = previouslyActive
-        genericData.Close()
+        Try
+            If genericData.Read() Then
+                txtCode.Text = FixNullString(genericData(genericValues.keyField))
+                txtDescription.Text = FixNullString(genericData(genericValues.descField))
+                previouslyActive = FixNullBoolean(genericData("ACTIVE"))
+                chkActive.Checked = previouslyActive
+            End If
+        Finally
+            genericData.Close()
+        End Try
 
     End Sub
 
