@@ -73,6 +73,7 @@ Public Class frmGenericLookup
             lstGeneric.Items.Add(item)
             total += 1
         End While
+        dr.Close()
 
         Me.lblTotal.Text = total.ToString
     End Sub
@@ -119,6 +120,9 @@ Public Class frmGenericLookup
     End Sub
 
     Private Sub lstGeneric_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstGeneric.DoubleClick
+        If lstGeneric.SelectedItems.Count <= 0 Then
+            Exit Sub
+        End If
         ShowDetails(False)
     End Sub
 
