@@ -55,17 +55,21 @@ Public Class frmShiftDetails
     Private Sub LoadShiftData()
         Dim emp As EmpManager = New EmpManager()
         Dim rdr As IDataReader = emp.GetShiftDetails(shiftID)
-        rdr.Read()
-        txtCode.Text = BaseUtilities.FixNullString(rdr.Item("SHIFT"))
-        txtDescription.Text = BaseUtilities.FixNullString(rdr.Item("DESCRIPTION"))
-        txtBeginTime.Text = BaseUtilities.FixNullDate(rdr.Item("BEGIN_TIME")).ToShortTimeString()
-        txtEndTime.Text = BaseUtilities.FixNullDate(rdr.Item("END_TIME")).ToShortTimeString()
+        Try
+            If rdr.Read() Then
+                txtCode.Text = BaseUtilities.FixNullString(rdr.Item("SHIFT"))
+                txtDescription.Text = BaseUtilities.FixNullString(rdr.Item("DESCRIPTION"))
+                txtBeginTime.Text = BaseUtilities.FixNullDate(rdr.Item("BEGIN_TIME")).ToShortTimeString()
+                txtEndTime.Text = BaseUtilities.FixNullDate(rdr.Item("END_TIME")).ToShortTimeString()
 
-        chkActive.Checked = BaseUtilities.FixNullBoolean(rdr.Item("ACTIVE"))
-        ' Recorded so that saving can tell a switch from active to inactive.
-        previouslyActive = chkActive.Checked
-        rdr.Close()
-        emp.Close()
+                chkActive.Checked = BaseUtilities.FixNullBoolean(rdr.Item("ACTIVE"))
+                ' Recorded so that saving can tell a switch from active to inactive.
+                previouslyActive = chkActive.Checked
+            End If
+        Finally
+            rdr.Close()
+            emp.Close()
+        End Try
     End Sub
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
@@ -89,15 +93,18 @@ Public Class frmShiftDetails
             End If
 
             Dim emp As EmpManager = New EmpManager()
-            If (createNew) Then
-                emp.CreateShift(params)
-            Else
-                ' This second SHIFT parameter carries the loaded code. txtCode is disabled when
-                ' editing, so it matches the first.
-                params.Add(OleGeneric.GetParameter("SHIFT", shiftID))
-                emp.UpdateShift(params)
-            End If
-            emp.Close()
+            Try
+                If (createNew) Then
+                    emp.CreateShift(params)
+                Else
+                    ' This second SHIFT parameter carries the loaded code. txtCode is disabled when
+                    ' editing, so it matches the first.
+                    params.Add(OleGeneric.GetParameter("SHIFT", shiftID))
+                    emp.UpdateShift(params)
+                End If
+            Finally
+                emp.Close()
+            End Try
         End If
     End Sub
 
