@@ -58,6 +58,7 @@ Public Class frmShiftLookup
             dlgShiftDetail = New frmShiftDetails(lstShifts.SelectedItems.Item(0).SubItems(0).Text)
         End If
         returnValue = dlgShiftDetail.ShowDialog
+        dlgShiftDetail.Dispose()
 
         ' The list is reloaded only on OK; a cancelled dialog leaves it as it was.
         If returnValue = DialogResult.OK Then
@@ -170,6 +171,9 @@ Public Class frmShiftLookup
     End Sub
 
     Private Sub lstShift_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstShifts.DoubleClick
+        If lstShifts.SelectedItems.Count <= 0 Then
+            Exit Sub
+        End If
         ShowShiftDetails(False)
     End Sub
 
