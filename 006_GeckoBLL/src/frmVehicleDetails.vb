@@ -53,8 +53,10 @@ Public Class frmVehicleDetails
         Dim dbManager As New EmpManager
 
         'Call the stored procedure, passing vehicleNbr as the primary key value
-        Dim dbRead As IDataReader = dbManager.GetVehicleDetails(vehicleID)
-        dbRead.Read()
+        Dim dbRead As IDataReader = Nothing
+        Try
+        dbRead = dbManager.GetVehicleDetails(vehicleID)
+        If dbRead.Read() Then
 
         'Set control data
         BaseUtilities.SelectItemInLookupEditor(Me.lueVehicleType, BaseUtilities.FixNullString(dbRead("VEHTYPE")))
@@ -79,10 +81,13 @@ Public Class frmVehicleDetails
         ' records, where it is never compared.
         Me.previouslyActive = BaseUtilities.FixNullBoolean(dbRead("ACTIVE"))
         Me.chkACTIVE.Checked = Me.previouslyActive
+        End If
 
+        Finally
         'Clean up
-        dbRead.Close()
+        If Not dbRead Is Nothing Then dbRead.Close()
         If Not dbManager Is Nothing Then dbManager.Close()
+        End Try
 
     End Sub
 
