@@ -149,6 +149,7 @@ Public Class frmVehicleLookup
         End If
         ' Show the Dialog
         Dim result As DialogResult = form.ShowDialog
+        form.Dispose()
 
         ' Update the Vehicle ListView if Anything has Changed
         If result = DialogResult.OK Then
@@ -161,6 +162,9 @@ Public Class frmVehicleLookup
 #Region "List View Events"
 
     Private Sub lstVehicles_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstVehicles.DoubleClick
+        If lstVehicles.SelectedItems.Count <= 0 Then
+            Exit Sub
+        End If
         ShowVehicleDetails(False)
     End Sub
 
