@@ -234,10 +234,10 @@ Public Class Checkin
 
         mrcdShift = GetDataReader(mstrSQL)
 
-        mrcdShift.Read()
-
-        beginTime = CDate(mrcdShift("BEGIN_TIME")).ToShortTimeString()
-        endTime = CDate(mrcdShift("END_TIME")).ToShortTimeString()
+        If mrcdShift.Read() Then
+            beginTime = CDate(mrcdShift("BEGIN_TIME")).ToShortTimeString()
+            endTime = CDate(mrcdShift("END_TIME")).ToShortTimeString()
+        End If
 
         mrcdShift.Close()
 
@@ -269,9 +269,9 @@ Public Class Checkin
         Dim mstrCurrentDate As String
 
         mintDayOfWeek = DateTime.Now.DayOfWeek.ToString().Substring(0, 3)
-        mstrCurrentDate = DateTime.Now.ToShortDateString()
+        mstrCurrentDate = DateTime.Now.ToString("MM/dd/yyyy", CultureInfo.InvariantCulture)
 
-        Dim strSQL As String = "INSERT INTO CHECKIN_CURRENTSHIFT (EMPNUM, SHIFT, TRANDATE, DESCRIPTION, TIME_SCHEDULED, EMP_MESSAGE, DISTRICT_MESSAGE) SELECT EMPLOYEE.EMPNUM, '" & EscapeSqlText(shiftCode) & "', #" & CStr(DateTime.Now) & "#, ROUTEDESC, TIMEVALUE(DATEADD(""n"", -DISTRICT_EMPMGMT.PREP_TIME, EMPROUTE.STARTTIME)), IIF((EMPLOYEE.MESSAGE_BEGIN_DATE <= #" & mstrCurrentDate & "# OR isNULL(EMPLOYEE.MESSAGE_BEGIN_DATE)) AND (EMPLOYEE.MESSAGE_END_DATE >= #" & mstrCurrentDate & "# OR isNULL(EMPLOYEE.MESSAGE_END_DATE)), EMPLOYEE.CHECK_IN_MESSAGE, ''), IIF((DISTRICT_EMPMGMT.MESSAGE_BEGIN_DATE <= #" & mstrCurrentDate & "# OR isNULL(DISTRICT_EMPMGMT.MESSAGE_BEGIN_DATE)) AND (DISTRICT_EMPMGMT.MESSAGE_END_DATE >= #" & mstrCurrentDate & "# OR isNULL(DISTRICT_EMPMGMT.MESSAGE_END_DATE)), DISTRICT_EMPMGMT.CHECKIN_MESSAGE, '') FROM EMPROUTE, EMPLOYEE, DISTRICT_EMPMGMT WHERE EMPLOYEE.ACTIVE = TRUE AND EMPLOYEE.EMPNUM = EMPROUTE.EMPNUM AND TIMEVALUE(EMPROUTE.STARTTIME) >= #" & SqlDateText(shiftStartTime) & "# AND TIMEVALUE(EMPROUTE.STARTTIME) <= #" & SqlDateText(shiftEndTime) & "# AND ROUTEDAY = '" & mintDayOfWeek & "'"
+        Dim strSQL As String = "INSERT INTO CHECKIN_CURRENTSHIFT (EMPNUM, SHIFT, TRANDATE, DESCRIPTION, TIME_SCHEDULED, EMP_MESSAGE, DISTRICT_MESSAGE) SELECT EMPLOYEE.EMPNUM, '" & EscapeSqlText(shiftCode) & "', #" & DateTime.Now.ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture) & "#, ROUTEDESC, TIMEVALUE(DATEADD(""n"", -DISTRICT_EMPMGMT.PREP_TIME, EMPROUTE.STARTTIME)), IIF((EMPLOYEE.MESSAGE_BEGIN_DATE <= #" & mstrCurrentDate & "# OR isNULL(EMPLOYEE.MESSAGE_BEGIN_DATE)) AND (EMPLOYEE.MESSAGE_END_DATE >= #" & mstrCurrentDate & "# OR isNULL(EMPLOYEE.MESSAGE_END_DATE)), EMPLOYEE.CHECK_IN_MESSAGE, ''), IIF((DISTRICT_EMPMGMT.MESSAGE_BEGIN_DATE <= #" & mstrCurrentDate & "# OR isNULL(DISTRICT_EMPMGMT.MESSAGE_BEGIN_DATE)) AND (DISTRICT_EMPMGMT.MESSAGE_END_DATE >= #" & mstrCurrentDate & "# OR isNULL(DISTRICT_EMPMGMT.MESSAGE_END_DATE)), DISTRICT_EMPMGMT.CHECKIN_MESSAGE, '') FROM EMPROUTE, EMPLOYEE, DISTRICT_EMPMGMT WHERE EMPLOYEE.ACTIVE = TRUE AND EMPLOYEE.EMPNUM = EMPROUTE.EMPNUM AND TIMEVALUE(EMPROUTE.STARTTIME) >= #" & SqlDateText(shiftStartTime) & "# AND TIMEVALUE(EMPROUTE.STARTTIME) <= #" & SqlDateText(shiftEndTime) & "# AND ROUTEDAY = '" & mintDayOfWeek & "'"
 
         ExecuteNonQuery(strSQL)
     End Sub
