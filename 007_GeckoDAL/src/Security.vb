@@ -352,7 +352,7 @@ Public Class Security
         ' member per permission.
         query = "INSERT INTO TMSCU_PP (TMSC1, PERM, PRODUCT, AUTHORITY) " & _
                 "SELECT TMSC1, PERM, PRODUCT, AUTHORITY FROM TMSCG_PP " & _
-                "LEFT JOIN TMSCU ON TMSCU.TMSC4 = TMSCG_PP.TMGSC1 " & _
+                "INNER JOIN TMSCU ON TMSCU.TMSC4 = TMSCG_PP.TMGSC1 " & _
                 "WHERE TMGSC1 = '" & EscapeSql(groupID) & "' AND PRODUCT = '" & EscapeSql(productID) & "'"
         connection = OleGeneric.DatabaseType.Emp_Security
 
