@@ -249,6 +249,7 @@ Partial Public Class frmAccidentDetails
                 Dim imageData() As Byte = CType(oData.Item("ATTACH1"), Byte())
                 Dim ms As New System.IO.MemoryStream()
                 ms.Write(imageData, 0, imageData.Length)
+                ms.Position = 0
                 ' The stream is not closed here; GDI+ needs an image's source stream to stay
                 ' open for the image's lifetime.
                 Me.imgPHOTO1.Image = Image.FromStream(ms)
@@ -267,6 +268,7 @@ Partial Public Class frmAccidentDetails
                 Dim imageData() As Byte = CType(oData.Item("ATTACH2"), Byte())
                 Dim ms As New System.IO.MemoryStream()
                 ms.Write(imageData, 0, imageData.Length)
+                ms.Position = 0
                 Me.imgPHOTO2.Image = Image.FromStream(ms)
                 ms.Flush()
                 Array.Clear(imageData, 0, imageData.Length)
@@ -282,6 +284,7 @@ Partial Public Class frmAccidentDetails
                 Dim imageData() As Byte = CType(oData.Item("ATTACH3"), Byte())
                 Dim ms As New System.IO.MemoryStream()
                 ms.Write(imageData, 0, imageData.Length)
+                ms.Position = 0
                 Me.imgPHOTO3.Image = Image.FromStream(ms)
                 ms.Flush()
                 Array.Clear(imageData, 0, imageData.Length)
