@@ -162,7 +162,7 @@ Public Class frmGroupProdPermDetailsBase
     Private Sub cmdRemove_Click(ByVal sender As System.Object, _
                                 ByVal e As System.EventArgs) Handles cmdRemove.Click
         If lstSelectedProducts.SelectedIndex = -1 Then
-            BaseUtilities.DisplayNoSelectionMessage("User Product", "To Remove")
+            BaseUtilities.DisplayNoSelectionMessage("Group Product", "To Remove")
         Else
             Dim selectedProduct As CodedItem
             'set local variables
