@@ -136,7 +136,8 @@ Partial Friend Class frmEmployeeSearch
         Dim comp As JRO.JetEngine = New JRO.JetEngineClass
         comp.CompactDatabase(OleGeneric.GetConnectionString(OleGeneric.DatabaseType.Emp_Main), tempName)
         If (System.IO.File.Exists(tempName2)) Then
-            System.IO.File.Delete(tempName2)
+            System.IO.File.Delete(databaseName)
+            System.IO.File.Move(tempName2, databaseName)
         End If
 
         Me.Cursor = Cursors.Default
