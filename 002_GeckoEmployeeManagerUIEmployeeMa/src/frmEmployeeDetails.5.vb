@@ -217,9 +217,15 @@ Partial Friend Class frmEmployeeDetails
             ' The flag is set only when the user confirms the dialog, so cancelling leaves the
             ' current photo and the flag unchanged.
             imageChanged = True
-            ' The dialog has no file filter, so a file that is not an image makes FromFile throw.
-            ' The image also keeps the file locked until the image is disposed.
-            imgPHOTO.Image = Image.FromFile(imageDialog.FileName)
+            ' The dialog has no file filter, so a file that is not an image is refused with a message.
+            Dim oldImage As Image = imgPHOTO.Image
+            Try
+                imgPHOTO.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imageDialog.FileName)))
+            Catch ex As ArgumentException
+                MessageBox.Show("File Is Not A Valid Image.")
+                Return
+            End Try
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
 
     End Sub
