@@ -52,6 +52,7 @@ Public Class ReportHandlerBase
     Public Function GetImage() As System.Drawing.Image
         memStream = New MemoryStream
         memStream.Write(ImageData, 0, ImageData.Length)
+        memStream.Position = 0
         Return Image.FromStream(memStream)
     End Function
 
