@@ -117,9 +117,16 @@ Public Class AbsenceAccidentTests
                                           Ui.Member(Of TextBox)(d, "txtMax").Text = "48"
                                           Ui.Click(d, "cmdNew")
                                       End Sub)
-        Ui.OnDialog(Of frmEmpAbsence)(Sub(d) Ui.Click(d, "cmdExit"))
+        Dim vacation As String = ""
+        Ui.OnDialog(Of frmEmpAbsence)(Sub(d)
+                                          Ui.Member(Of LookUpEdit)(d, "lueABSENCECD").EditValue = "SICK"
+                                          Ui.Member(Of LookUpEdit)(d, "lueABSENCECD").EditValue = "VAC"
+                                          vacation = Ui.Member(Of TextBox)(d, "txtMax").Text & "|" & Ui.Member(Of Label)(d, "lblConsumed").Text & "|" & Ui.Member(Of Label)(d, "lblRemaining").Text
+                                          Ui.Click(d, "cmdExit")
+                                      End Sub)
         Ui.Click(details, "cmdEMPABSENCE")
         Assert.AreEqual(New String() {"48", "6", "42"}, Hours(details))
+        Assert.AreEqual("80||", vacation)
         Assert.AreEqual(6, Convert.ToDouble(TestDb.Scalar("SELECT CONSUMEDHRS FROM EMPABSENCE WHERE EMPNUM = 1 AND ABSENCECD = 'SICK'")))
         Assert.AreEqual(0, Ui.Pending)
     End Sub
@@ -133,8 +140,15 @@ Public Class AbsenceAccidentTests
     Public Sub UpdateAbsenceHoursSetsOrAddsTheMaximumForTheChosenEmployees()
         TestDb.Exec("INSERT INTO EMPABSENCE (EMPNUM, ABSENCECD, MAXHRS, CONSUMEDHRS) VALUES (1, 'VAC', 80, 0)")
         Dim main As frmEmployeeSearch = MainWindow(3)
+        Dim sorted As String = ""
         Ui.OnDialog(Of frmUpdateAbsenceHours)(Sub(d)
                                                   Ui.Member(Of EmployeeAssignControl)(d, "EmployeeAssignControl").AddAllButton.PerformClick()
+                                                  ' A second click on a heading reverses the order.
+                                                  Dim chosen As ListView = Ui.Member(Of ListView)(Ui.Member(Of EmployeeAssignControl)(d, "EmployeeAssignControl"), "lstSelEmps")
+                                                  Ui.Run(chosen, "OnColumnClick", New ColumnClickEventArgs(0))
+                                                  Dim ascending As String = chosen.Items(0).Text
+                                                  Ui.Run(chosen, "OnColumnClick", New ColumnClickEventArgs(0))
+                                                  sorted = ascending & "|" & chosen.Items(0).Text
                                                   Ui.Member(Of LookUpEdit)(d, "lueABSENCECD").EditValue = "SICK"
                                                   Ui.Member(Of NumericUpDown)(d, "nudMax").Value = 50
                                                   ' Without a method nothing changes.
@@ -157,6 +171,7 @@ Public Class AbsenceAccidentTests
                                               End Sub)
         Ui.Click(main, "cmdUpdateAbsenceHours")
         Assert.That(Ui.Messages(0), Does.Contain("Must select a method for maximum hours."))
+        Assert.AreEqual("100|101", sorted)
         Assert.That(Ui.Messages(2), Does.Contain("2 records Update."))
         Assert.That(Ui.Messages(3), Does.Contain("add 5 to"))
         Dim maxima As List(Of String) = TestDb.Column(OleGeneric.GetDataReader("SELECT EMPNUM & ABSENCECD & '=' & MAXHRS FROM EMPABSENCE ORDER BY EMPNUM, ABSENCECD"))
@@ -302,7 +317,8 @@ Public Class AbsenceAccidentTests
         SelectRows(details, "lstAccidents", 2, "REAR")
         Ui.OnDialog(Of frmAccidentDetails)(Sub(d)
                                                loaded = Ui.Member(Of TextBox)(d, "txtUSER1").Text & " " & Ui.Member(Of TextBox)(d, "txtTime").Text & " " &
-                                                        (Ui.Member(Of PictureBox)(d, "imgPHOTO1").Image IsNot Nothing) & " " & String.Join(",", Col(d, "lstApplicableFactors", 0))
+                                                        (Ui.Member(Of PictureBox)(d, "imgPHOTO1").Image IsNot Nothing) & " " & String.Join(",", Col(d, "lstApplicableFactors", 0)) & " " &
+                                                        String.Join(",", Col(d, "lstPotentialFactors", 0))
                                                SelectRows(d, "lstPotentialFactors", 0, "SPEED")
                                                Ui.Click(d, "cmdAdd")
                                                Ui.Member(Of TextBox)(d, "txtUSER1").Text = "Fog and ice"
@@ -315,7 +331,7 @@ Public Class AbsenceAccidentTests
                                                Ui.Click(d, "cmdOK")
                                            End Sub)
         Ui.Click(details, "cmdEditAccident")
-        Assert.AreEqual("Fog 7:45 AM True ICE", loaded)
+        Assert.AreEqual("Fog 7:45 AM True ICE SPEED", loaded)
         Assert.AreEqual("1 of 1 Records Found. 12 Elm St, Springfield, 62701", map)
         Assert.AreEqual("Fog and ice", TestDb.Scalar("SELECT USER1 FROM ACCIDENTS"))
         Assert.AreEqual(0, Count("SELECT COUNT(*) FROM ACCIDENTS WHERE ATTACH1 IS NOT NULL"))

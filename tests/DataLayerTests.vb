@@ -23,6 +23,8 @@ Public Class DataLayerTests
         Assert.AreEqual(48, perms.Count)
         Assert.Contains("EMP410", perms)
         Assert.IsFalse(login.AuthenticateUser("ADMIN", "wrong"))
+        ' The password's case counts, though the database compares text without it.
+        Assert.IsFalse(login.AuthenticateUser("ADMIN", "ADMIN"))
         Assert.IsNull(login.GetUserPermissions("ADMIN", "wrong"))
         login.Close()
     End Sub

@@ -203,6 +203,11 @@ Public Class MenuTests
     Public Sub RepairCompactReportsCompletionAndKeepsTheData()
         AddEmployee(1)
         AddEmployee(2)
+        ' Space freed by a deleted text is given back: the compacted copy replaces the database.
+        Dim trip As String = Path.Combine(folder, "Trip.mdb")
+        TestDb.Exec("UPDATE EMPLOYEE SET CHECK_IN_MESSAGE = '" & New String("x"c, 200000) & "'")
+        TestDb.Exec("UPDATE EMPLOYEE SET CHECK_IN_MESSAGE = NULL")
+        Dim before As Long = New FileInfo(trip).Length
         ' The databases' folder has a capital letter (TestDb); a second run finds no temp.mdb left.
         Ui.Answer(DialogResult.OK)
         Ui.Run(search, "MaintainRepairCompactItem_Click", Nothing, EventArgs.Empty)
@@ -211,6 +216,7 @@ Public Class MenuTests
         Assert.AreEqual(New String() {"Repair/Compact Complete.", "Repair/Compact Complete."}, Ui.Messages.ToArray)
         Assert.AreEqual(2, Count("SELECT COUNT(*) FROM EMPLOYEE"))
         Assert.IsFalse(File.Exists(Path.Combine(folder, "temp.mdb")))
+        Assert.Less(New FileInfo(trip).Length, before)
     End Sub
 
     <Test>

@@ -214,6 +214,9 @@ Public Class SecurityTests
         Dim lookup As New frmGroupLookup
         lookup.Show()
         Assert.AreEqual(0, Rows(lookup).Count)
+        Ui.Answer(DialogResult.OK)
+        Ui.Click(lookup, "cmdEdit")
+        Assert.AreEqual("Please Select Group (Edit).", Ui.Messages.Last)
 
         ' Adding a product to a new group saves the group at once, and the dialog stays open for
         ' the next product.

@@ -60,6 +60,8 @@ Public Class VehicleShiftOptionsTests
         lookup.Show()
         Dim list As ListView = Ui.Member(Of ListView)(lookup, "lstVehicles")
         Assert.AreEqual(0, list.Items.Count)
+        ' A double-click with no row selected opens nothing.
+        Ui.Run(lookup, "lstVehicles_DoubleClick", Nothing, EventArgs.Empty)
 
         Ui.OnDialog(Of frmVehicleDetails)(Sub(d)
                                               Ui.Member(Of TextBox)(d, "txtVehNumber").Text = "12"
