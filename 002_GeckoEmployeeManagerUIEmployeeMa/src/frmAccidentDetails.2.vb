@@ -331,7 +331,7 @@ Partial Public Class frmAccidentDetails
     ''' Skipped while the form is loading, so programmatic selection during load does not run
     ''' the employee change logic.
     ''' </summary>
-    Private Sub lueEmployees_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lueEmployees.EditValueChanged
+    Private Sub lueEmployees_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lueEmployees.EditValueChanged
         If isLoading = False Then
             EmployeesSelectedIndexChanged(lueEmployees, lblEmployeeName)
         End If

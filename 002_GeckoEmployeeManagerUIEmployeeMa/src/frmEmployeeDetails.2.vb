@@ -315,7 +315,7 @@ Partial Class frmEmployeeDetails
     ShowAdditionalPhoneDetails(newRecord)
   End Sub
 
-  Private Sub lueEMPSTATUS_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lueEMPSTATUS.EditValueChanged
+  Private Sub lueEMPSTATUS_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lueEMPSTATUS.EditValueChanged
     If Not isLoading Then
       ' The status date is set to today only on a user change. The isLoading guard keeps the
       ' stored date when an existing record loads.

@@ -178,7 +178,7 @@ Public Class EmployeeAssignControl
     End Sub
 
     ' redefine the ColumnClick event handler for list of selected employees
-    Private Sub lstSelEmps_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lstSelEmps.ColumnClick
+    Private Sub lstSelEmps_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lstSelEmps.ColumnClick
         ' Determine whether the column is the same as the last column clicked.
         If e.Column = lvwColumnSorterSelected.SortColumn Then
 
@@ -202,7 +202,7 @@ Public Class EmployeeAssignControl
     End Sub
 
     ' redefine the ColumnClick event handler for list of available employees
-    Private Sub lstAvailEmps_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lstAvailEmps.ColumnClick
+    Private Sub lstAvailEmps_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lstAvailEmps.ColumnClick
         ' Determine whether the column is the same as the last column clicked.
         If e.Column = lvwColumnSorterAvailable.SortColumn Then
 
