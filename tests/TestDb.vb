@@ -14,7 +14,7 @@ Public Module TestDb
 
     Public Function Create() As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), "Tom-" & Guid.NewGuid.ToString("N"))
-        Dim script As String = Path.Combine(Root, "002_GeckoEmployeeManagerUIEmployeeMa", "data", "build-demo.sh")
+        Dim script As String = Path.Combine(Root, "Gecko.EmployeeManager.UI.EmployeeManager", "data", "build-demo.sh")
         Dim p As Process = Process.Start(New ProcessStartInfo("sh", """" & script & """ """ & folder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         p.StandardOutput.ReadToEnd()
         p.WaitForExit()
