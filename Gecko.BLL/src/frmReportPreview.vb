@@ -68,28 +68,28 @@ Public Class frmReportPreview
         Dim expt As Object = Nothing
 
         Try
-        If Me.radExcel.Checked Then
-            expt = New DataDynamics.ActiveReports.Export.Xls.XlsExport()
-            CType(expt, DataDynamics.ActiveReports.Export.Xls.XlsExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
-        ElseIf Me.radHTML.Checked Then
-            expt = New DataDynamics.ActiveReports.Export.Html.HtmlExport()
-            CType(expt, DataDynamics.ActiveReports.Export.Html.HtmlExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
-        ElseIf Me.radText.Checked Then
-            expt = New DataDynamics.ActiveReports.Export.Text.TextExport()
-            CType(expt, DataDynamics.ActiveReports.Export.Text.TextExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
-        ElseIf Me.radRTF.Checked Then
-            expt = New DataDynamics.ActiveReports.Export.Rtf.RtfExport()
-            CType(expt, DataDynamics.ActiveReports.Export.Rtf.RtfExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
-        ElseIf Me.radPDF.Checked Then
-            expt = New DataDynamics.ActiveReports.Export.Pdf.PdfExport()
-            CType(expt, DataDynamics.ActiveReports.Export.Pdf.PdfExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
-        ElseIf Me.radTIFF.Checked Then
-            expt = New DataDynamics.ActiveReports.Export.Tiff.TiffExport()
-            CType(expt, DataDynamics.ActiveReports.Export.Tiff.TiffExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
-        End If
+            If Me.radExcel.Checked Then
+                expt = New DataDynamics.ActiveReports.Export.Xls.XlsExport()
+                CType(expt, DataDynamics.ActiveReports.Export.Xls.XlsExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
+            ElseIf Me.radHTML.Checked Then
+                expt = New DataDynamics.ActiveReports.Export.Html.HtmlExport()
+                CType(expt, DataDynamics.ActiveReports.Export.Html.HtmlExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
+            ElseIf Me.radText.Checked Then
+                expt = New DataDynamics.ActiveReports.Export.Text.TextExport()
+                CType(expt, DataDynamics.ActiveReports.Export.Text.TextExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
+            ElseIf Me.radRTF.Checked Then
+                expt = New DataDynamics.ActiveReports.Export.Rtf.RtfExport()
+                CType(expt, DataDynamics.ActiveReports.Export.Rtf.RtfExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
+            ElseIf Me.radPDF.Checked Then
+                expt = New DataDynamics.ActiveReports.Export.Pdf.PdfExport()
+                CType(expt, DataDynamics.ActiveReports.Export.Pdf.PdfExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
+            ElseIf Me.radTIFF.Checked Then
+                expt = New DataDynamics.ActiveReports.Export.Tiff.TiffExport()
+                CType(expt, DataDynamics.ActiveReports.Export.Tiff.TiffExport).Export(Me.arvReportViewer.Document, Me.txtFileName.Text)
+            End If
 
-        ' This is reached only if the export call returns without throwing.
-        MessageBox.Show("File Created Successfully.", "File Created.", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ' This is reached only if the export call returns without throwing.
+            MessageBox.Show("File Created Successfully.", "File Created.", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Export Failed.", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -55,38 +55,38 @@ Public Class frmVehicleDetails
         'Call the stored procedure, passing vehicleNbr as the primary key value
         Dim dbRead As IDataReader = Nothing
         Try
-        dbRead = dbManager.GetVehicleDetails(vehicleID)
-        If dbRead.Read() Then
+            dbRead = dbManager.GetVehicleDetails(vehicleID)
+            If dbRead.Read() Then
 
-        'Set control data
-        BaseUtilities.SelectItemInLookupEditor(Me.lueVehicleType, BaseUtilities.FixNullString(dbRead("VEHTYPE")))
-        Me.txtVehNumber.Text = BaseUtilities.FixNullString(dbRead("Vehicle"))
-        Me.txtDescription.Text = BaseUtilities.FixNullString(dbRead("VEHDESC"))
-        Me.txtLicense.Text = BaseUtilities.FixNullString(dbRead("VEHLIC"))
-        Me.txtFuelType.Text = BaseUtilities.FixNullString(dbRead("FUELTYPE"))
+                'Set control data
+                BaseUtilities.SelectItemInLookupEditor(Me.lueVehicleType, BaseUtilities.FixNullString(dbRead("VEHTYPE")))
+                Me.txtVehNumber.Text = BaseUtilities.FixNullString(dbRead("Vehicle"))
+                Me.txtDescription.Text = BaseUtilities.FixNullString(dbRead("VEHDESC"))
+                Me.txtLicense.Text = BaseUtilities.FixNullString(dbRead("VEHLIC"))
+                Me.txtFuelType.Text = BaseUtilities.FixNullString(dbRead("FUELTYPE"))
 
 
-        Dim year As Integer = BaseUtilities.FixNullInteger(dbRead("MANYEAR"))
-        ' nudYear only accepts 1900 to 2100. A null or zero MANYEAR reads as 0 and is shown as
-        ' 1900 rather than assigned out of range.
-        If year < 1900 Then
-            Me.nudYear.Value = 1900
-        Else
-            Me.nudYear.Value = BaseUtilities.FixNullInteger(dbRead("MANYEAR"))
-        End If
-        Me.txtMake.Text = BaseUtilities.FixNullString(dbRead("MAKE"))
-        Me.nudMiles.Value = BaseUtilities.FixNullInteger(dbRead("MILES"))
+                Dim year As Integer = BaseUtilities.FixNullInteger(dbRead("MANYEAR"))
+                ' nudYear only accepts 1900 to 2100. A null or zero MANYEAR reads as 0 and is shown as
+                ' 1900 rather than assigned out of range.
+                If year < 1900 Then
+                    Me.nudYear.Value = 1900
+                Else
+                    Me.nudYear.Value = BaseUtilities.FixNullInteger(dbRead("MANYEAR"))
+                End If
+                Me.txtMake.Text = BaseUtilities.FixNullString(dbRead("MAKE"))
+                Me.nudMiles.Value = BaseUtilities.FixNullInteger(dbRead("MILES"))
 
-        ' Kept so cmdOK_Click can tell whether the active state changed. It stays False for new
-        ' records, where it is never compared.
-        Me.previouslyActive = BaseUtilities.FixNullBoolean(dbRead("ACTIVE"))
-        Me.chkACTIVE.Checked = Me.previouslyActive
-        End If
+                ' Kept so cmdOK_Click can tell whether the active state changed. It stays False for new
+                ' records, where it is never compared.
+                Me.previouslyActive = BaseUtilities.FixNullBoolean(dbRead("ACTIVE"))
+                Me.chkACTIVE.Checked = Me.previouslyActive
+            End If
 
         Finally
-        'Clean up
-        If Not dbRead Is Nothing Then dbRead.Close()
-        If Not dbManager Is Nothing Then dbManager.Close()
+            'Clean up
+            If Not dbRead Is Nothing Then dbRead.Close()
+            If Not dbManager Is Nothing Then dbManager.Close()
         End Try
 
     End Sub

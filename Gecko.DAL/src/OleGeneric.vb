@@ -542,22 +542,22 @@ Public Class OleGeneric
             Dim connect As New ADODB.Connection
             connect.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + linkedDatabaseName)
             Try
-            cat.ActiveConnection = connect
+                cat.ActiveConnection = connect
 
-            For Each tableName As String In tables
-                Dim tbl As New ADOX.Table
-                Try
-                    cat.Tables.Delete(tableName)
-                Catch ex As Exception
+                For Each tableName As String In tables
+                    Dim tbl As New ADOX.Table
+                    Try
+                        cat.Tables.Delete(tableName)
+                    Catch ex As Exception
 
-                End Try
-                tbl.Name = tableName
-                tbl.ParentCatalog = cat
-                tbl.Properties.Item("Jet OLEDB:Link Datasource").Value = databaseName
-                tbl.Properties.Item("Jet OLEDB:Remote Table Name").Value = tableName
-                tbl.Properties.Item("Jet OLEDB:Create Link").Value = True
-                cat.Tables.Append(tbl)
-            Next
+                    End Try
+                    tbl.Name = tableName
+                    tbl.ParentCatalog = cat
+                    tbl.Properties.Item("Jet OLEDB:Link Datasource").Value = databaseName
+                    tbl.Properties.Item("Jet OLEDB:Remote Table Name").Value = tableName
+                    tbl.Properties.Item("Jet OLEDB:Create Link").Value = True
+                    cat.Tables.Append(tbl)
+                Next
             Finally
                 connect.Close()
             End Try

@@ -67,14 +67,14 @@ Public Class frmAbsenceCodeDetails
 
             Dim theManager As New EmpManager
             Try
-            If newRecord Then
-                theManager.CreateAbsenceCode(alParms)
-            Else
-                ' OleDb binds parameters by position; on update the key goes after the field
-                ' values, so this order must match the statement the manager runs.
-                alParms.Add(OleGeneric.GetParameter("ABSENCECD", absenceCode))
-                theManager.UpdateAbsenceCode(alParms)
-            End If
+                If newRecord Then
+                    theManager.CreateAbsenceCode(alParms)
+                Else
+                    ' OleDb binds parameters by position; on update the key goes after the field
+                    ' values, so this order must match the statement the manager runs.
+                    alParms.Add(OleGeneric.GetParameter("ABSENCECD", absenceCode))
+                    theManager.UpdateAbsenceCode(alParms)
+                End If
             Finally
                 theManager.Close()
             End Try

@@ -66,34 +66,34 @@ Public Class frmEmpAbsence
 
         Dim empManager As New EmpManager
         Try
-        If empManager.HasAbsenceType(Me.employeeID, p_absenceType) Then
-            ' hasRecord decides whether SaveData updates or creates, so it is reset on every type
-            ' change.
-            hasRecord = True
-            Dim dataRead As IDataReader = empManager.GetAbsenceDetails(Me.employeeID, p_absenceType)
-            Try
-            While dataRead.Read
-                value = dataRead("MAXHRS")
-                Me.txtMax.Text = BaseUtilities.FixNullString(value)
-                value = dataRead("CONSUMEDHRS")
-                Me.lblConsumed.Text = BaseUtilities.FixNullString(value)
-                ' Remaining is max minus consumed, e.g. 40 - 12.5 = 27.5.
-                If Me.txtMax.Text <> "" And Me.lblConsumed.Text <> "" Then
-                    Me.lblRemaining.Text = CStr(CSng(Me.txtMax.Text) - CSng(Me.lblConsumed.Text))
-                Else
-                    Me.lblRemaining.Text = ""
-                End If
-            End While
-            Finally
-                dataRead.Close()
-            End Try
-        Else
-            hasRecord = False
-            Me.lblConsumed.Text = ""
-            Me.lblRemaining.Text = ""
-            ' With no stored allowance, the box is prefilled with the type's maximum hours.
-            Me.txtMax.Text = empManager.GetMaxHours(p_absenceType)
-        End If
+            If empManager.HasAbsenceType(Me.employeeID, p_absenceType) Then
+                ' hasRecord decides whether SaveData updates or creates, so it is reset on every type
+                ' change.
+                hasRecord = True
+                Dim dataRead As IDataReader = empManager.GetAbsenceDetails(Me.employeeID, p_absenceType)
+                Try
+                    While dataRead.Read
+                        value = dataRead("MAXHRS")
+                        Me.txtMax.Text = BaseUtilities.FixNullString(value)
+                        value = dataRead("CONSUMEDHRS")
+                        Me.lblConsumed.Text = BaseUtilities.FixNullString(value)
+                        ' Remaining is max minus consumed, e.g. 40 - 12.5 = 27.5.
+                        If Me.txtMax.Text <> "" And Me.lblConsumed.Text <> "" Then
+                            Me.lblRemaining.Text = CStr(CSng(Me.txtMax.Text) - CSng(Me.lblConsumed.Text))
+                        Else
+                            Me.lblRemaining.Text = ""
+                        End If
+                    End While
+                Finally
+                    dataRead.Close()
+                End Try
+            Else
+                hasRecord = False
+                Me.lblConsumed.Text = ""
+                Me.lblRemaining.Text = ""
+                ' With no stored allowance, the box is prefilled with the type's maximum hours.
+                Me.txtMax.Text = empManager.GetMaxHours(p_absenceType)
+            End If
         Finally
             empManager.Close()
         End Try

@@ -20,247 +20,247 @@ Partial Friend Class frmEmployeeDetails
 			If ValidateInput() Then
 				data = New EmpManager()
 				Try
-				Dim parameters As New ArrayList()
-				Dim stream As New MemoryStream()
+					Dim parameters As New ArrayList()
+					Dim stream As New MemoryStream()
 
-				'valid input, save phase 1 information to employee data
-				'first, check to see if we have a photo
+					'valid input, save phase 1 information to employee data
+					'first, check to see if we have a photo
 
-				If imgPHOTO.Image IsNot Nothing And imageChanged Then
+					If imgPHOTO.Image IsNot Nothing And imageChanged Then
 
-					'save it to the database
-					stream = New MemoryStream
-					' RawFormat keeps the image's original encoding, so the stored bytes are not
-					' converted to another format.
-					imgPHOTO.Image.Save(stream, imgPHOTO.Image.RawFormat)
-					Dim PicData() As Byte = stream.ToArray
-					parameters.Add(OleGeneric.GetParameter("PHOTO", PicData))
+						'save it to the database
+						stream = New MemoryStream
+						' RawFormat keeps the image's original encoding, so the stored bytes are not
+						' converted to another format.
+						imgPHOTO.Image.Save(stream, imgPHOTO.Image.RawFormat)
+						Dim PicData() As Byte = stream.ToArray
+						parameters.Add(OleGeneric.GetParameter("PHOTO", PicData))
 
-				End If
+					End If
 
-				'check for a supervisor
-				If Not employeeLookupControl.LookupControl.EditValue Is Nothing AndAlso employeeLookupControl.LookupControl.EditValue.ToString <> "" Then
+					'check for a supervisor
+					If Not employeeLookupControl.LookupControl.EditValue Is Nothing AndAlso employeeLookupControl.LookupControl.EditValue.ToString <> "" Then
 
-					'We've got a supervisor
+						'We've got a supervisor
 
-					Dim supervisorID As String = data.GetInternalEmployeeID(employeeLookupControl.LookupControl.EditValue.ToString)
-					' The lookup holds the displayed employee value, which is turned into the
-					' internal ID before it is stored; an empty lookup stores a database null.
-					parameters.Add(OleGeneric.GetParameter("SUPERVISOR", supervisorID))
+						Dim supervisorID As String = data.GetInternalEmployeeID(employeeLookupControl.LookupControl.EditValue.ToString)
+						' The lookup holds the displayed employee value, which is turned into the
+						' internal ID before it is stored; an empty lookup stores a database null.
+						parameters.Add(OleGeneric.GetParameter("SUPERVISOR", supervisorID))
 
-				Else
-					parameters.Add(OleGeneric.GetParameter("SUPERVISOR", DBNull.Value))
-				End If
-
-				parameters.Add(OleGeneric.GetParameter("EMPNum_District", txtSTUID.Text))
-				parameters.Add(OleGeneric.GetParameter("SOCSEC", txeSSN.Text))
-				parameters.Add(OleGeneric.GetParameter("FirstName", txtFirstName.Text))
-				parameters.Add(OleGeneric.GetParameter("MiddleName", txtMiddleName.Text))
-				parameters.Add(OleGeneric.GetParameter("LastName", txtLastName.Text))
-				parameters.Add(OleGeneric.GetParameter("BirthDay", dteDOB.EditValue))
-				parameters.Add(OleGeneric.GetParameter("BirthPlace", txtBirthPlace.Text))
-				parameters.Add(OleGeneric.GetParameter("Phone", txePhone.Text))
-				parameters.Add(OleGeneric.GetParameter("EMail", txtEMail.Text))
-
-				'Home address has been left for backwards compatibility. we 
-				'will ask first for the mailing address.
-
-				'Mailing address.  Note that we can do some kind of
-				'duplicated checking here if they want to default the mailing
-				'address is the same as the home address.
-
-				If txtMAILADDR1.Text.Length > 0 Then
-					parameters.Add(OleGeneric.GetParameter("MAILADDR1", txtMAILADDR1.Text))
-					parameters.Add(OleGeneric.GetParameter("MAILADDR2", txtMAILADDR2.Text))
-					parameters.Add(OleGeneric.GetParameter("MAILCITY", txtMAILCITY.Text))
-					parameters.Add(OleGeneric.GetParameter("MAILSTATE", txtMAILSTATE.Text))
-					parameters.Add(OleGeneric.GetParameter("MAILZIP", txtMAILZIP.Text))
-				Else
-					parameters.Add(OleGeneric.GetParameter("MAILADDR1", txtAddr1.Text))
-					parameters.Add(OleGeneric.GetParameter("MAILADDR2", txtAddr2.Text))
-					parameters.Add(OleGeneric.GetParameter("MAILCITY", txtCity.Text))
-					parameters.Add(OleGeneric.GetParameter("MAILSTATE", txtState.Text))
-					parameters.Add(OleGeneric.GetParameter("MAILZIP", txtZip.Text))
-				End If
-
-				parameters.Add(OleGeneric.GetParameter("Addr1", txtAddr1.Text))
-				parameters.Add(OleGeneric.GetParameter("Addr2", txtAddr2.Text))
-
-				parameters.Add(OleGeneric.GetParameter("City", txtCity.Text))
-				parameters.Add(OleGeneric.GetParameter("State", txtState.Text))
-				parameters.Add(OleGeneric.GetParameter("Zip", txtZip.Text))
-				parameters.Add(OleGeneric.GetParameter("Ethnicity", lueETHNICITY.EditValue))
-
-				'Added for Version 1.1
-				'	Task #: 125342
-				parameters.Add(OleGeneric.GetParameter("AdditPhone", txeAdditPhone.Text))
-				parameters.Add(OleGeneric.GetParameter("AdditPhoneDesc", txtAdditPhoneDesc.Text))
-
-				'Added for Version 1.3
-				'	Task #: 132676
-				If txtPIN.Text.Length > 0 Then
-					parameters.Add(OleGeneric.GetParameter("PIN", txtPIN.Text))
-				Else
-					parameters.Add(OleGeneric.GetParameter("PIN", txtSTUID.Text))
-				End If
-
-				' strGender stays Nothing when neither option is checked, and that is what gets
-				' saved.
-				Dim strGender As String
-				If optFemale.Checked Then
-					strGender = "F"
-				ElseIf optMale.Checked Then
-					strGender = "M"
-				End If
-
-				parameters.Add(OleGeneric.GetParameter("Gender", strGender))
-
-				parameters.Add(OleGeneric.GetParameter("CERTNUM", txtCERTNUM.Text))
-				parameters.Add(OleGeneric.GetParameter("CERTDATE", dteCERTDATE.EditValue))
-				parameters.Add(OleGeneric.GetParameter("LICNUM", txtLICNUM.Text))
-				parameters.Add(OleGeneric.GetParameter("LICEXPDATE", dteLICEXPDATE.EditValue))
-				parameters.Add(OleGeneric.GetParameter("LICSTATE", txtLICSTATE.Text))
-				parameters.Add(OleGeneric.GetParameter("LICCLASS", txtLICCLASS.Text))
-
-				'	Version 1.2.0.0
-				'	Added to support Seniority Dates
-				parameters.Add(OleGeneric.GetParameter("SENIORITY", txtSENIORITY.Text))
-
-				parameters.Add(OleGeneric.GetParameter("HIREDATE", dteHIREDATE.EditValue))
-				parameters.Add(OleGeneric.GetParameter("EMPType", lueEMPTYPE.EditValue))
-				parameters.Add(OleGeneric.GetParameter("EMPSTATUS", lueEMPSTATUS.EditValue))
-
-				'Added for Version 1.1
-				'	Task #: 124906
-				' 	Item related to replacing Tenure (Years) with the InactiveDate for employees
-				parameters.Add(OleGeneric.GetParameter("DIVISION", lueDivision.EditValue))
-				parameters.Add(OleGeneric.GetParameter("DEPARTMENT", lueDEPARTMENT.EditValue))
-
-				parameters.Add(OleGeneric.GetParameter("EMPSTATUSDATE", dteEMPSTATUSDATE.EditValue))
-				parameters.Add(OleGeneric.GetParameter("ACTIVE", chkActive.Checked))
-
-				'Added for Version 1.1
-				'	Task #: 94527
-				' 	Item relating to the Vehicle Number
-				parameters.Add(OleGeneric.GetParameter("VEHICLE", lueVehicle.EditValue))
-
-				' INACTDATE is only sent when the checkbox differs from the state at load:
-				' clearing it stamps today's date, and setting it again clears the date.
-				If Not chkActive.Checked = previouslyActiveState Then
-					If Not chkActive.Checked Then
-						parameters.Add(OleGeneric.GetParameter("INACTDATE", DateTime.Now.ToShortDateString))
 					Else
-						parameters.Add(OleGeneric.GetParameter("INACTDATE", DBNull.Value))
-					End If
-				End If
-
-				' Notes can only be saved against an existing record, so a new employee's notes
-				' wait until a later save.
-				If Not newRecord Then
-					'we need to end our edit here.
-					Dim view As ColumnView = dagNoteGrid.KeyboardFocusView
-					' Ending the grid edit first moves a half-typed cell into the dataset; without
-					' it HasChanges misses that cell.
-					view.CloseEditor() ' close editor
-					view.UpdateCurrentRow() ' move value from editor to dataset
-
-					'saves tracking notes information
-					If Not trackingNotesData Is Nothing Then
-						If trackingNotesData.HasChanges Then
-							data.UpdateNotes(trackingNotesData, recordID)
-							' Accepting the changes stops the same rows from being sent again on
-							' the next save.
-							trackingNotesData.AcceptChanges()
-						End If
-					End If
-				End If
-
-				'least stringent, least efficient use of the application logic, but definately least code needed
-				parameters.Add(OleGeneric.GetParameter("USER1", txtUser1.Text))
-				parameters.Add(OleGeneric.GetParameter("USER2", txtUser2.Text))
-				parameters.Add(OleGeneric.GetParameter("USER3", txtUser3.Text))
-				parameters.Add(OleGeneric.GetParameter("USER4", txtUser4.Text))
-				parameters.Add(OleGeneric.GetParameter("USER5", txtUser5.Text))
-				parameters.Add(OleGeneric.GetParameter("USER6", txtUser6.Text))
-				parameters.Add(OleGeneric.GetParameter("USER7", txtUser7.Text))
-				parameters.Add(OleGeneric.GetParameter("USER8", txtUser8.Text))
-				parameters.Add(OleGeneric.GetParameter("USER9", txtUser9.Text))
-				parameters.Add(OleGeneric.GetParameter("USER10", txtUser10.Text))
-
-				parameters.Add(OleGeneric.GetParameter("USERDATE1", dteUserDT1.EditValue))
-				parameters.Add(OleGeneric.GetParameter("USERDATE2", dteUserDT2.EditValue))
-				parameters.Add(OleGeneric.GetParameter("USERDATE3", dteUserDT3.EditValue))
-				parameters.Add(OleGeneric.GetParameter("USERDATE4", dteUserDT4.EditValue))
-				parameters.Add(OleGeneric.GetParameter("USERDATE5", dteUserDT5.EditValue))
-
-				If newRecord Then
-					'create record
-					data.CreateEmployeeDetails(parameters)
-					' Clearing newRecord makes the next save take the update path instead of
-					' creating a second record.
-					newRecord = False
-					recordID = OleGeneric.GetLastPrimaryKey("EMPLOYEE", "EMPNUM")
-					employeeDistrictID = txtSTUID.Text
-					previousPin = txtPIN.Text
-					employeeObject = New EmployeeDetails
-					employeeObject.ID = recordID
-					employeeObject.LastName = txtLastName.Text
-					employeeObject.FirstName = txtFirstName.Text
-					employeeObject.DisplayID = txtSTUID.Text
-
-					'Load the label
-					Utilities.LoadEmployeeInfo(lblStatus, employeeObject)
-
-				Else
-					'update record
-					parameters.Add(OleGeneric.GetParameter("EMPNUM", recordID))
-					'save employee data
-					data.UpdateEmployeeDetails(parameters)
-
-				End If
-
-				'check for changed license expiration, and update any transactions in the transaction renewal
-				'screen if he changed it.
-				If Not dteLICEXPDATE.DateTime = previousLicenseExpiration Then
-
-					If Not previousLicenseExpiration = Nothing And data.HasLicenseTransaction(recordID) Then
-						'aye, we've changed the date.  Update transaction details and create a new record
-						Dim valueParameters As New ArrayList()
-						Dim keyParameters As New ArrayList()
-						' These are the values written; keyParameters select the rows, so only
-						' this employee's open LICENSE items in LicenseCert are marked completed.
-						valueParameters.Add(OleGeneric.GetParameter("COMPLETED", True))
-						valueParameters.Add(OleGeneric.GetParameter("COMPLETEDT", DateTime.Now.ToShortDateString))
-						valueParameters.Add(OleGeneric.GetParameter("COMMENT", "User " & recordID & " updated Employee License Expiration from " & previousLicenseExpiration & " to " & CStr(dteLICEXPDATE.EditValue)))
-						keyParameters.Add(OleGeneric.GetParameter("EMPNUM", recordID))
-						keyParameters.Add(OleGeneric.GetParameter("CATEGORY", "LicenseCert"))
-						keyParameters.Add(OleGeneric.GetParameter("TYPE", "LICENSE"))
-						keyParameters.Add(OleGeneric.GetParameter("COMPLETED", False))
-						data.UpdateTransaction(valueParameters, keyParameters)
-
+						parameters.Add(OleGeneric.GetParameter("SUPERVISOR", DBNull.Value))
 					End If
 
-					'if we've changed our dates, and there is a transaction record, let's create a new
-					'transaction to be updated
+					parameters.Add(OleGeneric.GetParameter("EMPNum_District", txtSTUID.Text))
+					parameters.Add(OleGeneric.GetParameter("SOCSEC", txeSSN.Text))
+					parameters.Add(OleGeneric.GetParameter("FirstName", txtFirstName.Text))
+					parameters.Add(OleGeneric.GetParameter("MiddleName", txtMiddleName.Text))
+					parameters.Add(OleGeneric.GetParameter("LastName", txtLastName.Text))
+					parameters.Add(OleGeneric.GetParameter("BirthDay", dteDOB.EditValue))
+					parameters.Add(OleGeneric.GetParameter("BirthPlace", txtBirthPlace.Text))
+					parameters.Add(OleGeneric.GetParameter("Phone", txePhone.Text))
+					parameters.Add(OleGeneric.GetParameter("EMail", txtEMail.Text))
 
-					If Not dteLICEXPDATE.EditValue Is Nothing And data.IsTransTypeActive("LICENSE") Then
-						If previousLicenseExpiration = Nothing Then
-							ShowReminderDetails(recordID, "LICENSE", dteLICEXPDATE.DateTime, False)
+					'Home address has been left for backwards compatibility. we 
+					'will ask first for the mailing address.
+
+					'Mailing address.  Note that we can do some kind of
+					'duplicated checking here if they want to default the mailing
+					'address is the same as the home address.
+
+					If txtMAILADDR1.Text.Length > 0 Then
+						parameters.Add(OleGeneric.GetParameter("MAILADDR1", txtMAILADDR1.Text))
+						parameters.Add(OleGeneric.GetParameter("MAILADDR2", txtMAILADDR2.Text))
+						parameters.Add(OleGeneric.GetParameter("MAILCITY", txtMAILCITY.Text))
+						parameters.Add(OleGeneric.GetParameter("MAILSTATE", txtMAILSTATE.Text))
+						parameters.Add(OleGeneric.GetParameter("MAILZIP", txtMAILZIP.Text))
+					Else
+						parameters.Add(OleGeneric.GetParameter("MAILADDR1", txtAddr1.Text))
+						parameters.Add(OleGeneric.GetParameter("MAILADDR2", txtAddr2.Text))
+						parameters.Add(OleGeneric.GetParameter("MAILCITY", txtCity.Text))
+						parameters.Add(OleGeneric.GetParameter("MAILSTATE", txtState.Text))
+						parameters.Add(OleGeneric.GetParameter("MAILZIP", txtZip.Text))
+					End If
+
+					parameters.Add(OleGeneric.GetParameter("Addr1", txtAddr1.Text))
+					parameters.Add(OleGeneric.GetParameter("Addr2", txtAddr2.Text))
+
+					parameters.Add(OleGeneric.GetParameter("City", txtCity.Text))
+					parameters.Add(OleGeneric.GetParameter("State", txtState.Text))
+					parameters.Add(OleGeneric.GetParameter("Zip", txtZip.Text))
+					parameters.Add(OleGeneric.GetParameter("Ethnicity", lueETHNICITY.EditValue))
+
+					'Added for Version 1.1
+					'	Task #: 125342
+					parameters.Add(OleGeneric.GetParameter("AdditPhone", txeAdditPhone.Text))
+					parameters.Add(OleGeneric.GetParameter("AdditPhoneDesc", txtAdditPhoneDesc.Text))
+
+					'Added for Version 1.3
+					'	Task #: 132676
+					If txtPIN.Text.Length > 0 Then
+						parameters.Add(OleGeneric.GetParameter("PIN", txtPIN.Text))
+					Else
+						parameters.Add(OleGeneric.GetParameter("PIN", txtSTUID.Text))
+					End If
+
+					' strGender stays Nothing when neither option is checked, and that is what gets
+					' saved.
+					Dim strGender As String
+					If optFemale.Checked Then
+						strGender = "F"
+					ElseIf optMale.Checked Then
+						strGender = "M"
+					End If
+
+					parameters.Add(OleGeneric.GetParameter("Gender", strGender))
+
+					parameters.Add(OleGeneric.GetParameter("CERTNUM", txtCERTNUM.Text))
+					parameters.Add(OleGeneric.GetParameter("CERTDATE", dteCERTDATE.EditValue))
+					parameters.Add(OleGeneric.GetParameter("LICNUM", txtLICNUM.Text))
+					parameters.Add(OleGeneric.GetParameter("LICEXPDATE", dteLICEXPDATE.EditValue))
+					parameters.Add(OleGeneric.GetParameter("LICSTATE", txtLICSTATE.Text))
+					parameters.Add(OleGeneric.GetParameter("LICCLASS", txtLICCLASS.Text))
+
+					'	Version 1.2.0.0
+					'	Added to support Seniority Dates
+					parameters.Add(OleGeneric.GetParameter("SENIORITY", txtSENIORITY.Text))
+
+					parameters.Add(OleGeneric.GetParameter("HIREDATE", dteHIREDATE.EditValue))
+					parameters.Add(OleGeneric.GetParameter("EMPType", lueEMPTYPE.EditValue))
+					parameters.Add(OleGeneric.GetParameter("EMPSTATUS", lueEMPSTATUS.EditValue))
+
+					'Added for Version 1.1
+					'	Task #: 124906
+					' 	Item related to replacing Tenure (Years) with the InactiveDate for employees
+					parameters.Add(OleGeneric.GetParameter("DIVISION", lueDivision.EditValue))
+					parameters.Add(OleGeneric.GetParameter("DEPARTMENT", lueDEPARTMENT.EditValue))
+
+					parameters.Add(OleGeneric.GetParameter("EMPSTATUSDATE", dteEMPSTATUSDATE.EditValue))
+					parameters.Add(OleGeneric.GetParameter("ACTIVE", chkActive.Checked))
+
+					'Added for Version 1.1
+					'	Task #: 94527
+					' 	Item relating to the Vehicle Number
+					parameters.Add(OleGeneric.GetParameter("VEHICLE", lueVehicle.EditValue))
+
+					' INACTDATE is only sent when the checkbox differs from the state at load:
+					' clearing it stamps today's date, and setting it again clears the date.
+					If Not chkActive.Checked = previouslyActiveState Then
+						If Not chkActive.Checked Then
+							parameters.Add(OleGeneric.GetParameter("INACTDATE", DateTime.Now.ToShortDateString))
 						Else
-							ShowReminderDetails(recordID, "LICENSE", dteLICEXPDATE.DateTime, True)
+							parameters.Add(OleGeneric.GetParameter("INACTDATE", DBNull.Value))
 						End If
 					End If
 
-				End If
+					' Notes can only be saved against an existing record, so a new employee's notes
+					' wait until a later save.
+					If Not newRecord Then
+						'we need to end our edit here.
+						Dim view As ColumnView = dagNoteGrid.KeyboardFocusView
+						' Ending the grid edit first moves a half-typed cell into the dataset; without
+						' it HasChanges misses that cell.
+						view.CloseEditor() ' close editor
+						view.UpdateCurrentRow() ' move value from editor to dataset
 
-				'Adding more stuff to pages, bec i do that
-				AdditFrame.Enabled = True
+						'saves tracking notes information
+						If Not trackingNotesData Is Nothing Then
+							If trackingNotesData.HasChanges Then
+								data.UpdateNotes(trackingNotesData, recordID)
+								' Accepting the changes stops the same rows from being sent again on
+								' the next save.
+								trackingNotesData.AcceptChanges()
+							End If
+						End If
+					End If
 
-				' The manager is only created on the valid path, so nothing needs closing when
-				' validation fails.
-				stream.Close()
+					'least stringent, least efficient use of the application logic, but definately least code needed
+					parameters.Add(OleGeneric.GetParameter("USER1", txtUser1.Text))
+					parameters.Add(OleGeneric.GetParameter("USER2", txtUser2.Text))
+					parameters.Add(OleGeneric.GetParameter("USER3", txtUser3.Text))
+					parameters.Add(OleGeneric.GetParameter("USER4", txtUser4.Text))
+					parameters.Add(OleGeneric.GetParameter("USER5", txtUser5.Text))
+					parameters.Add(OleGeneric.GetParameter("USER6", txtUser6.Text))
+					parameters.Add(OleGeneric.GetParameter("USER7", txtUser7.Text))
+					parameters.Add(OleGeneric.GetParameter("USER8", txtUser8.Text))
+					parameters.Add(OleGeneric.GetParameter("USER9", txtUser9.Text))
+					parameters.Add(OleGeneric.GetParameter("USER10", txtUser10.Text))
+
+					parameters.Add(OleGeneric.GetParameter("USERDATE1", dteUserDT1.EditValue))
+					parameters.Add(OleGeneric.GetParameter("USERDATE2", dteUserDT2.EditValue))
+					parameters.Add(OleGeneric.GetParameter("USERDATE3", dteUserDT3.EditValue))
+					parameters.Add(OleGeneric.GetParameter("USERDATE4", dteUserDT4.EditValue))
+					parameters.Add(OleGeneric.GetParameter("USERDATE5", dteUserDT5.EditValue))
+
+					If newRecord Then
+						'create record
+						data.CreateEmployeeDetails(parameters)
+						' Clearing newRecord makes the next save take the update path instead of
+						' creating a second record.
+						newRecord = False
+						recordID = OleGeneric.GetLastPrimaryKey("EMPLOYEE", "EMPNUM")
+						employeeDistrictID = txtSTUID.Text
+						previousPin = txtPIN.Text
+						employeeObject = New EmployeeDetails
+						employeeObject.ID = recordID
+						employeeObject.LastName = txtLastName.Text
+						employeeObject.FirstName = txtFirstName.Text
+						employeeObject.DisplayID = txtSTUID.Text
+
+						'Load the label
+						Utilities.LoadEmployeeInfo(lblStatus, employeeObject)
+
+					Else
+						'update record
+						parameters.Add(OleGeneric.GetParameter("EMPNUM", recordID))
+						'save employee data
+						data.UpdateEmployeeDetails(parameters)
+
+					End If
+
+					'check for changed license expiration, and update any transactions in the transaction renewal
+					'screen if he changed it.
+					If Not dteLICEXPDATE.DateTime = previousLicenseExpiration Then
+
+						If Not previousLicenseExpiration = Nothing And data.HasLicenseTransaction(recordID) Then
+							'aye, we've changed the date.  Update transaction details and create a new record
+							Dim valueParameters As New ArrayList()
+							Dim keyParameters As New ArrayList()
+							' These are the values written; keyParameters select the rows, so only
+							' this employee's open LICENSE items in LicenseCert are marked completed.
+							valueParameters.Add(OleGeneric.GetParameter("COMPLETED", True))
+							valueParameters.Add(OleGeneric.GetParameter("COMPLETEDT", DateTime.Now.ToShortDateString))
+							valueParameters.Add(OleGeneric.GetParameter("COMMENT", "User " & recordID & " updated Employee License Expiration from " & previousLicenseExpiration & " to " & CStr(dteLICEXPDATE.EditValue)))
+							keyParameters.Add(OleGeneric.GetParameter("EMPNUM", recordID))
+							keyParameters.Add(OleGeneric.GetParameter("CATEGORY", "LicenseCert"))
+							keyParameters.Add(OleGeneric.GetParameter("TYPE", "LICENSE"))
+							keyParameters.Add(OleGeneric.GetParameter("COMPLETED", False))
+							data.UpdateTransaction(valueParameters, keyParameters)
+
+						End If
+
+						'if we've changed our dates, and there is a transaction record, let's create a new
+						'transaction to be updated
+
+						If Not dteLICEXPDATE.EditValue Is Nothing And data.IsTransTypeActive("LICENSE") Then
+							If previousLicenseExpiration = Nothing Then
+								ShowReminderDetails(recordID, "LICENSE", dteLICEXPDATE.DateTime, False)
+							Else
+								ShowReminderDetails(recordID, "LICENSE", dteLICEXPDATE.DateTime, True)
+							End If
+						End If
+
+					End If
+
+					'Adding more stuff to pages, bec i do that
+					AdditFrame.Enabled = True
+
+					' The manager is only created on the valid path, so nothing needs closing when
+					' validation fails.
+					stream.Close()
 				Finally
-				data.Close()
+					data.Close()
 				End Try
 
 				Return True

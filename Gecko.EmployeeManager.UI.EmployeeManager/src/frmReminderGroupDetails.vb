@@ -59,26 +59,26 @@ Public Class frmReminderGroupDetails
             Me.cmdSchedule.Enabled = False
             Me.employeeControl.Enabled = False
             Try
-            For Each item As ListViewItem In Me.employeeControl.SelectedEmployees
-                If Me.rbDAY.Checked Then
-                    ' The fourth column's text of each selected row is passed as the last argument
-                    ' for every due date type.
-                    mgr.CreateGroupReminderByDay(reminderType, reminderCategory, Me.dteDUEDT.EditValue.ToString, Me.txtComment.Text, Me.txtRQDHR.Text, item.SubItems(3).Text)
-                ElseIf Me.rbBIRTHDAY.Checked Then
-                    mgr.CreateGroupReminderAnniversary(reminderType, reminderCategory, "BIRTHDAY", Me.txtComment.Text, Me.txtRQDHR.Text, item.SubItems(3).Text)
-                ElseIf Me.rbCERTDATE.Checked Then
-                    mgr.CreateGroupReminderCertDate(reminderType, reminderCategory, Me.txtComment.Text, Me.txtRQDHR.Text, item.SubItems(3).Text)
-                ElseIf Me.rbANNIVERSARYCERTDATE.Checked Then
-                    mgr.CreateGroupReminderAnniversary(reminderType, reminderCategory, "CERTDATE", Me.txtComment.Text, Me.txtRQDHR.Text, item.SubItems(3).Text)
-                ElseIf Me.rbLICEXPDATE.Checked Then
-                    mgr.CreateGroupReminderLicExp(reminderType, reminderCategory, Me.txtComment.Text, Me.txtRQDHR.Text, item.SubItems(3).Text)
-                End If
+                For Each item As ListViewItem In Me.employeeControl.SelectedEmployees
+                    If Me.rbDAY.Checked Then
+                        ' The fourth column's text of each selected row is passed as the last argument
+                        ' for every due date type.
+                        mgr.CreateGroupReminderByDay(reminderType, reminderCategory, Me.dteDUEDT.EditValue.ToString, Me.txtComment.Text, Me.txtRQDHR.Text, item.SubItems(3).Text)
+                    ElseIf Me.rbBIRTHDAY.Checked Then
+                        mgr.CreateGroupReminderAnniversary(reminderType, reminderCategory, "BIRTHDAY", Me.txtComment.Text, Me.txtRQDHR.Text, item.SubItems(3).Text)
+                    ElseIf Me.rbCERTDATE.Checked Then
+                        mgr.CreateGroupReminderCertDate(reminderType, reminderCategory, Me.txtComment.Text, Me.txtRQDHR.Text, item.SubItems(3).Text)
+                    ElseIf Me.rbANNIVERSARYCERTDATE.Checked Then
+                        mgr.CreateGroupReminderAnniversary(reminderType, reminderCategory, "CERTDATE", Me.txtComment.Text, Me.txtRQDHR.Text, item.SubItems(3).Text)
+                    ElseIf Me.rbLICEXPDATE.Checked Then
+                        mgr.CreateGroupReminderLicExp(reminderType, reminderCategory, Me.txtComment.Text, Me.txtRQDHR.Text, item.SubItems(3).Text)
+                    End If
 
-                ' Lets the form repaint the progress bar and handle other messages between
-                ' employees.
-                System.Windows.Forms.Application.DoEvents()
-                Me.progressBar.PerformStep()
-            Next
+                    ' Lets the form repaint the progress bar and handle other messages between
+                    ' employees.
+                    System.Windows.Forms.Application.DoEvents()
+                    Me.progressBar.PerformStep()
+                Next
             Finally
                 Me.employeeControl.Enabled = True
                 Me.cmdSchedule.Enabled = True
