@@ -10,8 +10,10 @@ export MONO_REGISTRY_PATH=$(mktemp -d)  # the tests' registry values stay out of
 dotnet build TOM.sln -nologo -v q -clp:ErrorsOnly || exit 1
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 console=$(find "$packages/nunit.consolerunner" -name nunit3-console.exe | sort | tail -1)
+# --inprocess: a separate agent process sometimes died as it was stopped after the last test
+# ("RemotingException: Connection closed"), and its results were lost with it.
 # A fresh HOME: Mono's file dialog keeps a history of file names there that the tests must not meet.
-HOME=$(mktemp -d) timeout 2400 xvfb-run -a mono "$console" bin/Gecko.Tests.dll --workers=1 --noheader --result=bin/TestResult.xml "$@"
+HOME=$(mktemp -d) timeout 2400 xvfb-run -a mono "$console" bin/Gecko.Tests.dll --inprocess --workers=1 --noheader --result=bin/TestResult.xml "$@"
 status=$?
 python3 - <<'PY'
 import xml.etree.ElementTree as ET
