@@ -199,6 +199,19 @@ Public Class BaseUtilities
     End Function
 
     ''' <summary>
+    ''' The picture in a picked file, read into memory so the file is not kept locked; Nothing,
+    ''' after a message, when the file is not an image.
+    ''' </summary>
+    Public Shared Function LoadImageFile(ByVal path As String) As System.Drawing.Image
+        Try
+            Return System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
+        Catch ex As ArgumentException
+            MessageBox.Show("File Is Not A Valid Image.")
+            Return Nothing
+        End Try
+    End Function
+
+    ''' <summary>
     ''' tableName is the display name of the table that still uses the record.
     ''' </summary>
     Public Shared Sub DisplayRelatedTableMessage(ByVal tableName As String)

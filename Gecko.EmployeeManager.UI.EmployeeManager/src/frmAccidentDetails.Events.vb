@@ -393,15 +393,6 @@ Partial Public Class frmAccidentDetails
         End Select
     End Sub
 
-    Private Function LoadImageFile(ByVal path As String) As Image
-        Try
-            Return Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
-        Catch ex As ArgumentException
-            MessageBox.Show("File Is Not A Valid Image.")
-            Return Nothing
-        End Try
-    End Function
-
     Private Sub cmdNext_Click(ByVal sender As System.Object, _
                               ByVal e As System.EventArgs) Handles cmdNext.Click
         GetNextImage()

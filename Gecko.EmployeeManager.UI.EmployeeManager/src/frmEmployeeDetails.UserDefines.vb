@@ -218,13 +218,10 @@ Partial Friend Class frmEmployeeDetails
             ' current photo and the flag unchanged.
             imageChanged = True
             ' The dialog has no file filter, so a file that is not an image is refused with a message.
+            Dim newImage As Image = LoadImageFile(imageDialog.FileName)
+            If newImage Is Nothing Then Return
             Dim oldImage As Image = imgPHOTO.Image
-            Try
-                imgPHOTO.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imageDialog.FileName)))
-            Catch ex As ArgumentException
-                MessageBox.Show("File Is Not A Valid Image.")
-                Return
-            End Try
+            imgPHOTO.Image = newImage
             If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
 

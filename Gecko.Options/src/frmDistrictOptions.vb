@@ -152,13 +152,10 @@ Public Class frmDistrictOptions
         If blnRetVal = DialogResult.OK Then
             ' This flag makes OK send the logo bytes.
             imageChanged = True
+            Dim newImage As Image = LoadImageFile(PictureBrowse.FileName)
+            If newImage Is Nothing Then Return
             Dim oldImage As Image = imgDISTLOGO.Image
-            Try
-                imgDISTLOGO.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(PictureBrowse.FileName)))
-            Catch ex As ArgumentException
-                MessageBox.Show("File Is Not A Valid Image.")
-                Return
-            End Try
+            imgDISTLOGO.Image = newImage
             If Not oldImage Is Nothing Then oldImage.Dispose()
         End If
 
