@@ -15,10 +15,7 @@ Public Class ReportHandler
     ''' </summary>
     Public Overrides Function GetReport() As DataDynamics.ActiveReports.ActiveReport
         Dim rpt As New DataDynamics.ActiveReports.ActiveReport
-        Dim rpPath As String
-        Using key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Employee Management\\")
-            rpPath = key.GetValue("ReportsFolder").ToString
-        End Using
+        Dim rpPath As String = Gecko.DAL.OleGeneric.GetRegistryValue(Gecko.DAL.RegKeys.EMP, "ReportsFolder")
         If File.Exists(rpPath & ReportFile) Then
             rpt.LoadLayout(rpPath & ReportFile)
 
@@ -35,10 +32,7 @@ Public Class ReportHandler
 
     Public Overrides Function GetSubReport() As DataDynamics.ActiveReports.ActiveReport
         Dim rpt As New DataDynamics.ActiveReports.ActiveReport
-        Dim rpPath As String
-        Using key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\\Gecko Solberio, Inc.\\T.O.M. Employee Management\\")
-            rpPath = key.GetValue("ReportsFolder").ToString
-        End Using
+        Dim rpPath As String = Gecko.DAL.OleGeneric.GetRegistryValue(Gecko.DAL.RegKeys.EMP, "ReportsFolder")
 
         ' Unlike GetReport, this does not test whether the file exists before loading it.
         rpt.LoadLayout(rpPath & SubReportFile)

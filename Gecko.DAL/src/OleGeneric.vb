@@ -450,7 +450,7 @@ Public Class OleGeneric
         Return Nothing
     End Function
 
-    Private Shared Function GetRegistryValue(ByVal subKeyName As String, ByVal valueName As String) As String
+    Public Shared Function GetRegistryValue(ByVal subKeyName As String, ByVal valueName As String) As String
         Using key As RegistryKey = Registry.LocalMachine.OpenSubKey(subKeyName, False)
             Return key.GetValue(valueName).ToString
         End Using
