@@ -18,6 +18,11 @@ Public Class EmpManager
         Return value.Replace("'", "''")
     End Function
 
+    ''' <summary>A date's text for a #...# literal: month first, whatever the machine's locale.</summary>
+    Private Shared Function SqlDate(ByVal value As Date) As String
+        Return value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
     Public Shared Sub BuildAccidentSearchWhereClause(ByVal searchCriteria As Gecko.DAL.SearchCriteria, ByVal whereClause As System.Text.StringBuilder)
         Dim i As Integer
         Dim key As String
@@ -113,7 +118,7 @@ Public Class EmpManager
                         Case "Pending"
                             whereClause.Append("COMPLETED = FALSE AND ")
                         Case "Overdue"
-                            whereClause.Append("DUEDT < #" & Date.Now.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# AND COMPLETED = FALSE AND ")
+                            whereClause.Append("DUEDT < #" & SqlDate(Date.Now) & "# AND COMPLETED = FALSE AND ")
                         Case "Custom"
                             whereClause.Append("(DUEDT - Date()) <= " & searchCriteria.Item("CustomLength").ToString() & " AND (DUEDT - DATE()) >= 0 AND COMPLETED = FALSE AND ")
                         Case "Warning"
@@ -654,7 +659,7 @@ Public Class EmpManager
         Select Case searchType
             Case TransSearchType.All
             Case TransSearchType.Overdue
-                SQL.Append(" AND DUEDT < #" & Date.Now.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# AND COMPLETED = FALSE")
+                SQL.Append(" AND DUEDT < #" & SqlDate(Date.Now) & "# AND COMPLETED = FALSE")
             Case TransSearchType.Pending
                 SQL.Append(" AND COMPLETED = FALSE")
             Case TransSearchType.Custom
@@ -788,11 +793,11 @@ Public Class EmpManager
     End Function
 
     Public Sub UpdateCompletedReminders(ByVal trainingDate As Date)
-        ExecuteNonQuery("UPDATE EMPTRANSACTIONS SET COMPLETED = TRUE, COMPLETEDT = #" & trainingDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# WHERE ACHIEVEDHR >= RQDHR AND COMPLETED = FALSE AND RQDHR > 0")
+        ExecuteNonQuery("UPDATE EMPTRANSACTIONS SET COMPLETED = TRUE, COMPLETEDT = #" & SqlDate(trainingDate) & "# WHERE ACHIEVEDHR >= RQDHR AND COMPLETED = FALSE AND RQDHR > 0")
     End Sub
 
     Public Function GetOpenReminders() As IDataReader
-        Return GetDataReader("SELECT ID, EMPNUM, EMPTRANSACTIONS.CATEGORY, NEXTTRANTYPE, AUTOSCHEDULE, NEXTTRANDTBASEDON, COMPLETED, DUEDT, COMPLETEDT FROM EMPTRANSACTIONS LEFT JOIN REMINDER ON EMPTRANSACTIONS.CATEGORY = REMINDER.CATEGORY AND EMPTRANSACTIONS.TYPE = REMINDER.TYPE WHERE isNull(AUTOSCHEDNEXTTRAN) = True AND (COMPLETED = TRUE OR DUEDT <= #" & Date.Now.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#)")
+        Return GetDataReader("SELECT ID, EMPNUM, EMPTRANSACTIONS.CATEGORY, NEXTTRANTYPE, AUTOSCHEDULE, NEXTTRANDTBASEDON, COMPLETED, DUEDT, COMPLETEDT FROM EMPTRANSACTIONS LEFT JOIN REMINDER ON EMPTRANSACTIONS.CATEGORY = REMINDER.CATEGORY AND EMPTRANSACTIONS.TYPE = REMINDER.TYPE WHERE isNull(AUTOSCHEDNEXTTRAN) = True AND (COMPLETED = TRUE OR DUEDT <= #" & SqlDate(Date.Now) & "#)")
     End Function
 
     Public Function GetRecordIDOfTransaction(ByRef type As String, ByRef category As String, ByRef employeeID As Integer) As Integer
@@ -848,7 +853,7 @@ Public Class EmpManager
             dueDate = dueDate.Add(span)
         End If
 
-        ExecuteNonQuery("INSERT INTO EMPTRANSACTIONS (EMPNUM, TYPE, CATEGORY, DUEDT, COMMENT,  RQDHR) SELECT EMPNUM, '" & SqlText(type) & "', '" & SqlText(category) & "', #" & dueDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#, '" & SqlText(comment) & "', " & hours & " FROM EMPLOYEE WHERE EMPNUM = " & empNum)
+        ExecuteNonQuery("INSERT INTO EMPTRANSACTIONS (EMPNUM, TYPE, CATEGORY, DUEDT, COMMENT,  RQDHR) SELECT EMPNUM, '" & SqlText(type) & "', '" & SqlText(category) & "', #" & SqlDate(dueDate) & "#, '" & SqlText(comment) & "', " & hours & " FROM EMPLOYEE WHERE EMPNUM = " & empNum)
     End Sub
 
 #End Region
