@@ -270,7 +270,7 @@ Public Class AbsenceAccidentTests
     End Sub
 
     ''' <summary>Chooses a file in the open-file dialog, as a user types its name and clicks Open.</summary>
-    Private Shared Sub PickFile(ByVal dialog As Form, ByVal file As String)
+    Friend Shared Sub PickFile(ByVal dialog As Form, ByVal file As String)
         Dim controls As New List(Of Control) From {dialog}
         For i As Integer = 0 To Integer.MaxValue
             If i >= controls.Count Then Exit For

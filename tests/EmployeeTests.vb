@@ -74,17 +74,37 @@ Public Class EmployeeTests
         TestDb.Exec("UPDATE EMPLOYEE SET ADDR2 = '3 Pine Rd' WHERE EMPNUM = 101")
         Ui.Member(Of TextBox)(main, "txtLastName").Text = "Bak"
         Ui.Member(Of TextBox)(main, "txtAddress").Text = "3 Pine"
+        ' The supervisor list's blank entry, picked to clear a chosen supervisor, searches without one.
+        Ui.Member(Of EmployeeLookupControl)(main, "employeeLookupControl").LookupControl.EditValue = ""
         Ui.Click(main, "cmdSearch")
         Assert.AreEqual({"2001"}, list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
         Ui.Member(Of TextBox)(main, "txtAddress").Text = ""
+        ' A file that is not an image is refused, and the stored photo is not written again.
+        Dim photo As New MemoryStream
+        Using picture As New Drawing.Bitmap(8, 8)
+            picture.SetPixel(3, 3, Drawing.Color.Red)
+            Dim quality As New Drawing.Imaging.EncoderParameters(1)
+            quality.Param(0) = New Drawing.Imaging.EncoderParameter(Drawing.Imaging.Encoder.Quality, 100L)
+            picture.Save(photo, Drawing.Imaging.ImageCodecInfo.GetImageEncoders().First(Function(c) c.MimeType = "image/jpeg"), quality)
+        End Using
+        Dim command As New OleDb.OleDbCommand("UPDATE EMPLOYEE SET PHOTO = ? WHERE EMPNUM = 104")
+        command.Parameters.Add("PHOTO", photo.ToArray())
+        OleGeneric.ExecuteNonQueryWithCommand(command)
+        Dim notAnImage As String = Path.GetTempFileName()
+        File.WriteAllText(notAnImage, "Bus 12 needs new tires.")
         SelectRow(list, 0)
         Ui.OnDialog(Of frmEmployeeDetails)(Sub(d)
                                                Assert.AreEqual("XL", Ui.Member(Of TextBox)(d, "txtUser1").Text)
                                                Ui.Member(Of TextBox)(d, "txtFirstName").Text = "Rose"
+                                               Ui.OnDialog(Sub(f As Form) AbsenceAccidentTests.PickFile(f, notAnImage))
+                                               Ui.Answer(DialogResult.OK)
+                                               Ui.Run(d, "imgPHOTO_DoubleClick", d, EventArgs.Empty)
                                                Ui.Click(d, "cmdOK")
                                            End Sub)
         Ui.Click(main, "cmdEdit")
         Assert.AreEqual("Rose", TestDb.Scalar("SELECT FIRSTNAME FROM EMPLOYEE WHERE EMPNUM = 104"))
+        Assert.That(Ui.Messages, Has.Some.Contains("File Is Not A Valid Image."))
+        Assert.AreEqual(photo.ToArray(), TestDb.Scalar("SELECT PHOTO FROM EMPLOYEE WHERE EMPNUM = 104"))
         Assert.AreEqual("Rose", list.Items(0).SubItems(2).Text)
 
         ' An employee who supervises another is kept, and the message says where it is used.

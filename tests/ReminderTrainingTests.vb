@@ -135,6 +135,8 @@ Public Class ReminderTrainingTests
 
     <Test>
     Public Sub GroupReminderIsScheduledForTheChosenEmployeesByEachKindOfDueDate()
+        ' A birthday on February 29 has its anniversary on the 28th in other years.
+        Exec("UPDATE EMPLOYEE SET BIRTHDAY = #2/29/1988# WHERE EMPNUM = 1")
         Dim main As frmEmployeeSearch = MainWindow(1)
         Dim kinds As String() = {"rbDAY", "rbBIRTHDAY", "rbCERTDATE", "rbANNIVERSARYCERTDATE", "rbLICEXPDATE"}
         Ui.OnDialog(Of frmReminderGroupDetails)(
@@ -162,15 +164,15 @@ Public Class ReminderTrainingTests
                 dues.Add(CDate(due).ToString("M/d/yyyy", CultureInfo.InvariantCulture))
             Next
         Next
-        Assert.AreEqual(New String() {"1/15/2027", Anniversary(4, 9), "3/1/2015", Anniversary(3, 1), "10/31/2030",
+        Assert.AreEqual(New String() {"1/15/2027", Anniversary(2, 29), "3/1/2015", Anniversary(3, 1), "10/31/2030",
                                       "1/15/2027", Anniversary(12, 2), "6/15/2018", Anniversary(6, 15), "5/1/2029"}, dues.ToArray)
         Assert.AreEqual(0, Ui.Pending)
     End Sub
 
     ''' <summary>The day's next date after today.</summary>
     Private Shared Function Anniversary(ByVal month As Integer, ByVal day As Integer) As String
-        Dim due As New Date(Date.Today.Year, month, day)
-        If due <= Date.Today Then due = due.AddDays(365)
+        Dim due As Date = New Date(2000, month, day).AddYears(Date.Today.Year - 2000)
+        If due <= Date.Today Then due = due.AddYears(1)
         Return due.ToString("M/d/yyyy", CultureInfo.InvariantCulture)
     End Function
 

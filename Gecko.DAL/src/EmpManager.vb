@@ -547,7 +547,7 @@ Public Class EmpManager
     Public Function GetInternalEmployeeID(ByVal districtID As String) As String
         Dim result As Object
         result = ExecuteScalar("SELECT EMPNUM FROM EMPLOYEE WHERE EMPNUM_DISTRICT = '" & SqlText(districtID) & "'")
-        Return result.ToString()
+        Return Convert.ToString(result)
     End Function
 
 #End Region
@@ -844,13 +844,12 @@ Public Class EmpManager
         Else
             Dim bday As Date = Convert.ToDateTime(anniversary)
             Dim today As DateTime = Date.Now
-            Dim currentDate As New Date(today.Year, bday.Month, bday.Day)
+            Dim currentDate As Date = bday.AddYears(today.Year - bday.Year)
             dueDate = currentDate
         End If
 
         If ((dueDate.CompareTo(Date.Now)) <= 0) Then
-            Dim span As New TimeSpan(365, 0, 0, 0)
-            dueDate = dueDate.Add(span)
+            dueDate = dueDate.AddYears(1)
         End If
 
         ExecuteNonQuery("INSERT INTO EMPTRANSACTIONS (EMPNUM, TYPE, CATEGORY, DUEDT, COMMENT,  RQDHR) SELECT EMPNUM, '" & SqlText(type) & "', '" & SqlText(category) & "', #" & SqlDate(dueDate) & "#, '" & SqlText(comment) & "', " & hours & " FROM EMPLOYEE WHERE EMPNUM = " & empNum)

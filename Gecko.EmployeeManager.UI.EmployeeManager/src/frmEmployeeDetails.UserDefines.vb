@@ -214,12 +214,12 @@ Partial Friend Class frmEmployeeDetails
         phResult = imageDialog.ShowDialog()
 
         If phResult = Windows.Forms.DialogResult.OK Then
-            ' The flag is set only when the user confirms the dialog, so cancelling leaves the
-            ' current photo and the flag unchanged.
-            imageChanged = True
+            ' The flag is set only when the user confirms the dialog with an image, so cancelling
+            ' or a refused file leaves the current photo and the flag unchanged.
             ' The dialog has no file filter, so a file that is not an image is refused with a message.
             Dim newImage As Image = LoadImageFile(imageDialog.FileName)
             If newImage Is Nothing Then Return
+            imageChanged = True
             Dim oldImage As Image = imgPHOTO.Image
             imgPHOTO.Image = newImage
             If oldImage IsNot Nothing Then oldImage.Dispose()
