@@ -80,16 +80,7 @@ Public Class EmployeeTests
         Assert.AreEqual({"2001"}, list.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
         Ui.Member(Of TextBox)(main, "txtAddress").Text = ""
         ' A file that is not an image is refused, and the stored photo is not written again.
-        Dim photo As New MemoryStream
-        Using picture As New Drawing.Bitmap(8, 8)
-            picture.SetPixel(3, 3, Drawing.Color.Red)
-            Dim quality As New Drawing.Imaging.EncoderParameters(1)
-            quality.Param(0) = New Drawing.Imaging.EncoderParameter(Drawing.Imaging.Encoder.Quality, 100L)
-            picture.Save(photo, Drawing.Imaging.ImageCodecInfo.GetImageEncoders().First(Function(c) c.MimeType = "image/jpeg"), quality)
-        End Using
-        Dim command As New OleDb.OleDbCommand("UPDATE EMPLOYEE SET PHOTO = ? WHERE EMPNUM = 104")
-        command.Parameters.Add("PHOTO", photo.ToArray())
-        OleGeneric.ExecuteNonQueryWithCommand(command)
+        Dim photo As Byte() = TestDb.StoreJpeg("UPDATE EMPLOYEE SET PHOTO = ? WHERE EMPNUM = 104")
         Dim notAnImage As String = Path.GetTempFileName()
         File.WriteAllText(notAnImage, "Bus 12 needs new tires.")
         SelectRow(list, 0)
@@ -104,7 +95,7 @@ Public Class EmployeeTests
         Ui.Click(main, "cmdEdit")
         Assert.AreEqual("Rose", TestDb.Scalar("SELECT FIRSTNAME FROM EMPLOYEE WHERE EMPNUM = 104"))
         Assert.That(Ui.Messages, Has.Some.Contains("File Is Not A Valid Image."))
-        Assert.AreEqual(photo.ToArray(), TestDb.Scalar("SELECT PHOTO FROM EMPLOYEE WHERE EMPNUM = 104"))
+        Assert.AreEqual(photo, TestDb.Scalar("SELECT PHOTO FROM EMPLOYEE WHERE EMPNUM = 104"))
         Assert.AreEqual("Rose", list.Items(0).SubItems(2).Text)
 
         ' An employee who supervises another is kept, and the message says where it is used.

@@ -52,4 +52,22 @@ Public Module TestDb
         Return values
     End Function
 
+    ''' <summary>
+    ''' Stores a small JPEG of full quality, which the program's own saving would encode again
+    ''' differently, through an UPDATE that takes it as its one parameter; returns its bytes.
+    ''' </summary>
+    Public Function StoreJpeg(ByVal update As String) As Byte()
+        Dim photo As New MemoryStream
+        Using picture As New Drawing.Bitmap(8, 8)
+            picture.SetPixel(3, 3, Drawing.Color.Red)
+            Dim quality As New Drawing.Imaging.EncoderParameters(1)
+            quality.Param(0) = New Drawing.Imaging.EncoderParameter(Drawing.Imaging.Encoder.Quality, 100L)
+            picture.Save(photo, Array.Find(Drawing.Imaging.ImageCodecInfo.GetImageEncoders(), Function(c) c.MimeType = "image/jpeg"), quality)
+        End Using
+        Dim command As New OleDb.OleDbCommand(update)
+        command.Parameters.Add("PHOTO", photo.ToArray())
+        OleGeneric.ExecuteNonQueryWithCommand(command)
+        Return photo.ToArray()
+    End Function
+
 End Module
