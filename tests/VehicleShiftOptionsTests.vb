@@ -250,6 +250,20 @@ Public Class VehicleShiftOptionsTests
         Assert.AreEqual(New Size(3, 2), Ui.Member(Of PictureBox)(options, "imgDISTLOGO").Image.Size)
         Assert.AreEqual("(555)765-4321", Ui.Member(Of TextEdit)(options, "txeDISTFAX").Text)
         options.Close()
+
+        ' A picked file that is not an image is refused, and OK leaves the stored logo as it was.
+        Dim storedLogo As Byte() = TestDb.StoreJpeg("UPDATE DISTRICT SET DISTLOGO2 = ?")
+        Dim notAnImage As String = Path.Combine(folder, "notes.txt")
+        File.WriteAllText(notAnImage, "Bus 12 needs new tires.")
+        options = New frmDistrictOptions
+        options.Show()
+        ChooseFile(notAnImage)
+        Ui.Answer(DialogResult.OK)
+        Ui.Run(options, "imgDISTLOGO_DoubleClick", Nothing, EventArgs.Empty)
+        Ui.Click(options, "cmdOK")
+        options.Close()
+        Assert.That(Ui.Messages, Has.Some.Contains("File Is Not A Valid Image."))
+        Assert.AreEqual(storedLogo, TestDb.Scalar("SELECT DISTLOGO2 FROM DISTRICT"))
         Assert.AreEqual(0, Ui.Pending)
     End Sub
 

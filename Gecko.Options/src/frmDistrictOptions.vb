@@ -150,10 +150,10 @@ Public Class frmDistrictOptions
         blnRetVal = PictureBrowse.ShowDialog
 
         If blnRetVal = DialogResult.OK Then
-            ' This flag makes OK send the logo bytes.
-            imageChanged = True
             Dim newImage As Image = LoadImageFile(PictureBrowse.FileName)
             If newImage Is Nothing Then Return
+            ' This flag makes OK send the logo bytes.
+            imageChanged = True
             Dim oldImage As Image = imgDISTLOGO.Image
             imgDISTLOGO.Image = newImage
             If Not oldImage Is Nothing Then oldImage.Dispose()
