@@ -39,18 +39,7 @@ Public Class VehicleShiftOptionsTests
 
     ''' <summary>Answers the next file dialog: types the path in its file name box and presses Open.</summary>
     Private Shared Sub ChooseFile(ByVal file As String)
-        Ui.OnDialog(Sub(dialog As Form)
-                        Dim all As New List(Of Control)
-                        Dim walk As Action(Of Control) = Sub(c)
-                                                             all.Add(c)
-                                                             For Each child As Control In c.Controls
-                                                                 walk(child)
-                                                             Next
-                                                         End Sub
-                        walk(dialog)
-                        all.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                        all.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                    End Sub)
+        Ui.OnDialog(Sub(dialog As Form) AbsenceAccidentTests.PickFile(dialog, file))
     End Sub
 
     <Test>
